@@ -1,0 +1,133 @@
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test's steps as the program runs its screens: on an STA thread of their own (so the
+''' default form instances of My.Forms are new for each test), on a fresh copy of data.mdb.
+''' Message boxes and input boxes are answered from a queue, and their texts are kept in Mesajlar.
+''' A form named in Acilinca runs its step when it opens as a dialog.
+''' </summary>
+Public Class Ekran
+    Public ReadOnly Mesajlar As New List(Of String)
+    Private ReadOnly cevaplar As New Queue(Of Object)
+    Private ReadOnly formAdimlari As New Dictionary(Of String, Action(Of Form))
+
+    Private Shared ReadOnly Klasor As String = IO.Path.GetDirectoryName(GetType(Logon.skutuphanem).Assembly.Location)
+
+    ''' <summary>Answers for the next boxes, in order: a MsgBoxResult, or a string for an input box. Without one a box gets OK, Yes or its first button.</summary>
+    Public Sub Cevap(ParamArray c() As Object)
+        For Each x In c
+            cevaplar.Enqueue(x)
+        Next
+    End Sub
+
+    Public Sub Acilinca(ByVal formAdi As String, ByVal adim As Action(Of Form))
+        formAdimlari(formAdi) = adim
+    End Sub
+
+    ''' <summary>The program's default form instances (My.Forms) of this thread.</summary>
+    Friend Shared ReadOnly Property Formlar As Logon.My.MyProject.MyForms
+        Get
+            Return Logon.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public ReadOnly Property SonMesaj As String
+        Get
+            Return If(Mesajlar.Count = 0, Nothing, Mesajlar(Mesajlar.Count - 1))
+        End Get
+    End Property
+
+    ''' <summary>The connection string that the program's own Logon.exe.config gives.</summary>
+    Shared Sub New()
+        Dim ayarlar = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(Logon.skutuphanem).Assembly.Location)
+        Dim bolum = CType(ayarlar.GetSection("applicationSettings/Logon.My.MySettings"), Configuration.ClientSettingsSection)
+        Logon.My.MySettings.Default("DataConnectionString") = bolum.Settings.Get("DataConnectionString").Value.ValueXml.InnerText
+    End Sub
+
+    Public Shared Sub Calistir(ByVal adimlar As Action(Of Ekran))
+        IO.File.Copy(IO.Path.Combine(Klasor, "bos.mdb"), IO.Path.Combine(Klasor, "data.mdb"), True)
+        Dim hata As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Dim ekran As New Ekran
+                                Dim kutular As New System.Windows.Forms.Timer With {.Interval = 30}
+                                Dim formlar As New System.Windows.Forms.Timer With {.Interval = 30}
+                                AddHandler kutular.Tick, AddressOf ekran.KutulariCevapla
+                                AddHandler formlar.Tick, AddressOf ekran.FormlariSur
+                                kutular.Start()
+                                formlar.Start()
+                                Try
+                                    adimlar(ekran)
+                                Catch ex As Exception
+                                    hata = ex
+                                End Try
+                                kutular.Stop()
+                                formlar.Stop()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    f.Dispose()
+                                Next
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(20000) Then Throw New TimeoutException("The screens did not finish.")
+        If hata IsNot Nothing Then Throw New Exception(hata.Message, hata)
+    End Sub
+
+    Private Sub KutulariCevapla(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Mesajlar.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                Dim dugmeler = CType(f.GetType().GetField("buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), Button())
+                Dim sonuc As DialogResult = DialogResult.OK
+                If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is MsgBoxResult Then sonuc = CType(cevaplar.Dequeue(), DialogResult)
+                Dim dugme = dugmeler.Where(Function(b) b IsNot Nothing).OrderBy(Function(b) If(b.DialogResult = sonuc OrElse (sonuc = DialogResult.OK And b.DialogResult = DialogResult.Yes), 0, 1)).First()
+                dugme.PerformClick()
+            ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly Then
+                ' An input box: the queued string goes into its text box, and OK closes it.
+                Dim kutu = TumKontroller(f).OfType(Of TextBox).First()
+                Mesajlar.Add(String.Join(" ", TumKontroller(f).OfType(Of Label).Select(Function(l) l.Text)))
+                If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is String Then
+                    kutu.Text = CStr(cevaplar.Dequeue())
+                    f.DialogResult = DialogResult.OK
+                Else
+                    f.DialogResult = DialogResult.Cancel
+                End If
+            End If
+        Next
+    End Sub
+
+    Private Sub FormlariSur(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim adim As Action(Of Form) = Nothing
+            If f.Visible AndAlso formAdimlari.TryGetValue(f.Name, adim) Then
+                formAdimlari.Remove(f.Name)
+                adim(f)
+            End If
+        Next
+    End Sub
+
+    Private Shared Function TumKontroller(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(TumKontroller(x)))
+    End Function
+
+    ''' <summary>Clicks a control as the user does, whatever its kind.</summary>
+    Public Shared Sub Tikla(ByVal c As Object)
+        If TypeOf c Is ToolStripItem Then
+            CType(c, ToolStripItem).PerformClick()
+        Else
+            c.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        End If
+    End Sub
+
+    ''' <summary>Reads data.mdb as it stands, apart from the forms.</summary>
+    Public Shared Function Veri(ByVal sql As String) As DataTable
+        Dim tablo As New DataTable
+        Using baglanti As New SqliteConnection("Data Source=" & IO.Path.Combine(Klasor, "data.mdb"))
+            Call New SqliteDataAdapter(sql, baglanti).Fill(tablo)
+        End Using
+        Return tablo
+    End Function
+End Class
