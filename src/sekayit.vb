@@ -47,6 +47,7 @@ Public Class sekayit
             Me.keturu.Focus()
         Else
             Me.Edinim_KayitBindingSource.AddNew()
+            Me.Edinim_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
             Me.Edinim_KayitDataGridView.CurrentRow.Cells(0).Value = Me.keturu.Text
             ' Pending edits must be committed before Update, or the new row is not written.
             Me.Validate()

@@ -370,6 +370,7 @@ Partial Public Class semkayit
             ' Clears any filter so the new row is added to the full list of records.
             Emanet_KayitBindingSource.RemoveFilter()
             Emanet_KayitBindingSource.AddNew()
+            Emanet_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
             Emanet_KayitDataGridView.CurrentRow.Cells(0).Value = KAYIT_NOBindingSource.Current(1) + 1
             Emanet_KayitDataGridView.CurrentRow.Cells(1).Value = akesekli.Text
             Emanet_KayitDataGridView.CurrentRow.Cells(2).Value = akasoyadi.Text

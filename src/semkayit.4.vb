@@ -134,6 +134,7 @@ hata:
                 chrsayi = KAYIT_NOBindingSource.Current(4)
                 'SİLİNEN KAYITA EKLEME 
                 Silinen_KayitlarBindingSource.AddNew()
+                Silinen_KayitlarBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
 
                 Silinen_KayitlarBindingSource.Current(0) = chrsayi
                 Silinen_KayitlarBindingSource.Current(1) = "EMANET KAYIT"

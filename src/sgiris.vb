@@ -74,6 +74,8 @@ SaY:
                 Else
                     MsgBox("Verilen cevap doğru değil ya da iptal ettiniz.", MsgBoxStyle.Exclamation)
                 End If
+            Else
+                GoTo SaY
             End If
         End If
         Exit Sub

@@ -152,6 +152,7 @@ Public Class skayarlari
                 kkadi.Focus()
             Else
                 Kullanici_KayitBindingSource.AddNew()
+                Kullanici_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
                 Kullanici_KayitBindingSource.Current(1) = kkadi.Text
                 Kullanici_KayitBindingSource.Current(2) = kparola.Text
                 Kullanici_KayitBindingSource.Current(3) = kavsoyadi.Text
@@ -175,6 +176,7 @@ Public Class skayarlari
         Exit Sub
 hata:
         Kullanici_KayitBindingSource.AddNew()
+        Kullanici_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
         Kullanici_KayitBindingSource.Current(1) = kkadi.Text
         Kullanici_KayitBindingSource.Current(2) = kparola.Text
         Kullanici_KayitBindingSource.Current(3) = kavsoyadi.Text

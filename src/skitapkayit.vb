@@ -315,6 +315,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
                 ' barcode, through 14 EMANET), while Current(n) follows the table's own column
                 ' order.
                 Kitap_KayitBindingSource.AddNew()
+                Kitap_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
                 Kitap_KayitDataGridView.CurrentRow.Cells(0).Value = kkno.Text
                 Kitap_KayitDataGridView.CurrentRow.Cells(1).Value = kbno.Text
                 Kitap_KayitDataGridView.CurrentRow.Cells(2).Value = kkadi.Text
@@ -612,6 +613,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
                 ' this entry and then advanced by one.
                 Dim ksID As Integer = KAYIT_NOBindingSource.Current(4)
                 Silinen_KayitlarBindingSource.AddNew()
+                Silinen_KayitlarBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
                 Silinen_KayitlarBindingSource.Current(0) = ksID
                 Silinen_KayitlarBindingSource.Current(1) = "KİTAP KAYIT"
                 Silinen_KayitlarBindingSource.Current(2) = Kitap_KayitDataGridView.CurrentRow.Cells(2).Value

@@ -65,6 +65,7 @@ uyar:
             Exit Sub
         Else
             Tur_KayitBindingSource.AddNew()
+            Tur_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
             ' AddNew makes the new row current; cell 0 is bound to TURU.
             Tur_KayitDataGridView.CurrentRow.Cells(0).Value = kkturu.Text
             Me.Validate()

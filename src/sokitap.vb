@@ -115,6 +115,7 @@ err_:   kokno.Text = 1
         Next
 
         Okunan_KayitBindingSource.AddNew()
+        Okunan_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
         ' Cells are indexed by the grid's column order (ID, reader, book, author, type, pages,
         ' volumes, start, end, thoughts). Reordering the designer columns changes what every index
         ' here writes. The new ID is the KAYIT_NO counter plus one: a stored counter of 41 gives
@@ -194,6 +195,7 @@ err_:   kokno.Text = 1
             ' from the reading-record counter in column 2.
             id = KAYIT_NOBindingSource.Current(4)
             Silinen_KayitlarBindingSource.AddNew()
+            Silinen_KayitlarBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
             Silinen_KayitlarBindingSource.Current(0) = id
             Silinen_KayitlarBindingSource.Current(1) = "OKUNAN KAYIT"
             Silinen_KayitlarBindingSource.Current(2) = Okunan_KayitDataGridView.CurrentRow.Cells(2).Value

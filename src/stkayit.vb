@@ -196,6 +196,7 @@ Public Class stkayit
             ' AddNew makes the new row current, so the CurrentRow cells below write into it; cells
             ' 0 to 5 are bound to title, author, publisher, price, month and year.
             Talep_KayitBindingSource.AddNew()
+            Talep_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
             Talep_KayitDataGridView.CurrentRow.Cells(0).Value = kkadi.Text
             Talep_KayitDataGridView.CurrentRow.Cells(1).Value = kkyazari.Text
             Talep_KayitDataGridView.CurrentRow.Cells(2).Value = kyayinevi.Text
@@ -315,6 +316,7 @@ Public Class stkayit
                 ' the log entry gets 57 and the counter is saved as 58.
                 kayito = Kayit_NoBindingSource.Current.Item(4)
                 Silinen_KayitlarBindingSource.AddNew()
+                Silinen_KayitlarBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
                 Silinen_KayitlarBindingSource.Current.Item(0) = kayito
                 Silinen_KayitlarBindingSource.Current.Item(1) = "TALEP KAYIT"
                 Silinen_KayitlarBindingSource.Current.Item(2) = Me.Talep_KayitDataGridView.CurrentRow.Cells(0).Value

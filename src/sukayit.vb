@@ -124,6 +124,7 @@ hata:
                 kasoyadi.Focus()
             Else
                 Me.Uye_KayitBindingSource.AddNew()
+                Me.Uye_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
                 ' The new member's number is the counter's column 3 plus one, for example 41 + 1 =
                 ' 42. The counter is raised to match and is saved only after the member row, so
                 ' the next save continues from 43.

@@ -14,6 +14,7 @@ Public Class Ekran
     Public ReadOnly Mesajlar As New List(Of String)
     Private ReadOnly cevaplar As New Queue(Of Object)
     Private ReadOnly formAdimlari As New Dictionary(Of String, Action(Of Form))
+    Private adimHatasi As Exception
 
     Private Shared ReadOnly Klasor As String = IO.Path.GetDirectoryName(GetType(Logon.skutuphanem).Assembly.Location)
 
@@ -41,8 +42,12 @@ Public Class Ekran
         End Get
     End Property
 
-    ''' <summary>The connection string that the program's own Logon.exe.config gives.</summary>
+    ''' <summary>
+    ''' The connection string that the program's own Logon.exe.config gives, with |DataDirectory|
+    ''' at the program's folder, as when Logon.exe runs.
+    ''' </summary>
     Shared Sub New()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Klasor)
         Dim ayarlar = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(Logon.skutuphanem).Assembly.Location)
         Dim bolum = CType(ayarlar.GetSection("applicationSettings/Logon.My.MySettings"), Configuration.ClientSettingsSection)
         Logon.My.MySettings.Default("DataConnectionString") = bolum.Settings.Get("DataConnectionString").Value.ValueXml.InnerText
@@ -64,15 +69,17 @@ Public Class Ekran
                                 Catch ex As Exception
                                     hata = ex
                                 End Try
+                                If ekran.adimHatasi IsNot Nothing Then hata = ekran.adimHatasi
                                 kutular.Stop()
                                 formlar.Stop()
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                     f.Dispose()
                                 Next
                             End Sub)
+        t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(20000) Then Throw New TimeoutException("The screens did not finish.")
+        If Not t.Join(60000) Then Throw New TimeoutException("The screens did not finish.")
         If hata IsNot Nothing Then Throw New Exception(hata.Message, hata)
     End Sub
 
@@ -104,7 +111,12 @@ Public Class Ekran
             Dim adim As Action(Of Form) = Nothing
             If f.Visible AndAlso formAdimlari.TryGetValue(f.Name, adim) Then
                 formAdimlari.Remove(f.Name)
-                adim(f)
+                Try
+                    adim(f)
+                Catch ex As Exception
+                    adimHatasi = ex
+                    f.Close()
+                End Try
             End If
         Next
     End Sub

@@ -8,7 +8,7 @@ dotnet build Logon.Tests.vbproj -nologo -v q
 cd bin/Debug/net48
 rm -f sonuc.xml
 MONO_IOMAP=all LANG=tr_TR.UTF-8 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
-    Logon.Tests.dll -noshadow -xml sonuc.xml "$@" || true
+    Logon.Tests.dll -noshadow -noappdomain -xml sonuc.xml "$@" || true
 python3 - <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse("sonuc.xml").getroot().find("assembly")
