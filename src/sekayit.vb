@@ -47,11 +47,11 @@ Public Class sekayit
             Me.keturu.Focus()
         Else
             Me.Edinim_KayitBindingSource.AddNew()
-            Me.Edinim_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+            Me.Edinim_KayitBindingSource.MoveLast() : Me.Edinim_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
             Me.Edinim_KayitDataGridView.CurrentRow.Cells(0).Value = Me.keturu.Text
             ' Pending edits must be committed before Update, or the new row is not written.
             Me.Validate()
-            Me.Edinim_KayitBindingSource.EndEdit()
+            Me.Edinim_KayitBindingSource.EndEdit() : Me.Edinim_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Me.Edinim_KayitTableAdapter.Update(Me.DataDataSet.Edinim_Kayit)
             MsgBox("Edinim türü kaydedildi.")
             skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount - 1 + 1
@@ -65,7 +65,7 @@ Public Class sekayit
 L0:
 
         MsgBox("Daha önceden bu kayıt girilmiş.", MsgBoxStyle.Exclamation)
-        Me.Edinim_KayitDataGridView.Rows.RemoveAt(Me.Edinim_KayitDataGridView.CurrentRow.Index)
+        Me.Edinim_KayitBindingSource.CancelEdit()
         Me.keturu.Focus()
     End Sub
 
@@ -77,7 +77,7 @@ L0:
         ' line fails and L0 reports it.
         Onay = MsgBox(Me.Edinim_KayitDataGridView.CurrentRow.Cells(0).Value + " edinim türü silinecektir." + Chr(13) + "Onaylıyor musunuz?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.DefaultButton2)
         If Onay = vbYes Then
-            Me.Edinim_KayitDataGridView.Rows.RemoveAt(Me.Edinim_KayitDataGridView.CurrentRow.Index)
+            Me.Edinim_KayitBindingSource.RemoveAt(Me.Edinim_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
             Me.Validate()
             Me.Edinim_KayitBindingSource.EndEdit()
             Me.Edinim_KayitTableAdapter.Update(Me.DataDataSet.Edinim_Kayit)

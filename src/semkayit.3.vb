@@ -370,7 +370,7 @@ Partial Public Class semkayit
             ' Clears any filter so the new row is added to the full list of records.
             Emanet_KayitBindingSource.RemoveFilter()
             Emanet_KayitBindingSource.AddNew()
-            Emanet_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+            Emanet_KayitBindingSource.MoveLast() : Emanet_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
             Emanet_KayitDataGridView.CurrentRow.Cells(0).Value = KAYIT_NOBindingSource.Current(1) + 1
             Emanet_KayitDataGridView.CurrentRow.Cells(1).Value = akesekli.Text
             Emanet_KayitDataGridView.CurrentRow.Cells(2).Value = akasoyadi.Text
@@ -423,7 +423,7 @@ Partial Public Class semkayit
             KAYIT_NOBindingSource.EndEdit()
             ' The counter is saved before the record itself.
             KAYIT_NOTableAdapter.Update(DataDataSet.Kayit_No)
-            Emanet_KayitBindingSource.EndEdit()
+            Emanet_KayitBindingSource.EndEdit() : Emanet_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Emanet_KayitTableAdapter.Update(DataDataSet.Emanet_Kayit)
             ' The member name is read back from the new row's column 2.
             MsgBox(kkadi.Text & (" kitabınız" + Chr(13) + Emanet_KayitDataGridView.CurrentRow.Cells(2).Value) & " üyesine kaydedildi.", MsgBoxStyle.Information)
@@ -455,7 +455,7 @@ Partial Public Class semkayit
 hata:
 
         MsgBox("Girilen değerlerinizde hata var.", MsgBoxStyle.Exclamation)
-        Emanet_KayitDataGridView.Rows.RemoveAt(Emanet_KayitDataGridView.CurrentRow.Index)
+        Emanet_KayitBindingSource.CancelEdit()
         kkadi.Focus()
     End Sub
 End Class

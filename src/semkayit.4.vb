@@ -160,7 +160,7 @@ hata:
 
                 ' Each adapter Update writes its own table. If an error happens partway, the
                 ' tables updated earlier stay saved and control jumps to hata.
-                Emanet_KayitDataGridView.Rows.RemoveAt(Emanet_KayitDataGridView.CurrentRow.Index)
+                Emanet_KayitBindingSource.RemoveAt(Emanet_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
                 Me.ValidateChildren()
                 Emanet_KayitBindingSource.EndEdit()
 

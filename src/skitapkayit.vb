@@ -315,7 +315,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
                 ' barcode, through 14 EMANET), while Current(n) follows the table's own column
                 ' order.
                 Kitap_KayitBindingSource.AddNew()
-                Kitap_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+                Kitap_KayitBindingSource.MoveLast() : Kitap_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
                 Kitap_KayitDataGridView.CurrentRow.Cells(0).Value = kkno.Text
                 Kitap_KayitDataGridView.CurrentRow.Cells(1).Value = kbno.Text
                 Kitap_KayitDataGridView.CurrentRow.Cells(2).Value = kkadi.Text
@@ -342,7 +342,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
                 OTO_BAR_NOBindingSource.Current(0) = otobno
                 KAYIT_NOBindingSource.Current(0) = kkno.Text
                 Me.ValidateChildren()
-                Kitap_KayitBindingSource.EndEdit()
+                Kitap_KayitBindingSource.EndEdit() : Kitap_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
                 ' The book row is saved before the barcode and record-number counters. If that
                 ' save fails, L0 runs before either counter is stored.
                 Kitap_KayitTableAdapter.Update(DataDataSet.Kitap_Kayit)
@@ -401,7 +401,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
 L0:     MsgBox("Kayıt işlemede sorun oluştu." & Chr(13) & "Lütfen kayıtlarınızı kontrol ediniz.", MsgBoxStyle.Critical)
         ' Drops the row added by AddNew from the grid so the failed entry does not stay in the
         ' list.
-        Kitap_KayitDataGridView.Rows.RemoveAt(Kitap_KayitDataGridView.CurrentRow.Index)
+        Kitap_KayitBindingSource.CancelEdit()
         kbno.Focus()
 
     End Sub
@@ -624,7 +624,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
                 ' The picture path is built before RemoveAt because the row's cells cannot be read
                 ' once it is removed.
                 Dim resimYolu As String = My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg"
-                Kitap_KayitDataGridView.Rows.RemoveAt(Kitap_KayitDataGridView.CurrentRow.Index)
+                Kitap_KayitBindingSource.RemoveAt(Kitap_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
                 Kill(resimYolu)
                 Me.ValidateChildren()
                 Kitap_KayitBindingSource.EndEdit()

@@ -43,7 +43,7 @@ Public Class skturu
         cvp = MsgBox(Tur_KayitDataGridView.CurrentRow.Cells(0).Value & " kitap türü silinecektir." & Chr(13) _
                      & "Onaylıyor musunuz?", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo)
         If cvp = vbYes Then
-            Tur_KayitDataGridView.Rows.RemoveAt(Tur_KayitDataGridView.CurrentRow.Index)
+            Tur_KayitBindingSource.RemoveAt(Tur_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
             ' Pending edits are committed to the table before Update sends the delete to the
             ' database.
             Me.Validate()
@@ -65,11 +65,11 @@ uyar:
             Exit Sub
         Else
             Tur_KayitBindingSource.AddNew()
-            Tur_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+            Tur_KayitBindingSource.MoveLast() : Tur_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
             ' AddNew makes the new row current; cell 0 is bound to TURU.
             Tur_KayitDataGridView.CurrentRow.Cells(0).Value = kkturu.Text
             Me.Validate()
-            Me.Tur_KayitBindingSource.EndEdit()
+            Me.Tur_KayitBindingSource.EndEdit() : Me.Tur_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Me.Tur_KayitTableAdapter.Update(Me.DataDataSet.Tur_Kayit)
             skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount - 1 + 1
             MsgBox("Kitap türü kaydedildi.")
@@ -81,7 +81,7 @@ uyar:
         MsgBox("Daha önceden bu kayıt girilmiş.", MsgBoxStyle.Exclamation)
         ' Any failure in the save steps, such as a refused duplicate, lands here; removing the row
         ' AddNew created keeps it from being written by a later Update.
-        Tur_KayitDataGridView.Rows.RemoveAt(Tur_KayitDataGridView.CurrentRow.Index)
+        Tur_KayitBindingSource.CancelEdit()
         kkturu.Text = ""
         kkturu.Focus()
     End Sub

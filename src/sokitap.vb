@@ -115,7 +115,7 @@ err_:   kokno.Text = 1
         Next
 
         Okunan_KayitBindingSource.AddNew()
-        Okunan_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+        Okunan_KayitBindingSource.MoveLast() : Okunan_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
         ' Cells are indexed by the grid's column order (ID, reader, book, author, type, pages,
         ' volumes, start, end, thoughts). Reordering the designer columns changes what every index
         ' here writes. The new ID is the KAYIT_NO counter plus one: a stored counter of 41 gives
@@ -150,7 +150,7 @@ err_:   kokno.Text = 1
         Me.ValidateChildren()
         ' EndEdit commits the pending new row into the table. Without it, Update would not send
         ' the row.
-        Me.Okunan_KayitBindingSource.EndEdit()
+        Me.Okunan_KayitBindingSource.EndEdit() : Me.Okunan_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
         Me.Okunan_KayitTableAdapter.Update(Me.DataDataSet.Okunan_Kayit)
 
         Me.ValidateChildren()
@@ -205,7 +205,7 @@ err_:   kokno.Text = 1
             KAYIT_NOBindingSource.Current(4) = id + 1
             ' The grid is bound, so removing its row deletes the underlying data row. The adapter
             ' update below then sends that deletion to the database.
-            Okunan_KayitDataGridView.Rows.RemoveAt(Okunan_KayitDataGridView.CurrentRow.Index)
+            Okunan_KayitBindingSource.RemoveAt(Okunan_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
             Me.ValidateChildren()
             Me.Okunan_KayitBindingSource.EndEdit()
             Me.Okunan_KayitTableAdapter.Update(Me.DataDataSet.Okunan_Kayit)

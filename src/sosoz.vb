@@ -77,7 +77,6 @@ Public Class sosoz
             'YENİ KAYIT İLAVE EDİLİYOR           
             '****************************************
             Ozlu_SozlerBindingSource.AddNew()
-            Ozlu_SozlerBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
             Ozlu_SozlerBindingSource.MoveLast()
 
             ' Index 0 holds the quotation and index 1 the author, so changing the table's column

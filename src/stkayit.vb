@@ -196,7 +196,7 @@ Public Class stkayit
             ' AddNew makes the new row current, so the CurrentRow cells below write into it; cells
             ' 0 to 5 are bound to title, author, publisher, price, month and year.
             Talep_KayitBindingSource.AddNew()
-            Talep_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+            Talep_KayitBindingSource.MoveLast() : Talep_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
             Talep_KayitDataGridView.CurrentRow.Cells(0).Value = kkadi.Text
             Talep_KayitDataGridView.CurrentRow.Cells(1).Value = kkyazari.Text
             Talep_KayitDataGridView.CurrentRow.Cells(2).Value = kyayinevi.Text
@@ -212,7 +212,7 @@ Public Class stkayit
             Talep_KayitBindingSource.Current.Item(10) = ""
             Me.Validate()
             ' EndEdit commits the row created by AddNew; until then Update does not see it.
-            Talep_KayitBindingSource.EndEdit()
+            Talep_KayitBindingSource.EndEdit() : Talep_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Talep_KayitTableAdapter.Update(Me.DataDataSet.Talep_Kayit)
             Me.Talep_KayitDataGridView.CurrentRow.Cells(6).Value = Me.Talep_KayitBindingSource.Current.Item(4) + "/" + Me.Talep_KayitBindingSource.Current.Item(5)
             kkadi.Text = ""
@@ -237,7 +237,7 @@ Public Class stkayit
         Exit Sub
 1:
         MsgBox("Daha önceden bu talep alınmış.", MsgBoxStyle.Exclamation)
-        Me.Talep_KayitDataGridView.Rows.RemoveAt(Me.Talep_KayitDataGridView.CurrentRow.Index)
+        Me.Talep_KayitBindingSource.CancelEdit()
         kkadi.Focus()
     End Sub
 
@@ -324,7 +324,7 @@ Public Class stkayit
                 Silinen_KayitlarBindingSource.Current.Item(4) = skutuphanem.kul
                 Silinen_KayitlarBindingSource.Current.Item(5) = Date.Now
                 Kayit_NoBindingSource.Current.Item(4) = kayito + 1
-                Me.Talep_KayitDataGridView.Rows.RemoveAt(Me.Talep_KayitDataGridView.CurrentRow.Index)
+                Me.Talep_KayitBindingSource.RemoveAt(Me.Talep_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
                 Me.ValidateChildren()
                 Talep_KayitBindingSource.EndEdit()
                 ' The request table is written first, then the counter, then the deletion log,

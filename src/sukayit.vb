@@ -175,7 +175,7 @@ hata:
         ' Every error raised after the checks lands here and is reported as a duplicate. The
         ' grid's current row, which AddNew added, is then removed.
         MsgBox("Daha önceden bu üye girilmiş.", MsgBoxStyle.Exclamation)
-        Uye_KayitDataGridView.Rows.RemoveAt(Uye_KayitDataGridView.CurrentRow.Index)
+        Uye_KayitBindingSource.CancelEdit()
         kasoyadi.Text = ""
         ktno.Text = ""
         keposta.Text = ""
@@ -197,7 +197,7 @@ hata:
                 If File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg") Then
                     File.Delete(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
                 End If
-                Uye_KayitDataGridView.Rows.RemoveAt(Uye_KayitDataGridView.CurrentRow.Index)
+                Uye_KayitBindingSource.RemoveAt(Uye_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
                 Me.Validate()
                 Uye_KayitBindingSource.EndEdit()
                 Uye_KayitTableAdapter.Update(Me.DataDataSet.Uye_Kayit)

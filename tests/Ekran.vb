@@ -88,9 +88,12 @@ Public Class Ekran
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Mesajlar.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
                 Dim dugmeler = CType(f.GetType().GetField("buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), Button())
-                Dim sonuc As DialogResult = DialogResult.OK
-                If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is MsgBoxResult Then sonuc = CType(cevaplar.Dequeue(), DialogResult)
-                Dim dugme = dugmeler.Where(Function(b) b IsNot Nothing).OrderBy(Function(b) If(b.DialogResult = sonuc OrElse (sonuc = DialogResult.OK And b.DialogResult = DialogResult.Yes), 0, 1)).First()
+                ' Mono's buttons carry their answer in their text ("Yes", "No", "OK"), not in DialogResult.
+                Dim dugme = dugmeler.First(Function(b) b IsNot Nothing)
+                If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is MsgBoxResult Then
+                    Dim cevap = CType(cevaplar.Dequeue(), MsgBoxResult).ToString()
+                    dugme = dugmeler.First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = cevap)
+                End If
                 dugme.PerformClick()
             ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly Then
                 ' An input box: the queued string goes into its text box, and OK closes it.
@@ -130,8 +133,19 @@ Public Class Ekran
         If TypeOf c Is ToolStripItem Then
             CType(c, ToolStripItem).PerformClick()
         Else
-            c.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+            Olay(c, "OnClick", EventArgs.Empty)
         End If
+    End Sub
+
+    ''' <summary>Raises one of a control's events through its protected On... method.</summary>
+    Public Shared Sub Olay(ByVal c As Object, ByVal metot As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(metot, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>Makes a grid row current, then double-clicks it.</summary>
+    Public Shared Sub CiftTikla(ByVal tablo As DataGridView, ByVal satir As Integer)
+        tablo.CurrentCell = tablo.Rows(satir).Cells(0)
+        Olay(tablo, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, satir))
     End Sub
 
     ''' <summary>Reads data.mdb as it stands, apart from the forms.</summary>
