@@ -638,7 +638,7 @@ Partial Class sokitap
         Me.tbitis.CalendarTitleBackColor = System.Drawing.SystemColors.Info
         Me.tbitis.CalendarTitleForeColor = System.Drawing.SystemColors.Desktop
         Me.tbitis.CalendarTrailingForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.tbitis.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.tbitis.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.tbitis.Location = New System.Drawing.Point(362, 64)
         Me.tbitis.Name = "tbitis"
         Me.tbitis.ShowCheckBox = True

@@ -107,7 +107,7 @@ err_:   kokno.Text = 1
                     kdusunceler.Text = ""
                     koadi.Focus()
                     Exit Sub
-                ElseIf (Okunan_KayitBindingSource.Current(2) = kkadi.Text And Okunan_KayitBindingSource.Current(8) = "OKUNUYOR...") Then
+                ElseIf (Okunan_KayitBindingSource.Current(2) = kkadi.Text And Okunan_KayitBindingSource.Current(9) = "OKUNUYOR...") Then
                     MsgBox("Bu kitap şu an okunmaktadır." & vbCr & "Lütfen kaydınızı kontrol ediniz.", MsgBoxStyle.Exclamation) : Exit Sub
                 End If
             End If

@@ -124,7 +124,7 @@ hata:
                 kasoyadi.Focus()
             Else
                 Me.Uye_KayitBindingSource.AddNew()
-                Me.Uye_KayitBindingSource.MoveLast() ' Mono's AddNew leaves the current row where it was.
+                Me.Uye_KayitBindingSource.MoveLast() : Me.Uye_KayitBindingSource.ResetBindings(False) ' Mono's AddNew moves neither the current row nor the grid's.
                 ' The new member's number is the counter's column 3 plus one, for example 41 + 1 =
                 ' 42. The counter is raised to match and is saved only after the member row, so
                 ' the next save continues from 43.
@@ -142,7 +142,7 @@ hata:
                 Uye_KayitBindingSource.Current(8) = ""
                 KAYIT_NOBindingSource.Current(3) = KAYIT_NOBindingSource.Current(3) + 1
                 Me.Validate()
-                Uye_KayitBindingSource.EndEdit()
+                Uye_KayitBindingSource.EndEdit() : Uye_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
                 Uye_KayitTableAdapter.Update(Me.DataDataSet.Uye_Kayit)
                 KAYIT_NOBindingSource.EndEdit()
                 KAYIT_NOTableAdapter.Update(Me.DataDataSet.Kayit_No)

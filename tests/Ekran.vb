@@ -142,9 +142,10 @@ Public Class Ekran
         c.GetType().GetMethod(metot, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
-    ''' <summary>Makes a grid row current, then double-clicks it.</summary>
+    ''' <summary>Makes a grid row current, then double-clicks it (DoubleClick, then CellDoubleClick).</summary>
     Public Shared Sub CiftTikla(ByVal tablo As DataGridView, ByVal satir As Integer)
         tablo.CurrentCell = tablo.Rows(satir).Cells(0)
+        Olay(tablo, "OnDoubleClick", EventArgs.Empty)
         Olay(tablo, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, satir))
     End Sub
 
