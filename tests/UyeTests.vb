@@ -56,6 +56,8 @@ Public Class UyeTests
                            Assert.Equal("AYŞE FATMA üye girişi silinecektir." & vbCr & "Onaylıyor musunuz?", ekran.SonMesaj)
                        End Sub)
         Assert.Equal({"1|ALİ VELİ|ali@ornek.example|KUTUPHANECI|KUTUPHANECI"}, Uyeler().Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Equal({"1", "ÜYE KAYIT", "AYŞE FATMA", "", "KUTUPHANECI"}, Veri("SELECT * FROM Silinen_Kayitlar").Rows(0).ItemArray.Take(5))
+        Assert.Equal("2", Veri("SELECT SILINEN FROM Kayit_No").Rows(0)(0))
     End Sub
 
     Private Shared Sub TalepKaydet(ByVal ad As String, ByVal fiyat As String)
