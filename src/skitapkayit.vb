@@ -358,7 +358,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
                     ' Resimler\Kitaplar. Record 12 titled "SEFİLLER" gives "12SEFİLLER.jpg". Every
                     ' place that loads, replaces or deletes a picture builds the same name from
                     ' grid cells 0 and 2.
-                    rkitap.Image.Save(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
+                    rkitap.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
                 End If
                 kbno.Text = ""
                 kkadi.Text = ""
@@ -442,10 +442,10 @@ L0:     MsgBox("Kayıt işlemede sorun oluştu." & Chr(13) & "Lütfen kayıtlar�
         Kitap_KayitDataGridView.Refresh()
         ' A newly chosen picture replaces any file already stored under the same name.
         If resim = "b" And System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg") = False Then
-            rkitap.Image.Save(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
+            rkitap.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
         ElseIf resim = "b" And System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg") = True Then
             System.IO.File.Delete(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
-            rkitap.Image.Save(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
+            rkitap.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
         End If
         kbno.Text = ""
         kkadi.Text = ""
@@ -668,7 +668,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
                 ' The placeholder is set first. When Load fails for a missing file, Resume Next
                 ' leaves the placeholder showing.
                 rkitap.Image = My.Resources.hataresim
-                rkitap.Load(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
+                rkitap.Load(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
         End Select
     End Sub
 

@@ -178,7 +178,7 @@ hata:
         ' draws the placeholder and repeats the text fields.
         On Error GoTo hata3
         ' The photo file is named by column 0 (the name), not by the member number.
-        uresim = Image.FromFile(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitBindingSource.Current(0) & ".jpg")
+        uresim = Image.FromFile(My.Application.Info.DirectoryPath & "/Resimler/Uyeler/" & Uye_KayitBindingSource.Current(0) & ".jpg")
         e.Graphics.DrawImage(uresim, 650, 60, 100, 120)
 
         e.Graphics.DrawString(Uye_KayitBindingSource.Current(4), yzcfont, Brushes.Black, 110, 60)

@@ -151,7 +151,7 @@ hata:
                     ' The photo file is named after the member's name in column 1, for example
                     ' "<ADI SOYADI>.jpg" under Resimler\Uyeler. Every load, replace and delete of
                     ' a photo builds this same path.
-                    ruye.Image.Save(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
+                    ruye.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Uyeler/" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
                 End If
                 kasoyadi.Text = ""
                 ktno.Text = ""
@@ -236,10 +236,10 @@ hata:
             ' before the new image is written under the same name.
             If resim = "b" And File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg") Then
                 File.Delete(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
-                ruye.Image.Save(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
+                ruye.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Uyeler/" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
             Else
                 If resim = "b" And File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg") = False Then
-                    ruye.Image.Save(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
+                    ruye.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Uyeler/" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
                 End If
             End If
             kasoyadi.Text = ""
@@ -326,7 +326,7 @@ hata:
         ' dykayit is disabled while a new record is being entered, so a photo chosen with drekle
         ' is not replaced when the selection moves.
         If dykayit.Enabled = True Then
-            ruye.Load(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
+            ruye.Load(My.Application.Info.DirectoryPath & "/Resimler/Uyeler/" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
         End If
         Exit Sub
 hata:

@@ -55,6 +55,7 @@ Public Class Ekran
 
     Public Shared Sub Calistir(ByVal adimlar As Action(Of Ekran))
         IO.File.Copy(IO.Path.Combine(Klasor, "bos.mdb"), IO.Path.Combine(Klasor, "data.mdb"), True)
+        If IO.Directory.Exists(IO.Path.Combine(Klasor, "Resimler")) Then IO.Directory.Delete(IO.Path.Combine(Klasor, "Resimler"), True)
         Dim hata As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Dim ekran As New Ekran
@@ -96,12 +97,15 @@ Public Class Ekran
                 End If
                 dugme.PerformClick()
             ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly Then
-                ' An input box: the queued string goes into its text box, and OK closes it.
-                Dim kutu = TumKontroller(f).OfType(Of TextBox).First()
+                ' An input box or a file dialog: the queued string goes into its text box (the
+                ' file dialog's file name box), and OK or Open closes it; without one it is cancelled.
+                Dim kutu As Control = TumKontroller(f).OfType(Of TextBox).FirstOrDefault()
+                If kutu Is Nothing Then kutu = TumKontroller(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                 Mesajlar.Add(String.Join(" ", TumKontroller(f).OfType(Of Label).Select(Function(l) l.Text)))
+                Dim ac = TumKontroller(f).OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open")
                 If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is String Then
                     kutu.Text = CStr(cevaplar.Dequeue())
-                    f.DialogResult = DialogResult.OK
+                    If ac Is Nothing Then f.DialogResult = DialogResult.OK Else ac.PerformClick()
                 Else
                     f.DialogResult = DialogResult.Cancel
                 End If
@@ -148,6 +152,11 @@ Public Class Ekran
         Olay(tablo, "OnDoubleClick", EventArgs.Empty)
         Olay(tablo, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, satir))
     End Sub
+
+    ''' <summary>The path of a file under the program's folder.</summary>
+    Public Shared Function ProgramDosyasi(ByVal ParamArray parcalar() As String) As String
+        Return IO.Path.Combine({Klasor}.Concat(parcalar).ToArray())
+    End Function
 
     ''' <summary>Reads data.mdb as it stands, apart from the forms.</summary>
     Public Shared Function Veri(ByVal sql As String) As DataTable

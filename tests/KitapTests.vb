@@ -64,9 +64,13 @@ Public Class KitapTests
     End Sub
 
     ''' <summary>Records a book through "YENİ KAYIT", "Barkod Al" and "KAYDET".</summary>
-    Friend Shared Sub KitapKaydet(ByVal ad As String, Optional ByVal cilt As String = "01", Optional ByVal tur As Integer = 0)
+    Friend Shared Sub KitapKaydet(ByVal ad As String, Optional ByVal cilt As String = "01", Optional ByVal tur As Integer = 0, Optional ByVal resimle As Ekran = Nothing)
         Dim k = Formlar.skkayit
         Ekran.Tikla(k.dykayit)
+        If resimle IsNot Nothing Then
+            resimle.Cevap(ResimTests.Fotograf())
+            Ekran.Tikla(k.drekle)
+        End If
         k.kntobal.Checked = True
         k.kkadi.Text = ad
         k.kkyazari.Text = "VİCTOR HUGO"

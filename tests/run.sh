@@ -7,7 +7,9 @@ if [ -z "$DISPLAY" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" bash run
 dotnet build Logon.Tests.vbproj -nologo -v q
 cd bin/Debug/net48
 rm -f sonuc.xml
-MONO_IOMAP=all LANG=tr_TR.UTF-8 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+# The runner sits beside Logon.exe, so that the program's folder (My.Application.Info) is this one.
+cp -u ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/*.* .
+MONO_IOMAP=all LANG=tr_TR.UTF-8 mono xunit.console.exe \
     Logon.Tests.dll -noshadow -noappdomain -xml sonuc.xml "$@" || true
 python3 - <<'PY'
 import sys, xml.etree.ElementTree as ET

@@ -1,0 +1,86 @@
+Imports System.Drawing
+Imports Logon.Tests.Ekran
+Imports Logon.Tests.GirisTests
+Imports Logon.Tests.KitapTests
+Imports Logon.Tests.EmanetTests
+
+''' <summary>Photos of books (skkayit) and members (sukayit), saved, shown and deleted.</summary>
+Public Class ResimTests
+
+    ''' <summary>A 40 x 30 red picture to pick in the file dialog.</summary>
+    Friend Shared Function Fotograf() As String
+        Dim yol = IO.Path.Combine(IO.Path.GetTempPath(), "kutuphanem-foto.jpg")
+        Using resim As New Bitmap(40, 30)
+            Graphics.FromImage(resim).Clear(Color.Red)
+            resim.Save(yol, Imaging.ImageFormat.Jpeg)
+        End Using
+        Return yol
+    End Function
+
+    <Fact>
+    Public Sub KitapResmiKaydedilirGosterilirVeSilinir()
+        Dim dosya = ProgramDosyasi("Resimler", "Kitaplar", "1SEFİLLER.jpg")
+        Ekran.Calistir(Sub(ekran)
+                           AnaPencere(ekran, "KUTUPHANECI")
+                           KitapEkraniniAc(ekran)
+                           Dim k = Formlar.skkayit
+                           KitapKaydet("SEFİLLER", resimle:=ekran)
+                           Assert.True(IO.File.Exists(dosya))
+                           KitapKaydet("ÇALIKUŞU")
+                           k.Kitap_KayitDataGridView.CurrentCell = k.Kitap_KayitDataGridView.Rows(0).Cells(0)
+                           Assert.Equal(40, k.rkitap.Image.Width)
+                           k.Kitap_KayitDataGridView.CurrentCell = k.Kitap_KayitDataGridView.Rows(1).Cells(0)
+                           Assert.Equal(16, k.rkitap.Image.Width)
+                           Ekran.Tikla(k.drsil)
+                           Assert.Equal("Belirtilen kayıta ait resim yok.", ekran.SonMesaj)
+                           k.Kitap_KayitDataGridView.CurrentCell = k.Kitap_KayitDataGridView.Rows(0).Cells(0)
+                           Ekran.Tikla(k.drsil)
+                           Assert.False(IO.File.Exists(dosya))
+                           Ekran.CiftTikla(k.Kitap_KayitDataGridView, 0)
+                           ekran.Cevap(Fotograf())
+                           Ekran.Tikla(k.drekle)
+                           Ekran.Tikla(k.dduzenle)
+                           Assert.True(IO.File.Exists(dosya))
+                           k.Kitap_KayitDataGridView.CurrentCell = k.Kitap_KayitDataGridView.Rows(0).Cells(0)
+                           ekran.Cevap(MsgBoxResult.Yes)
+                           Ekran.Tikla(k.dsil)
+                           Assert.False(IO.File.Exists(dosya))
+                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UyeResmiKaydedilirGosterilirVeSilinir()
+        Dim dosya = ProgramDosyasi("Resimler", "Uyeler", "ALİ VELİ.jpg")
+        Ekran.Calistir(Sub(ekran)
+                           AnaPencere(ekran, "KUTUPHANECI")
+                           Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
+                           Dim u = Formlar.sukayit
+                           Ekran.Tikla(u.dykayit)
+                           ekran.Cevap(Fotograf())
+                           Ekran.Tikla(u.drekle)
+                           u.kasoyadi.Text = "ALİ VELİ"
+                           u.kadresi.Text = "ATATÜRK CAD. 5"
+                           Ekran.Tikla(u.dkaydet)
+                           Assert.True(IO.File.Exists(dosya))
+                           UyeKaydet("AYŞE FATMA")
+                           u.Uye_KayitDataGridView.CurrentCell = u.Uye_KayitDataGridView.Rows(0).Cells(0)
+                           Assert.Equal(40, u.ruye.Image.Width)
+                           u.Uye_KayitDataGridView.CurrentCell = u.Uye_KayitDataGridView.Rows(1).Cells(0)
+                           Assert.Equal(16, u.ruye.Image.Width)
+                           Ekran.Tikla(u.drsil)
+                           Assert.Equal("Seçilen Üye'ye ait resim yok.", ekran.SonMesaj)
+                           u.Uye_KayitDataGridView.CurrentCell = u.Uye_KayitDataGridView.Rows(0).Cells(0)
+                           Ekran.Tikla(u.drsil)
+                           Assert.False(IO.File.Exists(dosya))
+                           Ekran.CiftTikla(u.Uye_KayitDataGridView, 0)
+                           ekran.Cevap(Fotograf())
+                           Ekran.Tikla(u.drekle)
+                           Ekran.Tikla(u.dduzenle)
+                           Assert.True(IO.File.Exists(dosya))
+                           u.Uye_KayitDataGridView.CurrentCell = u.Uye_KayitDataGridView.Rows(0).Cells(0)
+                           ekran.Cevap(MsgBoxResult.Yes)
+                           Ekran.Tikla(u.dsil)
+                           Assert.False(IO.File.Exists(dosya))
+                       End Sub)
+    End Sub
+End Class
