@@ -21,6 +21,8 @@ Public Class srapor
         yazici.Document = raporsayfasi.Document
 
         If yazici.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' Mono's preview leaves its own print controller on the document; this one prints.
+            yazici.Document.PrintController = New Printing.StandardPrintController
             yazici.Document.Print()
         End If
 

@@ -93,25 +93,43 @@ Public Class Ekran
                 Dim dugme = dugmeler.First(Function(b) b IsNot Nothing)
                 If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is MsgBoxResult Then
                     Dim cevap = CType(cevaplar.Dequeue(), MsgBoxResult).ToString()
-                    dugme = dugmeler.First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = cevap)
+                    dugme = dugmeler.First(Function(b) b IsNot Nothing AndAlso String.Equals(b.Text.Replace("&", ""), cevap, StringComparison.OrdinalIgnoreCase))
                 End If
                 dugme.PerformClick()
-            ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly Then
-                ' An input box or a file dialog: the queued string goes into its text box (the
-                ' file dialog's file name box), and OK or Open closes it; without one it is cancelled.
+            ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly AndAlso cevaplar.Count > 0 AndAlso AcikKaldi(f) Then
+                ' Another dialog: a queued MsgBoxResult clicks the button of that name (the print
+                ' dialog's OK); a queued string goes into an input box, or is the file dialog's
+                ' file name, and OK closes it. Other dialogs are left alone. A dialog is answered
+                ' once it has been open for half a second.
+                Dim dugme = TumKontroller(f).OfType(Of Button).FirstOrDefault(Function(b) String.Equals(b.Text.Replace("&", ""), cevaplar.Peek().ToString(), StringComparison.OrdinalIgnoreCase))
                 Dim kutu As Control = TumKontroller(f).OfType(Of TextBox).FirstOrDefault()
-                If kutu Is Nothing Then kutu = TumKontroller(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                Mesajlar.Add(String.Join(" ", TumKontroller(f).OfType(Of Label).Select(Function(l) l.Text)))
-                Dim ac = TumKontroller(f).OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open")
-                If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is String Then
-                    kutu.Text = CStr(cevaplar.Dequeue())
-                    If ac Is Nothing Then f.DialogResult = DialogResult.OK Else ac.PerformClick()
-                Else
-                    f.DialogResult = DialogResult.Cancel
+                If kutu Is Nothing Then kutu = TumKontroller(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If TypeOf cevaplar.Peek() Is MsgBoxResult AndAlso dugme IsNot Nothing Then
+                    cevaplar.Dequeue()
+                    dugme.PerformClick()
+                ElseIf TypeOf cevaplar.Peek() Is String AndAlso kutu IsNot Nothing Then
+                    Mesajlar.Add(String.Join(" ", TumKontroller(f).OfType(Of Label).Select(Function(l) l.Text)))
+                    ' Mono's file dialog can deadlock on its Open button with its thumbnail thread,
+                    ' so its file name is given to the dialog itself.
+                    Dim dosyaSecici = TryCast(f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f), FileDialog)
+                    If dosyaSecici Is Nothing Then
+                        kutu.Text = CStr(cevaplar.Dequeue())
+                    Else
+                        GetType(FileDialog).GetField("fileNames", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(dosyaSecici, {CStr(cevaplar.Dequeue())})
+                        GetType(FileDialog).GetField("disable_form_closed_event", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(dosyaSecici, True)
+                    End If
+                    f.DialogResult = DialogResult.OK
                 End If
             End If
         Next
     End Sub
+
+    Private ReadOnly acilis As New Dictionary(Of Form, Date)
+
+    Private Function AcikKaldi(ByVal f As Form) As Boolean
+        If Not acilis.ContainsKey(f) Then acilis(f) = Date.Now
+        Return Date.Now - acilis(f) > TimeSpan.FromMilliseconds(500)
+    End Function
 
     Private Sub FormlariSur(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()

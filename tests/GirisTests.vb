@@ -33,6 +33,8 @@ Public Class GirisTests
                                      GirisYap(adlar(0), "gizli123")
                                  End Sub)
         Formlar.skutuphanem.Show()
+        ' The quote timer is stopped: its box would come between a test's own boxes.
+        Formlar.skutuphanem.Timer2.Stop()
     End Sub
 
     Friend Shared Sub GirisYap(ByVal ad As String, ByVal parola As String)

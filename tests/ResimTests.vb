@@ -9,7 +9,8 @@ Public Class ResimTests
 
     ''' <summary>A 40 x 30 red picture to pick in the file dialog.</summary>
     Friend Shared Function Fotograf() As String
-        Dim yol = IO.Path.Combine(IO.Path.GetTempPath(), "kutuphanem-foto.jpg")
+        ' A folder of its own: Mono's file dialog makes thumbnails of the pictures in the folder.
+        Dim yol = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "kutuphanem-foto")).FullName, "foto.jpg")
         Using resim As New Bitmap(40, 30)
             Graphics.FromImage(resim).Clear(Color.Red)
             resim.Save(yol, Imaging.ImageFormat.Jpeg)
