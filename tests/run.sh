@@ -9,7 +9,7 @@ cd bin/Debug/net48
 rm -f sonuc.xml
 # The runner sits beside Logon.exe, so that the program's folder (My.Application.Info) is this one.
 cp -u ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/*.* .
-MONO_IOMAP=all LANG=tr_TR.UTF-8 mono xunit.console.exe \
+MONO_IOMAP=all LANG=tr_TR.UTF-8 timeout 1800 mono xunit.console.exe \
     Logon.Tests.dll -noshadow -noappdomain -xml sonuc.xml "$@" || true
 python3 - <<'PY'
 import sys, xml.etree.ElementTree as ET
