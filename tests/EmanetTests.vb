@@ -5,10 +5,14 @@ Imports Logon.Tests.KitapTests
 ''' <summary>Loans (semkayit with its book picker sarama1) and books read (sokitap with sarama).</summary>
 Public Class EmanetTests
 
-    ''' <summary>Records a member through sukayit's "YENİ KAYIT" and "KAYDET".</summary>
-    Friend Shared Sub UyeKaydet(ByVal ad As String, Optional ByVal eposta As String = "")
+    ''' <summary>Records a member through sukayit's "YENİ KAYIT", "Resim Ekle" when a photo is wanted, and "KAYDET".</summary>
+    Friend Shared Sub UyeKaydet(ByVal ad As String, Optional ByVal eposta As String = "", Optional ByVal resimle As Ekran = Nothing)
         Dim u = Formlar.sukayit
         Ekran.Tikla(u.dykayit)
+        If resimle IsNot Nothing Then
+            resimle.Cevap(ResimTests.Fotograf())
+            Ekran.Tikla(u.drekle)
+        End If
         u.kasoyadi.Text = ad
         u.kadresi.Text = "ATATÜRK CAD. 5"
         u.keposta.Text = eposta

@@ -160,13 +160,7 @@ Public Class RaporTests
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
                            Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
-                           Dim u = Formlar.sukayit
-                           Ekran.Tikla(u.dykayit)
-                           ekran.Cevap(ResimTests.Fotograf())
-                           Ekran.Tikla(u.drekle)
-                           u.kasoyadi.Text = "ALİ VELİ"
-                           u.kadresi.Text = "ADRES"
-                           Ekran.Tikla(u.dkaydet)
+                           EmanetTests.UyeKaydet("ALİ VELİ", resimle:=ekran)
                            EmanetTests.UyeKaydet("AYŞE FATMA")
                            Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem1)
                            Dim r = Formlar.srukayit

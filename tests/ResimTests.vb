@@ -56,12 +56,7 @@ Public Class ResimTests
                            AnaPencere(ekran, "KUTUPHANECI")
                            Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
                            Dim u = Formlar.sukayit
-                           Ekran.Tikla(u.dykayit)
-                           ekran.Cevap(Fotograf())
-                           Ekran.Tikla(u.drekle)
-                           u.kasoyadi.Text = "ALİ VELİ"
-                           u.kadresi.Text = "ATATÜRK CAD. 5"
-                           Ekran.Tikla(u.dkaydet)
+                           UyeKaydet("ALİ VELİ", resimle:=ekran)
                            Assert.True(IO.File.Exists(dosya))
                            UyeKaydet("AYŞE FATMA")
                            u.Uye_KayitDataGridView.CurrentCell = u.Uye_KayitDataGridView.Rows(0).Cells(0)
