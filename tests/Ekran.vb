@@ -96,11 +96,10 @@ Public Class Ekran
                     dugme = dugmeler.First(Function(b) b IsNot Nothing AndAlso String.Equals(b.Text.Replace("&", ""), cevap, StringComparison.OrdinalIgnoreCase))
                 End If
                 dugme.PerformClick()
-            ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly AndAlso cevaplar.Count > 0 AndAlso AcikKaldi(f) Then
+            ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Assembly IsNot GetType(Logon.skutuphanem).Assembly AndAlso cevaplar.Count > 0 Then
                 ' Another dialog: a queued MsgBoxResult clicks the button of that name (the print
                 ' dialog's OK); a queued string goes into an input box, or is the file dialog's
-                ' file name, and OK closes it. Other dialogs are left alone. A dialog is answered
-                ' once it has been open for half a second.
+                ' file name, and OK closes it. Other dialogs are left alone.
                 Dim dugme = TumKontroller(f).OfType(Of Button).FirstOrDefault(Function(b) String.Equals(b.Text.Replace("&", ""), cevaplar.Peek().ToString(), StringComparison.OrdinalIgnoreCase))
                 Dim kutu As Control = TumKontroller(f).OfType(Of TextBox).FirstOrDefault()
                 If kutu Is Nothing Then kutu = TumKontroller(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
@@ -123,13 +122,6 @@ Public Class Ekran
             End If
         Next
     End Sub
-
-    Private ReadOnly acilis As New Dictionary(Of Form, Date)
-
-    Private Function AcikKaldi(ByVal f As Form) As Boolean
-        If Not acilis.ContainsKey(f) Then acilis(f) = Date.Now
-        Return Date.Now - acilis(f) > TimeSpan.FromMilliseconds(500)
-    End Function
 
     Private Sub FormlariSur(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
