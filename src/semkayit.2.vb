@@ -42,9 +42,7 @@ Partial Public Class semkayit
         End While
 
         ' Shows the count on the skutuphanem status label, which semkayit_Deactivate clears again.
-        ' One is taken off the grid's row count, so it matches the loan count only while the grid
-        ' shows its blank new-row line: 6 rows show "5".
-        skutuphanem.amanadurum.Text = "Emanet Sayısı : " & Emanet_KayitDataGridView.Rows.Count - 1
+        skutuphanem.amanadurum.Text = "Emanet Sayısı : " & Emanet_KayitDataGridView.Rows.Count
         ' Leaves the loan list on its last record once the colouring pass is done.
         Me.Emanet_KayitBindingSource.MoveLast()
 
@@ -59,6 +57,18 @@ Partial Public Class semkayit
         Exit Sub
 degit:
         kkno.Text = 1
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grid rebuilds its rows after ResetBindings(False) and forgets their colours, so the
+    ''' red mark of an overdue loan is drawn from the row, by the rule of Load.
+    ''' </summary>
+    Private Sub Emanet_KayitDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles Emanet_KayitDataGridView.CellFormatting
+        Dim satir = Emanet_KayitDataGridView.Rows(e.RowIndex).DataBoundItem
+        ' A new row has no dates yet and is not marked.
+        On Error GoTo son
+        If satir(18) = "" And System.DateTime.Today.Date > satir(16) Then e.CellStyle.BackColor = Color.Red
+son:
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkapat.Click

@@ -326,7 +326,7 @@ Partial Public Class semkayit
         If skutuphanem.kyetki = "" Then
             MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." + Chr(13) + "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
             Return
-        ElseIf akasoyadi.Text = "" Or kkadi.Text = "" Or kkyazari.Text = "" Or kbyili.Text = "" Or kbsayisi.Text = "" Or kcsayisi.Text = "" Or kcsayisi.Text = "" Then
+        ElseIf akasoyadi.Text = "" Or kkadi.Text = "" Or kkyazari.Text = "" Or kbyili.Text = "" Or kbsayisi.Text = "" Or kcsayisi.Text = "" Or kcsayisi2.Text = "" Then
             MsgBox("İstenilen bilgileri eksik girdiniz.", MsgBoxStyle.Information)
             akasoyadi.Focus()
         ElseIf tatarihi.Value > tttarihi.Value Then

@@ -6,7 +6,7 @@ Partial Public Class semkayit
         'eksik bilgi hata mesajı
         On Error GoTo hata
         ' A required box left empty stops the save before any row or table is touched.
-        If akasoyadi.Text = "" Or kkadi.Text = "" Or kkyazari.Text = "" Or kbyili.Text = "" Or kbsayisi.Text = "" Or kcsayisi.Text = "" Or kcsayisi.Text = "" Then
+        If akasoyadi.Text = "" Or kkadi.Text = "" Or kkyazari.Text = "" Or kbyili.Text = "" Or kbsayisi.Text = "" Or kcsayisi.Text = "" Or kcsayisi2.Text = "" Then
             MsgBox("İstenilen bilgileri eksik girdiniz.", 64)
             akasoyadi.Focus()
             Exit Sub

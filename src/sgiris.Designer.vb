@@ -98,7 +98,7 @@ Partial Class sgiris
         Me.kparola.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.kparola.ForeColor = System.Drawing.Color.Navy
         Me.kparola.Location = New System.Drawing.Point(95, 34)
-        Me.kparola.MaxLength = 8
+        Me.kparola.MaxLength = 12
         Me.kparola.Name = "kparola"
         Me.kparola.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.kparola.Size = New System.Drawing.Size(114, 21)

@@ -53,7 +53,7 @@ Public Class skkayit
         kaciklama.Enabled = False
         Me.Kitap_KayitBindingSource.MoveLast()
         dduzenle.Enabled = False
-        skutuphanem.amanadurum.Text = "Kitap Sayısı : " & Kitap_KayitDataGridView.RowCount - 1
+        skutuphanem.amanadurum.Text = "Kitap Sayısı : " & Kitap_KayitDataGridView.RowCount
         On Error GoTo L0
         ' Column 0 of the KAYIT_NO row holds the last record number used, and the next book gets
         ' one more. If the table has no row, Current is Nothing and the lookup fails into L0.
@@ -373,7 +373,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
                 kssayisi.Text = ""
                 kaciklama.Text = ""
                 resim = ""
-                skutuphanem.amanadurum.Text = "Kitap Sayısı : " & Kitap_KayitDataGridView.RowCount - 1
+                skutuphanem.amanadurum.Text = "Kitap Sayısı : " & Kitap_KayitDataGridView.RowCount
                 kbno.Enabled = False
                 kkadi.Enabled = False
                 kkyazari.Enabled = False
@@ -636,7 +636,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
                 Me.ValidateChildren()
                 Silinen_KayitlarBindingSource.EndEdit()
                 Silinen_KayitlarTableAdapter.Update(DataDataSet.Silinen_Kayitlar)
-                skutuphanem.amanadurum.Text = "Kitap Sayısı : " & Kitap_KayitDataGridView.RowCount - 1
+                skutuphanem.amanadurum.Text = "Kitap Sayısı : " & Kitap_KayitDataGridView.RowCount
                 rkitap.Image = My.Resources.hataresim
                 rkitap.Refresh()
             End If

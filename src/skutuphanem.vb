@@ -23,8 +23,11 @@ Public Class skutuphanem
         KAYIT_NOTableAdapter.Fill(Me.DataDataSet.Kayit_No)
         If IO.File.Exists(My.Application.Info.DirectoryPath & "\data.mdb") Then
             ' ShowDialog blocks until the login form closes, so the timers and status labels start
-            ' only after login.
+            ' only after login. Mono leaves a closed dialog tied to the window that was active, and
+            ' if the garbage collector disposes it after that window at the end, the program
+            ' crashes; so it is disposed here.
             sgiris.ShowDialog()
+            sgiris.Dispose()
 
             ' Intervals are in milliseconds: the date is refreshed every 5 seconds and the quote
             ' rotates every 10 seconds.
@@ -406,6 +409,7 @@ hata:
         sgiris.epunuttum.Text = ""
         sgiris.eykullaniciyim.Text = "OTURUMUNUZ DEĞİŞTİRİLYOR..."
         sgiris.ShowDialog()
+        sgiris.Dispose()
     End Sub
 
     Private Sub SilinenKayıtlarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SilinenKayıtlarToolStripMenuItem.Click

@@ -77,7 +77,7 @@ err_:   kokno.Text = 1
             MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation) : Exit Sub
         ElseIf akoadi.Text = "" Or kkadi.Text = "" Then
             MsgBox("İstenilen bilgileri eksik girdiniz.") : koadi.Focus() : Exit Sub
-        ElseIf tbaslangic.Text > tbitis.Text Then
+        ElseIf tbitis.Checked And tbaslangic.Value.Date > tbitis.Value.Date Then
             MsgBox("Belirtilen tarih aralığı geçerli değil.", MsgBoxStyle.Exclamation) : tbaslangic.Focus() : Exit Sub
         End If
         i = 0
@@ -276,10 +276,10 @@ err_:   MsgBox("Silinecek bir kayıt bulunamadı.")
         kcsayisi.Text = Okunan_KayitDataGridView.CurrentRow.Cells(6).Value
         tbaslangic.Text = Okunan_KayitDataGridView.CurrentRow.Cells(7).Value
         ' The marker cannot go into a DateTimePicker, so an unfinished reading opens with today's
-        ' date in the end picker.
+        ' date in the end picker and its box unticked; a finished one opens with its box ticked.
         If Okunan_KayitDataGridView.CurrentRow.Cells(8).Value = "OKUNUYOR..." Then
-            tbitis.Value = Date.Today.Date
-        Else : tbitis.Value = Okunan_KayitDataGridView.CurrentRow.Cells(8).Value
+            tbitis.Value = Date.Today.Date : tbitis.Checked = False
+        Else : tbitis.Value = Okunan_KayitDataGridView.CurrentRow.Cells(8).Value : tbitis.Checked = True
         End If
         kdusunceler.Text = Okunan_KayitDataGridView.CurrentRow.Cells(9).Value
         Exit Sub

@@ -103,6 +103,7 @@ Public Class sosoz
 kontrol:
 
         MsgBox("Bu özlü sözünüz zaten var.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        Ozlu_SozlerBindingSource.CancelEdit()
         kososunuz.Text = ""
         kssahibi.Text = ""
         kososunuz.Focus()
@@ -168,6 +169,7 @@ kontrol:
 kontrol:
 
         MsgBox("Bu özlü sözünüz zaten var.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        Ozlu_SozlerBindingSource.CancelEdit()
         kososunuz.Text = ""
         kssahibi.Text = ""
         kososunuz.Focus()

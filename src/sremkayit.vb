@@ -118,6 +118,7 @@ Public Class sremkayit
         ' Position, not satir, picks the record. It is set to the page's first record here because
         ' the loop only ever advances it by one per row.
         Emanet_KayitBindingSource.Position = a
+        x = 75
         For satir = a To b
             ' The last record is found by Position, not by the loop counter. It is drawn together
             ' with the total line, and Position is never moved past it.
@@ -378,6 +379,7 @@ SONN:
         e.Graphics.DrawString("T.TARİHİ", yzcfontbas, Brushes.Black, 930, 55)
         e.Graphics.DrawString("T.D.", yzcfontbas, Brushes.Black, 1000, 55)
         Emanet_KayitBindingSource.Position = a
+        x = 75
         For satir = a To b
             If Emanet_KayitBindingSource.Position = Emanet_KayitBindingSource.Count - 1 Then
                 e.Graphics.DrawString(Emanet_KayitBindingSource.Current(0), yzcfont, Brushes.Black, 10, x)
@@ -450,6 +452,7 @@ SON:
         e.Graphics.DrawString("T.TARİHİ", yzcfontbas, Brushes.Black, 930, 55)
         e.Graphics.DrawString("T.D.", yzcfontbas, Brushes.Black, 1000, 55)
         Emanet_KayitBindingSource.Position = a
+        x = 75
         For satir = a To b
             If Emanet_KayitBindingSource.Position = Emanet_KayitBindingSource.Count - 1 Then
                 e.Graphics.DrawString(Emanet_KayitBindingSource.Current(0), yzcfont, Brushes.Black, 10, x)
@@ -523,6 +526,7 @@ SON:
         e.Graphics.DrawString("T.TARİHİ", yzcfontbas, Brushes.Black, 930, 55)
         e.Graphics.DrawString("T.D.", yzcfontbas, Brushes.Black, 1000, 55)
         Emanet_KayitBindingSource.Position = a
+        x = 75
         For satir = a To b
             If Emanet_KayitBindingSource.Position = Emanet_KayitBindingSource.Count - 1 Then
                 e.Graphics.DrawString(Emanet_KayitBindingSource.Current(0), yzcfont, Brushes.Black, 10, x)
@@ -597,6 +601,7 @@ SON:
                     ' once the report is dismissed. The other branch opens it as an MDI child and
                     ' leaves this form open.
                     srapor.ShowDialog()
+                    srapor.Dispose() ' Under Mono the closed dialog stays tied to the main window; a new srapor is made for the next report.
                     Me.Close()
                 End If
         End Select
@@ -628,6 +633,7 @@ SON:
         e.Graphics.DrawString("T.TARİHİ", yzcfontbas, Brushes.Black, 930, 55)
         e.Graphics.DrawString("T.D.", yzcfontbas, Brushes.Black, 1000, 55)
         Emanet_KayitBindingSource.Position = a
+        x = 75
         For satir = a To b
             If Emanet_KayitBindingSource.Position = Emanet_KayitBindingSource.Count - 1 Then
                 e.Graphics.DrawString(Emanet_KayitBindingSource.Current(0), yzcfont, Brushes.Black, 10, x)
@@ -675,7 +681,7 @@ SON:
     End Sub
 
     Private Sub akadeger_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles akadeger.SelectedIndexChanged
-        If akadeger.Text = "EMANET ŞEKLİNE GÖRE" Then
+        If akadeger.Text = "EMANET ŞEKLİ" Then
             MsgBox("Emanet olarak alınan kitaplar için 'AL'" & vbCr & "Emanet olarak verilen kitaplar için 'VER'" & vbCr & "yazın ve 'BUL VE LİSTELE' butonuna basın.", 64, )
             kadeger.Focus()
         End If

@@ -311,17 +311,16 @@ l0:
 
     Private Sub dlistele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dlistele.Click
         Try
-            ' Years are compared as text, which orders correctly only while both are four digits.
-            ' Months are not checked here.
-            If akidyil.Text > aksdyil.Text Then
+            ' A period is its year and month as text, "202611" for 11/2026, which orders correctly
+            ' while years have four digits and months two.
+            If (akidyil.Text & akiday.Text) > (aksdyil.Text & aksday.Text) Then
                 MsgBox("İlk dönem tarihleri son dönem tarihlerinden büyük olamaz.", MsgBoxStyle.Information)
                 akidyil.Focus()
                 Exit Sub
             End If
             Talep_KayitBindingSource.RemoveFilter()
-            ' Year and month are bounded separately, so the month range applies within every year.
-            ' 03/2023 to 05/2024 lists only months 03 to 05 of each year.
-            Talep_KayitBindingSource.Filter = "[YILLAR]>='" & akidyil.Text & "'and [YILLAR]<='" & aksdyil.Text & "'and [AYLAR]>='" & akiday.Text & "'and [AYLAR]<='" & aksday.Text & "'"
+            ' The same periods bound the list, so 11/2026 to 02/2027 lists those four months.
+            Talep_KayitBindingSource.Filter = "[YILLAR]+[AYLAR]>='" & akidyil.Text & akiday.Text & "'and [YILLAR]+[AYLAR]<='" & aksdyil.Text & aksday.Text & "'"
             srapor.raporsayfasi.Document = byzctkayit
             srapor.MdiParent = skutuphanem
             srapor.WindowState = FormWindowState.Maximized

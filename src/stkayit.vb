@@ -360,6 +360,16 @@ Public Class stkayit
         kkadi.Focus()
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid rebuilds its rows after ResetBindings(False) and forgets what was written on
+    ''' them, so the period in unbound cell 6 and the mark of a met request are drawn from the row.
+    ''' </summary>
+    Private Sub Talep_KayitDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles Talep_KayitDataGridView.CellFormatting
+        Dim satir = Talep_KayitDataGridView.Rows(e.RowIndex).DataBoundItem
+        If e.ColumnIndex = 6 Then e.Value = satir(4) & "/" & satir(5)
+        If satir(10).ToString = "TK" Then e.CellStyle.BackColor = Color.Azure
+    End Sub
+
     Private Sub Talep_KayitDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Talep_KayitDataGridView.CellDoubleClick
         On Error GoTo 1
 
@@ -370,6 +380,7 @@ Public Class stkayit
         kfiyati.Text = Me.Talep_KayitDataGridView.CurrentRow.Cells(3).Value
         akaylar.Text = Me.Talep_KayitDataGridView.CurrentRow.Cells(4).Value
         akyillar.Text = Me.Talep_KayitDataGridView.CurrentRow.Cells(5).Value
+        oktkarsilandi.Checked = (Me.Talep_KayitBindingSource.Current.Item(10) = "TK")
         dkaydet.Enabled = False
         dduzenle.Enabled = True
         ' The grid stays disabled until the edit is saved, which keeps CurrentRow on the record

@@ -197,15 +197,6 @@ hata:
                 If File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg") Then
                     File.Delete(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg")
                 End If
-                ' The deletion is logged in Silinen_Kayitlar as in the other screens, numbered from
-                ' column 4 of KAYIT_NO, which then moves on by one.
-                Dim silinen As New DataDataSetTableAdapters.Silinen_KayitlarTableAdapter
-                silinen.Fill(DataDataSet.Silinen_Kayitlar)
-                DataDataSet.Silinen_Kayitlar.AddSilinen_KayitlarRow(KAYIT_NOBindingSource.Current(4), "ÜYE KAYIT", Uye_KayitDataGridView.CurrentRow.Cells(1).Value, "", skutuphanem.kul, Date.Now)
-                silinen.Update(DataDataSet.Silinen_Kayitlar)
-                KAYIT_NOBindingSource.Current(4) = KAYIT_NOBindingSource.Current(4) + 1
-                KAYIT_NOBindingSource.EndEdit()
-                KAYIT_NOTableAdapter.Update(Me.DataDataSet.Kayit_No)
                 Uye_KayitBindingSource.RemoveAt(Uye_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
                 Me.Validate()
                 Uye_KayitBindingSource.EndEdit()

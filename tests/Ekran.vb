@@ -156,6 +156,21 @@ Public Class Ekran
         c.GetType().GetMethod(metot, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    ''' <summary>Types text into a box as the keyboard does (WM_CHAR), so that its MaxLength holds.</summary>
+    Public Shared Sub Yaz(ByVal kutu As Control, ByVal metin As String)
+        For Each harf In metin
+            Dim m = Message.Create(kutu.Handle, &H102, New IntPtr(AscW(harf)), IntPtr.Zero)
+            kutu.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(kutu, {m})
+        Next
+    End Sub
+
+    ''' <summary>The style a grid cell is drawn with, after the grid's CellFormatting.</summary>
+    Public Shared Function Gorunum(ByVal hucre As DataGridViewCell) As DataGridViewCellStyle
+        Dim degerler() As Object = {hucre.Value, hucre.RowIndex, hucre.InheritedStyle, Nothing, Nothing, DataGridViewDataErrorContexts.Display}
+        GetType(DataGridViewCell).GetMethod("GetFormattedValue", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(hucre, degerler)
+        Return CType(degerler(2), DataGridViewCellStyle)
+    End Function
+
     ''' <summary>Makes a grid row current, then double-clicks it (DoubleClick, then CellDoubleClick).</summary>
     Public Shared Sub CiftTikla(ByVal tablo As DataGridView, ByVal satir As Integer)
         tablo.CurrentCell = tablo.Rows(satir).Cells(0)

@@ -102,6 +102,10 @@ Public Class EmanetTests
                            KitapAl("", "ALİ")
                            Assert.Equal("İstenilen bilgileri eksik girdiniz.", ekran.SonMesaj)
                            Formlar.semkayit.kkadi.Text = "BAŞKA KİTAP"
+                           Formlar.semkayit.kcsayisi2.Text = ""
+                           Ekran.Tikla(Formlar.semkayit.dkaydet)
+                           Assert.Equal("İstenilen bilgileri eksik girdiniz.", ekran.SonMesaj)
+                           Formlar.semkayit.kcsayisi2.Text = "01"
                            Formlar.semkayit.tatarihi.Value = Date.Today.AddDays(9)
                            Ekran.Tikla(Formlar.semkayit.dkaydet)
                            Assert.Equal("Alma tarihi teslim tarihinden küçük olmalıdır..", ekran.SonMesaj)
@@ -127,14 +131,14 @@ Public Class EmanetTests
                            Dim em = Formlar.semkayit
                            Ekran.CiftTikla(em.Emanet_KayitDataGridView, 0)
                            Assert.Equal("SEFİLLER", em.kkadi.Text)
-                           em.kkadi.Text = ""
+                           em.kcsayisi2.Text = ""
                            Ekran.Tikla(em.dduzenle)
                            Assert.Equal("İstenilen bilgileri eksik girdiniz.", ekran.SonMesaj)
-                           em.kkadi.Text = "SEFİLLER"
+                           em.kcsayisi2.Text = "02"
                            em.knttedildi.Checked = True
                            Ekran.Tikla(em.dduzenle)
                            Ekran.Tikla(em.mstdetay)
-                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToString("dd.MM.yyyy"), Formlar.sdetay.eddkayit.Text)
+                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToShortDateString(), Formlar.sdetay.eddkayit.Text)
                            em.Emanet_KayitDataGridView.CurrentCell = em.Emanet_KayitDataGridView.Rows(1).Cells(0)
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(em.dsil)
@@ -154,8 +158,11 @@ Public Class EmanetTests
                            Ekran.Tikla(Formlar.skutuphanem.omdekayit)
                            KitapVer(ekran, "SEF", "ALİ", Date.Today.AddDays(-2))
                            KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(4))
+                           Assert.Equal(Drawing.Color.Red, Gorunum(Formlar.semkayit.Emanet_KayitDataGridView.Rows(0).Cells(2)).BackColor)
+                           Assert.NotEqual(Drawing.Color.Red, Gorunum(Formlar.semkayit.Emanet_KayitDataGridView.Rows(1).Cells(2)).BackColor)
                            Ekran.Tikla(Formlar.skutuphanem.omdykekle)
                            Ekran.Tikla(Formlar.skutuphanem.omdekayit)
+                           Assert.Equal("Emanet Sayısı : 2", Formlar.skutuphanem.amanadurum.Text)
                            Dim em = Formlar.semkayit
                            Assert.Equal(Drawing.Color.Red, em.Emanet_KayitDataGridView.Rows(0).DefaultCellStyle.BackColor)
                            Assert.NotEqual(Drawing.Color.Red, em.Emanet_KayitDataGridView.Rows(1).DefaultCellStyle.BackColor)
@@ -165,7 +172,7 @@ Public Class EmanetTests
                        End Sub)
     End Sub
     ''' <summary>Picks a book in sarama, the picker that sokitap opens as a dialog, and saves a reading.</summary>
-    Private Shared Sub OkunanKaydet(ByVal ekran As Ekran, ByVal arama As String, ByVal okuyucu As String, ByVal bitti As Boolean)
+    Private Shared Sub OkunanKaydet(ByVal ekran As Ekran, ByVal arama As String, ByVal okuyucu As String, ByVal bitti As Boolean, Optional ByVal baslangic As Date = Nothing, Optional ByVal bitis As Date = Nothing)
         Dim ok = Formlar.sokitap
         ekran.Acilinca("sarama", Sub(f)
                                      Formlar.sarama.kkadi.Text = arama
@@ -174,8 +181,8 @@ Public Class EmanetTests
                                  End Sub)
         Ekran.Tikla(ok.dkcagir)
         ok.koadi.Text = okuyucu
-        ok.tbaslangic.Value = Date.Today.AddDays(-3)
-        ok.tbitis.Value = Date.Today
+        ok.tbaslangic.Value = If(baslangic = Nothing, Date.Today.AddDays(-3), baslangic)
+        ok.tbitis.Value = If(bitis = Nothing, Date.Today, bitis)
         ok.tbitis.Checked = bitti
         Ekran.Tikla(ok.dkaydet)
     End Sub
@@ -205,7 +212,7 @@ Public Class EmanetTests
                            OkunanKaydet(ekran, "ÇALI", "ALİ", True)
                        End Sub)
         Dim o = Okunanlar()
-        Assert.Equal({"1|AYŞE FATMA|SEFİLLER|OKUNUYOR...", "2|ALİ VELİ|ÇALIKUŞU|" & Date.Today.ToString("dd.MM.yyyy")}, o.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1) & "|" & r(2) & "|" & r(4)))
+        Assert.Equal({"1|AYŞE FATMA|SEFİLLER|OKUNUYOR...", "2|ALİ VELİ|ÇALIKUŞU|" & Date.Today.ToShortDateString()}, o.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1) & "|" & r(2) & "|" & r(4)))
         Assert.Equal("2", Veri("SELECT OKUNAN_NO FROM Kayit_No").Rows(0)(0))
     End Sub
 
@@ -222,8 +229,12 @@ Public Class EmanetTests
                            Assert.Equal("Bu kitap şu an okunmaktadır." & vbCr & "Lütfen kaydınızı kontrol ediniz.", ekran.SonMesaj)
                            ekran.Cevap(MsgBoxResult.No)
                            OkunanKaydet(ekran, "SEF", "AYŞE", True)
+                           OkunanKaydet(ekran, "ÇALI", "ALİ", True, #11/20/2026#, #12/15/2026#)
+                           OkunanKaydet(ekran, "ÇALI", "AYŞE", True, #12/15/2026#, #11/20/2026#)
+                           Assert.Equal("Belirtilen tarih aralığı geçerli değil.", ekran.SonMesaj)
+                           OkunanKaydet(ekran, "ÇALI", "AYŞE", False, #11/20/2026#, #11/15/2026#)
                        End Sub)
-        Assert.Equal(1, Okunanlar().Rows.Count)
+        Assert.Equal({"AYŞE FATMA|SEFİLLER|OKUNUYOR...", "ALİ VELİ|ÇALIKUŞU|15.12.2026", "AYŞE FATMA|ÇALIKUŞU|OKUNUYOR..."}, Okunanlar().Rows.Cast(Of DataRow).Select(Function(r) r(1) & "|" & r(2) & "|" & r(4)))
     End Sub
 
     <Fact>
@@ -233,18 +244,24 @@ Public Class EmanetTests
                            KitapVeUyeler(ekran)
                            Ekran.Tikla(Formlar.skutuphanem.OkunmuşToolStripMenuItem)
                            OkunanKaydet(ekran, "SEF", "AYŞE", False)
-                           OkunanKaydet(ekran, "ÇALI", "ALİ", False)
+                           OkunanKaydet(ekran, "ÇALI", "ALİ", True, #12/1/2026#, #12/5/2026#)
                            Dim ok = Formlar.sokitap
                            Ekran.CiftTikla(ok.Okunan_KayitDataGridView, 0)
+                           Assert.False(ok.tbitis.Checked)
                            ok.tbitis.Checked = True
                            Ekran.Tikla(ok.dduzenle)
                            Ekran.Tikla(ok.mstliste.Items("mstdetay"))
-                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToString("dd.MM.yyyy"), Formlar.sdetay.eddkayit.Text)
+                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToShortDateString(), Formlar.sdetay.eddkayit.Text)
+                           Ekran.CiftTikla(ok.Okunan_KayitDataGridView, 1)
+                           Assert.True(ok.tbitis.Checked)
+                           ok.kdusunceler.Text = "GÜZEL"
+                           Ekran.Tikla(ok.dduzenle)
+                           Assert.Equal(#12/5/2026#.ToShortDateString(), Okunanlar().Rows(1)("BITIS"))
                            ok.Okunan_KayitDataGridView.CurrentCell = ok.Okunan_KayitDataGridView.Rows(1).Cells(0)
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(ok.dsil)
                        End Sub)
-        Assert.Equal({"1|SEFİLLER|" & Date.Today.ToString("dd.MM.yyyy") & "|KUTUPHANECI"}, Okunanlar().Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(2) & "|" & r(4) & "|" & r(6)))
+        Assert.Equal({"1|SEFİLLER|" & Date.Today.ToShortDateString() & "|KUTUPHANECI"}, Okunanlar().Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(2) & "|" & r(4) & "|" & r(6)))
         Assert.Equal({"OKUNAN KAYIT", "ÇALIKUŞU"}, Veri("SELECT KAYIT_YERI, KITABIN_ADI FROM Silinen_Kayitlar").Rows(0).ItemArray)
     End Sub
 End Class

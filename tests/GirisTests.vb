@@ -59,8 +59,10 @@ Public Class GirisTests
     Public Sub GirisYetkiyiVeKullaniciyiVerir()
         Ekran.Calistir(Sub(ekran)
                            Formlar.sgiris.Show()
-                           KullaniciEkle("KUTUPHANECI", "gizli123")
-                           GirisYap("KUTUPHANECI", "gizli123")
+                           KullaniciEkle("KUTUPHANECI", "abcdefghij")
+                           Formlar.sgiris.kkadi.Text = "KUTUPHANECI"
+                           Ekran.Yaz(Formlar.sgiris.kparola, "abcdefghij")
+                           Ekran.Tikla(Formlar.sgiris.dtamam)
                            Assert.Equal("AY", Formlar.skutuphanem.kyetki)
                            Assert.Equal("KUTUPHANECI", Formlar.skutuphanem.kul)
                            Assert.Equal("KUTUPHANECI", Formlar.skutuphanem.amanakullanici.Text)

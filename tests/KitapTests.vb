@@ -94,6 +94,7 @@ Public Class KitapTests
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
                            KitapEkraniniAc(ekran)
+                           Assert.Equal("Kitap Sayısı : 0", Formlar.skutuphanem.amanadurum.Text)
                            Ekran.Tikla(Formlar.skkayit.dykayit)
                            Assert.Equal("1", Formlar.skkayit.kkno.Text)
                            Formlar.skkayit.kntobal.Checked = True
@@ -102,6 +103,7 @@ Public Class KitapTests
                            KitapKaydet("SEFİLLER", "01", 1)
                            Assert.Contains("'1' Kayıt Numarasıyla", ekran.SonMesaj)
                            KitapKaydet("ÇALIKUŞU")
+                           Assert.Equal("Kitap Sayısı : 2", Formlar.skutuphanem.amanadurum.Text)
                        End Sub)
         Dim k = Kitaplar()
         Assert.Equal(2, k.Rows.Count)
@@ -112,7 +114,7 @@ Public Class KitapTests
         Assert.Equal("01/02", k.Rows(0)("C_SAYISI"))
         Assert.Equal("HAYIR", k.Rows(0)("EMANET"))
         Assert.Equal("KUTUPHANECI", k.Rows(0)("KAYDEDEN"))
-        Assert.StartsWith(Date.Today.ToString("dd.MM.yyyy"), CStr(k.Rows(0)("K_ZAMANI")))
+        Assert.StartsWith(Date.Today.ToShortDateString(), CStr(k.Rows(0)("K_ZAMANI")))
         Assert.Equal("2", Veri("SELECT KITAP_NO FROM Kayit_No").Rows(0)(0))
         Assert.Equal("00002", Veri("SELECT OTO_BAR_NO FROM Oto_Bar_No").Rows(0)(0))
     End Sub
@@ -149,8 +151,8 @@ Public Class KitapTests
                            k.kkadi.Text = "YAPRAK DÖKÜMÜ"
                            Ekran.Tikla(k.dduzenle)
                            Ekran.Tikla(k.mstdetay)
-                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToString("dd.MM.yyyy"), Formlar.sdetay.ekkadi.Text)
-                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToString("dd.MM.yyyy"), Formlar.sdetay.eddkayit.Text)
+                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToShortDateString(), Formlar.sdetay.ekkadi.Text)
+                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToShortDateString(), Formlar.sdetay.eddkayit.Text)
                        End Sub)
         Dim satir = Kitaplar().Rows(1)
         Assert.Equal("YAPRAK DÖKÜMÜ", satir("KITABIN_ADI"))

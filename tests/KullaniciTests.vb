@@ -136,10 +136,21 @@ Public Class KullaniciTests
                        End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The login dialog is disposed once it closes: Mono leaves it tied to the window that was
+    ''' active, and the garbage collector would dispose it after that window when the program ends.
+    ''' </summary>
+    Private Shared Sub GirisFormuBirakildi()
+        Assert.True(Logon.My.MyProject.Forms.m_sgiris Is Nothing OrElse Logon.My.MyProject.Forms.m_sgiris.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub CikisVeIptalProgramiKapatir()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
+                           GirisFormuBirakildi()
+                           OturumuDegistir(ekran, "KUTUPHANECI", "gizli123")
+                           GirisFormuBirakildi()
                            Ekran.Tikla(Formlar.skutuphanem.ÇıkışToolStripMenuItem)
                            Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) f.Visible)
                        End Sub)
@@ -147,6 +158,17 @@ Public Class KullaniciTests
                            ekran.Acilinca("sgiris", Sub(f) Ekran.Tikla(Formlar.sgiris.diptal))
                            Logon.My.MyProject.Application.Run({})
                            Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) f.Visible)
+                           GirisFormuBirakildi()
                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VeriDosyasiYoksaProgramAcilmazVeDosyaYaratmaz()
+        Ekran.Calistir(Sub(ekran)
+                           IO.File.Delete(ProgramDosyasi("data.mdb"))
+                           Logon.My.MyProject.Application.Run({})
+                           Assert.StartsWith("Gerekli olan verilere ulaşılamadığı için program başlatılamadı.", ekran.SonMesaj)
+                       End Sub)
+        Assert.False(IO.File.Exists(ProgramDosyasi("data.mdb")))
     End Sub
 End Class

@@ -89,6 +89,44 @@ Public Class RaporTests
                            r.kadeger.Text = "YOK"
                            Ekran.Tikla(r.dbvlistele)
                            Assert.Equal("Aradığnız değerde kayıt bulunamadı.", ekran.SonMesaj)
+                           r.akadeger.Text = "EMANET ŞEKLİ"
+                           Assert.StartsWith("Emanet olarak alınan kitaplar için 'AL'", ekran.SonMesaj)
+                           ' KAPAT closes the report and this screen. Opened again with returned loans hidden,
+                           ' the report of a date range is a dialog, and the screen closes after it.
+                           Ekran.Tikla(Formlar.srapor.dkapat)
+                           Ekran.Tikla(Formlar.skutuphanem.EmanetRaporToolStripMenuItem)
+                           Formlar.sremkayit.titarih.Value = Date.Today.AddDays(-30)
+                           Formlar.sremkayit.tstarih.Value = Date.Today.AddDays(30)
+                           ekran.Acilinca("srapor", Sub(f) Ekran.Tikla(Formlar.srapor.dkapat))
+                           Ekran.Tikla(Formlar.sremkayit.dlistele)
+                           Ekran.Tikla(Formlar.skutuphanem.EmanetRaporToolStripMenuItem)
+                           Ekran.Tikla(Formlar.sremkayit.dtlistele)
+                           Assert.Equal("1", Sayfalar())
+                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmanetRaporuIkinciSayfasiBastanBaslar()
+        Ekran.Calistir(Sub(ekran)
+                           For i = 1 To 60
+                               Ekle("Emanet_Kayit", "ID, EMANET, ADI_SOYADI, KITABIN_ADI, ILK_TARIH, SON_TARIH, SONUC", i, "VER", "ÜYE " & i, "KİTAP " & i, Date.Today, Date.Today.AddDays(7), "")
+                           Next
+                           AnaPencere(ekran, "KUTUPHANECI")
+                           Ekran.Tikla(Formlar.skutuphanem.EmanetRaporToolStripMenuItem)
+                           Ekran.Tikla(Formlar.sremkayit.dtlistele)
+                           Assert.Equal("2", Sayfalar())
+                           ' Page 2 holds loans 49 to 60 from the top of the page down, with the closing line under them.
+                           Dim belge = Formlar.srapor.raporsayfasi.Document
+                           Using sayfa As New Bitmap(850, 1100), g = Graphics.FromImage(sayfa)
+                               Ekran.Olay(belge, "OnBeginPrint", New Printing.PrintEventArgs())
+                               For i = 1 To 2
+                                   g.Clear(Color.White)
+                                   Ekran.Olay(belge, "OnPrintPage", New Printing.PrintPageEventArgs(g, New Rectangle(0, 0, 850, 1100), New Rectangle(0, 0, 850, 1100), New Printing.PageSettings()))
+                               Next
+                               Dim yazili = Function(y As Integer) Enumerable.Range(5, 50).Any(Function(px) sayfa.GetPixel(px, y).GetBrightness() < 0.5) OrElse Enumerable.Range(500, 100).Any(Function(px) sayfa.GetPixel(px, y).GetBrightness() < 0.5)
+                               Assert.True(Enumerable.Range(75, 15).Any(yazili))
+                               Assert.True(Enumerable.Range(75 + 12 * 15, 15).Any(yazili))
+                           End Using
                        End Sub)
     End Sub
 
@@ -181,17 +219,19 @@ Public Class RaporTests
         Ekran.Calistir(Sub(ekran)
                            Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "KAR", "ORHAN PAMUK", "YKY", "20", "03", CStr(yil), "TK")
                            Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "MASUMİYET", "ORHAN PAMUK", "İLETİŞİM", "30", "09", CStr(yil + 1), "")
+                           Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "SESSİZ EV", "ORHAN PAMUK", "İLETİŞİM", "40", "11", CStr(yil), "")
+                           Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "BEYAZ KALE", "ORHAN PAMUK", "İLETİŞİM", "50", "02", CStr(yil + 1), "")
                            AnaPencere(ekran, "KUTUPHANECI")
                            Ekran.Tikla(Formlar.skutuphanem.TaleplerToolStripMenuItem)
                            Dim r = Formlar.srtkayit
                            Dim kitaplar = Function() r.Talep_KayitBindingSource.Cast(Of DataRowView).Select(Function(k) CStr(k("KITABIN_ADI")))
                            Ekran.Tikla(r.dtlistele)
                            Assert.Equal("1", Sayfalar())
-                           Assert.Equal(2, kitaplar().Count)
+                           Assert.Equal(4, kitaplar().Count)
                            Ekran.Tikla(r.dktlistele)
                            Assert.Equal({"KAR"}, kitaplar())
                            Ekran.Tikla(r.dkatlistele)
-                           Assert.Equal({"MASUMİYET"}, kitaplar())
+                           Assert.Equal({"MASUMİYET", "SESSİZ EV", "BEYAZ KALE"}, kitaplar())
                            r.akadeger.Text = "YAYINEVİ"
                            r.kadeger.Text = "YKY"
                            Ekran.Tikla(r.dbvlistele)
@@ -199,8 +239,12 @@ Public Class RaporTests
                            r.akidyil.Text = CStr(yil + 1) : r.akiday.Text = "01"
                            r.aksdyil.Text = CStr(yil + 1) : r.aksday.Text = "12"
                            Ekran.Tikla(r.dlistele)
-                           Assert.Equal({"MASUMİYET"}, kitaplar())
-                           r.aksdyil.Text = CStr(yil)
+                           Assert.Equal({"MASUMİYET", "BEYAZ KALE"}, kitaplar())
+                           r.akidyil.Text = CStr(yil) : r.akiday.Text = "11"
+                           r.aksday.Text = "02"
+                           Ekran.Tikla(r.dlistele)
+                           Assert.Equal({"BEYAZ KALE", "SESSİZ EV"}, kitaplar().OrderBy(Function(k) k))
+                           r.akidyil.Text = CStr(yil + 1) : r.akiday.Text = "03"
                            Ekran.Tikla(r.dlistele)
                            Assert.Equal("İlk dönem tarihleri son dönem tarihlerinden büyük olamaz.", ekran.SonMesaj)
                        End Sub)

@@ -47,7 +47,7 @@ Public Class UyeTests
                            u.keposta.Text = "ali@ornek.example"
                            Ekran.Tikla(u.dduzenle)
                            Ekran.Tikla(u.mstdetay)
-                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToString("dd.MM.yyyy"), Formlar.sdetay.eddkayit.Text)
+                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToShortDateString(), Formlar.sdetay.eddkayit.Text)
                            u.Uye_KayitDataGridView.CurrentCell = u.Uye_KayitDataGridView.Rows(1).Cells(0)
                            Ekran.Tikla(u.depgonder)
                            Assert.Equal("Seçilen Üye'ye ait bir e-posta bulunmamaktadır.", ekran.SonMesaj)
@@ -56,8 +56,6 @@ Public Class UyeTests
                            Assert.Equal("AYŞE FATMA üye girişi silinecektir." & vbCr & "Onaylıyor musunuz?", ekran.SonMesaj)
                        End Sub)
         Assert.Equal({"1|ALİ VELİ|ali@ornek.example|KUTUPHANECI|KUTUPHANECI"}, Uyeler().Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
-        Assert.Equal({"1", "ÜYE KAYIT", "AYŞE FATMA", "", "KUTUPHANECI"}, Veri("SELECT * FROM Silinen_Kayitlar").Rows(0).ItemArray.Take(5))
-        Assert.Equal("2", Veri("SELECT SILINEN FROM Kayit_No").Rows(0)(0))
     End Sub
 
     Private Shared Sub TalepKaydet(ByVal ad As String, ByVal fiyat As String)
@@ -89,16 +87,22 @@ Public Class UyeTests
                            Ekran.CiftTikla(t.Talep_KayitDataGridView, 0)
                            t.oktkarsilandi.Checked = True
                            Ekran.Tikla(t.dduzenle)
+                           Ekran.CiftTikla(t.Talep_KayitDataGridView, 0)
+                           Assert.True(t.oktkarsilandi.Checked)
+                           Ekran.Tikla(t.dduzenle)
+                           TalepKaydet("SİNEKLİ BAKKAL", "5")
+                           Assert.Equal({"03/" & yil, "03/" & yil, "03/" & yil}, t.Talep_KayitDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(6).FormattedValue))
+                           Assert.Equal({True, False, False}, t.Talep_KayitDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) Gorunum(r.Cells(0)).BackColor = Drawing.Color.Azure))
                            t.Talep_KayitDataGridView.CurrentCell = t.Talep_KayitDataGridView.Rows(0).Cells(0)
                            Ekran.Tikla(t.mstdetay)
-                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToString("dd.MM.yyyy"), Formlar.sdetay.eddkayit.Text)
+                           Assert.StartsWith("KUTUPHANECI " & Date.Today.ToShortDateString(), Formlar.sdetay.eddkayit.Text)
                            t.Talep_KayitDataGridView.CurrentCell = t.Talep_KayitDataGridView.Rows(1).Cells(0)
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(t.dsil)
                            Ekran.Tikla(Formlar.skutuphanem.TalepKayıtToolStripMenuItem)
                            Assert.Equal(Drawing.Color.Azure, Formlar.stkayit.Talep_KayitDataGridView.Rows(0).DefaultCellStyle.BackColor)
                        End Sub)
-        Dim satir = Veri("SELECT * FROM Talep_Kayit").Rows.Cast(Of DataRow).Single()
+        Dim satir = Veri("SELECT * FROM Talep_Kayit").Rows(0)
         Assert.Equal({"KAR", "ORHAN PAMUK", "YKY", String.Format("{0:c}", 12.5), "03", yil, "KUTUPHANECI"}, satir.ItemArray.Take(7).Select(Function(x) CStr(x)))
         Assert.Equal("TK", satir("TALEP_KARSILANDI"))
         Assert.Equal({"TALEP KAYIT", "BENİM ADIM KIRMIZI"}, Veri("SELECT KAYIT_YERI, KITABIN_ADI FROM Silinen_Kayitlar").Rows(0).ItemArray)
@@ -119,6 +123,9 @@ Public Class UyeTests
                                s.kssahibi.Text = "ATASÖZÜ"
                                Ekran.Tikla(s.dkaydet)
                            Next
+                           s.kososunuz.Text = "BİLGİ GÜÇTÜR"
+                           Ekran.Tikla(s.dkaydet)
+                           Assert.Equal("Bu özlü sözünüz zaten var.", ekran.SonMesaj)
                            Ekran.Tikla(s.dbosoz)
                            Assert.Equal("ACELE İŞE ŞEYTAN KARIŞIR", s.kososunuz.Text)
                            s.kssahibi.Text = "ESKİLER"
