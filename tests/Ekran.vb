@@ -158,9 +158,9 @@ Public Class Ekran
 
     ''' <summary>Types text into a box as the keyboard does (WM_CHAR), so that its MaxLength holds.</summary>
     Public Shared Sub Yaz(ByVal kutu As Control, ByVal metin As String)
+        Dim wndProc = kutu.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
         For Each harf In metin
-            Dim m = Message.Create(kutu.Handle, &H102, New IntPtr(AscW(harf)), IntPtr.Zero)
-            kutu.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(kutu, {m})
+            wndProc.Invoke(kutu, {Message.Create(kutu.Handle, &H102, New IntPtr(AscW(harf)), IntPtr.Zero)})
         Next
     End Sub
 

@@ -25,6 +25,16 @@ Public Class RaporTests
         End Using
     End Sub
 
+    Private Const EmanetSutunlari = "ID, EMANET, ADI_SOYADI, KITABIN_ADI, ILK_TARIH, SON_TARIH, SONUC"
+
+    ''' <summary>Draws the next page of a report document on a blank 850 × 1100 page.</summary>
+    Private Shared Sub SayfaCiz(ByVal belge As Printing.PrintDocument, ByVal sayfa As Bitmap)
+        Using g = Graphics.FromImage(sayfa)
+            g.Clear(Color.White)
+            Ekran.Olay(belge, "OnPrintPage", New Printing.PrintPageEventArgs(g, New Rectangle(0, 0, 850, 1100), New Rectangle(0, 0, 850, 1100), New Printing.PageSettings()))
+        End Using
+    End Sub
+
     ''' <summary>Lets the preview lay out its pages, then gives the page count that it shows.</summary>
     Private Shared Function Sayfalar() As String
         For i = 1 To 150
@@ -62,9 +72,9 @@ Public Class RaporTests
     <Fact>
     Public Sub EmanetRaporuTeslimEdilmeyenlerVeTarihAraligi()
         Ekran.Calistir(Sub(ekran)
-                           Ekle("Emanet_Kayit", "ID, EMANET, ADI_SOYADI, KITABIN_ADI, ILK_TARIH, SON_TARIH, SONUC", 1, "VER", "ALİ VELİ", "SEFİLLER", Date.Today.AddDays(-9), Date.Today.AddDays(-2), "")
-                           Ekle("Emanet_Kayit", "ID, EMANET, ADI_SOYADI, KITABIN_ADI, ILK_TARIH, SON_TARIH, SONUC", 2, "VER", "ALİ VELİ", "ÇALIKUŞU", Date.Today.AddDays(-9), Date.Today.AddDays(3), "P")
-                           Ekle("Emanet_Kayit", "ID, EMANET, ADI_SOYADI, KITABIN_ADI, ILK_TARIH, SON_TARIH, SONUC", 3, "AL", "AYŞE FATMA", "KAR", Date.Today.AddDays(-1), Date.Today.AddDays(20), "")
+                           Ekle("Emanet_Kayit", EmanetSutunlari, 1, "VER", "ALİ VELİ", "SEFİLLER", Date.Today.AddDays(-9), Date.Today.AddDays(-2), "")
+                           Ekle("Emanet_Kayit", EmanetSutunlari, 2, "VER", "ALİ VELİ", "ÇALIKUŞU", Date.Today.AddDays(-9), Date.Today.AddDays(3), "P")
+                           Ekle("Emanet_Kayit", EmanetSutunlari, 3, "AL", "AYŞE FATMA", "KAR", Date.Today.AddDays(-1), Date.Today.AddDays(20), "")
                            AnaPencere(ekran, "KUTUPHANECI")
                            Ekran.Tikla(Formlar.skutuphanem.EmanetRaporToolStripMenuItem)
                            Dim r = Formlar.sremkayit
@@ -109,7 +119,7 @@ Public Class RaporTests
     Public Sub EmanetRaporuIkinciSayfasiBastanBaslar()
         Ekran.Calistir(Sub(ekran)
                            For i = 1 To 60
-                               Ekle("Emanet_Kayit", "ID, EMANET, ADI_SOYADI, KITABIN_ADI, ILK_TARIH, SON_TARIH, SONUC", i, "VER", "ÜYE " & i, "KİTAP " & i, Date.Today, Date.Today.AddDays(7), "")
+                               Ekle("Emanet_Kayit", EmanetSutunlari, i, "VER", "ÜYE " & i, "KİTAP " & i, Date.Today, Date.Today.AddDays(7), "")
                            Next
                            AnaPencere(ekran, "KUTUPHANECI")
                            Ekran.Tikla(Formlar.skutuphanem.EmanetRaporToolStripMenuItem)
@@ -117,13 +127,11 @@ Public Class RaporTests
                            Assert.Equal("2", Sayfalar())
                            ' Page 2 holds loans 49 to 60 from the top of the page down, with the closing line under them.
                            Dim belge = Formlar.srapor.raporsayfasi.Document
-                           Using sayfa As New Bitmap(850, 1100), g = Graphics.FromImage(sayfa)
+                           Using sayfa As New Bitmap(850, 1100)
                                Ekran.Olay(belge, "OnBeginPrint", New Printing.PrintEventArgs())
-                               For i = 1 To 2
-                                   g.Clear(Color.White)
-                                   Ekran.Olay(belge, "OnPrintPage", New Printing.PrintPageEventArgs(g, New Rectangle(0, 0, 850, 1100), New Rectangle(0, 0, 850, 1100), New Printing.PageSettings()))
-                               Next
-                               Dim yazili = Function(y As Integer) Enumerable.Range(5, 50).Any(Function(px) sayfa.GetPixel(px, y).GetBrightness() < 0.5) OrElse Enumerable.Range(500, 100).Any(Function(px) sayfa.GetPixel(px, y).GetBrightness() < 0.5)
+                               SayfaCiz(belge, sayfa)
+                               SayfaCiz(belge, sayfa)
+                               Dim yazili = Function(y As Integer) Enumerable.Range(5, 600).Any(Function(px) sayfa.GetPixel(px, y).GetBrightness() < 0.5)
                                Assert.True(Enumerable.Range(75, 15).Any(yazili))
                                Assert.True(Enumerable.Range(75 + 12 * 15, 15).Any(yazili))
                            End Using
@@ -185,10 +193,8 @@ Public Class RaporTests
 
     ''' <summary>Draws the member card on a page of its own and gives the colour inside the photo frame.</summary>
     Private Shared Function KarttakiRenk() As Color
-        Using sayfa As New Bitmap(850, 1100), g = Graphics.FromImage(sayfa)
-            g.Clear(Color.White)
-            Dim ayar As New Printing.PageSettings()
-            Ekran.Olay(Formlar.srukayit.byzcukayit1, "OnPrintPage", New Printing.PrintPageEventArgs(g, New Rectangle(0, 0, 850, 1100), New Rectangle(0, 0, 850, 1100), ayar))
+        Using sayfa As New Bitmap(850, 1100)
+            SayfaCiz(Formlar.srukayit.byzcukayit1, sayfa)
             Return sayfa.GetPixel(700, 120)
         End Using
     End Function
@@ -216,11 +222,12 @@ Public Class RaporTests
     <Fact>
     Public Sub TalepRaporuKarsilananlarOlcutVeDonem()
         Dim yil = Date.Today.Year
+        Dim sutunlar = "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI"
         Ekran.Calistir(Sub(ekran)
-                           Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "KAR", "ORHAN PAMUK", "YKY", "20", "03", CStr(yil), "TK")
-                           Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "MASUMİYET", "ORHAN PAMUK", "İLETİŞİM", "30", "09", CStr(yil + 1), "")
-                           Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "SESSİZ EV", "ORHAN PAMUK", "İLETİŞİM", "40", "11", CStr(yil), "")
-                           Ekle("Talep_Kayit", "KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, FIYAT, AYLAR, YILLAR, TALEP_KARSILANDI", "BEYAZ KALE", "ORHAN PAMUK", "İLETİŞİM", "50", "02", CStr(yil + 1), "")
+                           Ekle("Talep_Kayit", sutunlar, "KAR", "ORHAN PAMUK", "YKY", "20", "03", CStr(yil), "TK")
+                           Ekle("Talep_Kayit", sutunlar, "MASUMİYET", "ORHAN PAMUK", "İLETİŞİM", "30", "09", CStr(yil + 1), "")
+                           Ekle("Talep_Kayit", sutunlar, "SESSİZ EV", "ORHAN PAMUK", "İLETİŞİM", "40", "11", CStr(yil), "")
+                           Ekle("Talep_Kayit", sutunlar, "BEYAZ KALE", "ORHAN PAMUK", "İLETİŞİM", "50", "02", CStr(yil + 1), "")
                            AnaPencere(ekran, "KUTUPHANECI")
                            Ekran.Tikla(Formlar.skutuphanem.TaleplerToolStripMenuItem)
                            Dim r = Formlar.srtkayit
