@@ -64,7 +64,11 @@ Public Class sekayit
 ' does not stay in the grid.
 L0:
 
-        MsgBox("Daha önceden bu kayıt girilmiş.", MsgBoxStyle.Exclamation)
+        If TypeOf Err.GetException() Is ConstraintException Then
+            MsgBox("Daha önceden bu kayıt girilmiş.", MsgBoxStyle.Exclamation)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End If
         Me.Edinim_KayitBindingSource.CancelEdit()
         Me.keturu.Focus()
     End Sub
@@ -86,7 +90,12 @@ L0:
 
         Exit Sub
 L0:
-        MsgBox("Silinecek bir kayıt bulunamadı.", MsgBoxStyle.Information)
+        If Onay = vbYes Then
+            Me.DataDataSet.Edinim_Kayit.RejectChanges()
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        Else
+            MsgBox("Silinecek bir kayıt bulunamadı.", MsgBoxStyle.Information)
+        End If
     End Sub
 
 
