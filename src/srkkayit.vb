@@ -2,6 +2,7 @@ Public Class srkkayit
     'Baskı rapor ayarları bölümü
     Dim yzcfont As New System.Drawing.Font("Tahoma", 5.5, FontStyle.Regular, GraphicsUnit.Point)
     Dim yzcfontbas As New System.Drawing.Font("Tahoma", 5.5, FontStyle.Bold, GraphicsUnit.Point)
+    Dim yzcfontbaslik As New System.Drawing.Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point)
     ''' <summary>
     ''' a and b are the first and last row indexes of the current page, x is the vertical draw
     ''' position, sno is the page number and satir is the row loop counter.
@@ -91,7 +92,7 @@ Public Class srkkayit
         On Error GoTo l1
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
-        e.Graphics.DrawString("KİTAP LİSTESİ", New System.Drawing.Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("KİTAP LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("K.NO", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("BARKOD NO", yzcfontbas, Brushes.Black, 45, 55)
