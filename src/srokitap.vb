@@ -1,6 +1,7 @@
 Public Class srokitap
     Dim yzcfont As New Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point)
     Dim yzcfontbas As New Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point)
+    Dim yzcfontbaslik As New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point)
     ''' <summary>
     ''' a and b are the first and last row indexes of the page being printed, sno is its page number
     ''' and x is the current line's y position.
@@ -118,7 +119,7 @@ srokitaperr:
         e.Graphics.DrawString("Sayfa: ", yzcfont, Brushes.Black, 1000, 15)
         e.Graphics.DrawString("K.NO:", yzcfontbas, Brushes.Black, 10, 55)
 
-        e.Graphics.DrawString("OKUNAN KİTAP LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("OKUNAN KİTAP LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
 
         e.Graphics.DrawString("ADI SOYADI", yzcfontbas, Brushes.Black, 75, 55)
