@@ -5,6 +5,7 @@
 Public Class srukayit
     Dim yzcfont As New Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point)
     Dim yzcfontbas As New Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point)
+    Dim yzcfontbaslik As New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point)
     Dim uresim As Image
     ''' <summary>
     ''' These keep paging state between PrintPage calls: a and b are the first and last row index of
@@ -32,7 +33,7 @@ Public Class srukayit
         On Error GoTo hata
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
-        e.Graphics.DrawString("ÜYE LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("ÜYE LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("ÜYE NO", yzcfontbas, Brushes.Black, 20, 55)
         e.Graphics.DrawString("ÜYE'NİN ADI SOYADI", yzcfontbas, Brushes.Black, 80, 55)
@@ -167,7 +168,7 @@ hata:
     End Sub
 
     Private Sub byzcukayit1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles byzcukayit1.PrintPage
-        e.Graphics.DrawString("ÜYE BİLGİLERİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 350, 25)
+        e.Graphics.DrawString("ÜYE BİLGİLERİ", yzcfontbaslik, Brushes.Black, 350, 25)
         e.Graphics.DrawString("ÜYE NO        :", yzcfontbas, Brushes.Black, 10, 60)
         e.Graphics.DrawString("ADI SOYADI:", yzcfontbas, Brushes.Black, 10, 120)
         e.Graphics.DrawString("TELEFON NO:", yzcfontbas, Brushes.Black, 10, 180)
@@ -180,6 +181,8 @@ hata:
         ' The photo file is named by column 0 (the name), not by the member number.
         uresim = Image.FromFile(My.Application.Info.DirectoryPath & "/Resimler/Uyeler/" & Uye_KayitBindingSource.Current(0) & ".jpg")
         e.Graphics.DrawImage(uresim, 650, 60, 100, 120)
+        uresim.Dispose()
+        uresim = Nothing
 
         e.Graphics.DrawString(Uye_KayitBindingSource.Current(4), yzcfont, Brushes.Black, 110, 60)
         e.Graphics.DrawString(Uye_KayitBindingSource.Current(0), yzcfont, Brushes.Black, 110, 120)
@@ -189,6 +192,7 @@ hata:
         srapor.esayfa.Text = 1
         Exit Sub
 hata3:
+        If uresim IsNot Nothing Then uresim.Dispose() : uresim = Nothing
         e.Graphics.DrawImage(My.Resources.hataresim, 650, 60, 100, 120)
         e.Graphics.DrawString(Uye_KayitBindingSource.Current(4), yzcfont, Brushes.Black, 110, 60)
         e.Graphics.DrawString(Uye_KayitBindingSource.Current(0), yzcfont, Brushes.Black, 110, 120)
