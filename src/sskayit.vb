@@ -4,6 +4,7 @@ Public Class sskayit
           FontStyle.Regular, GraphicsUnit.Point)
     Dim yzcfontbas As New Font("Tahoma", 7, _
           FontStyle.Bold, GraphicsUnit.Point)
+    Dim yzcfontbaslik As New Font("Tahoma", 11, FontStyle.Bold, GraphicsUnit.Point)
     Dim a, sno, b, satir, x As Integer
     Private Sub sskayit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -31,7 +32,7 @@ Public Class sskayit
 
         e.Graphics.DrawString("Sayfa: ", yzcfont, Brushes.Black, 700, 10)
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 730, 10)
-        e.Graphics.DrawString("SİLİNEN KAYITLAR", New Font("Tahoma", 11, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 350, 25)
+        e.Graphics.DrawString("SİLİNEN KAYITLAR", yzcfontbaslik, Brushes.Black, 350, 25)
         e.Graphics.DrawString("S.NO", yzcfontbas, Brushes.Black, 5, 55)
         e.Graphics.DrawString("SİLİNDİĞİ YER", yzcfontbas, Brushes.Black, 40, 55)
         e.Graphics.DrawString("KİTABIN ADI", yzcfontbas, Brushes.Black, 120, 55)
