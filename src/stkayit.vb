@@ -47,7 +47,7 @@ Public Class stkayit
         End With
         ' The month list holds "01" to "12" in order, so index Month - 1 selects the current
         ' month.
-        akaylar.SelectedIndex = Date.UtcNow.Month - 1
+        akaylar.SelectedIndex = Date.Today.Month - 1
         ' Index 0 is the current year; the list covers it and the five following years.
         akyillar.SelectedIndex = 0
 
