@@ -47,6 +47,6 @@ Public Class sarama
     Private Sub kkadi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles kkadi.TextChanged
         kkadi.SelectionStart = kkadi.TextLength
         kkadi.Text = kkadi.Text.ToUpper()
-        KitapKayitBindingSource.Filter = "KITABIN_ADI like'%" & kkadi.Text.Replace("'", "''") & "%'"
+        KitapKayitBindingSource.Filter = "KITABIN_ADI like'%" & LikeKacis(kkadi.Text) & "%'"
     End Sub
 End Class

@@ -98,8 +98,7 @@ Public Class sarama1
         kkadi.Text = kkadi.Text.ToUpper()
 
         ' The EMANET clause must stay on every keystroke, or books on loan would appear in the
-        ' list. LikeKacis doubles apostrophes, so a typed quote does not end the filter's string
-        ' literal, and brackets [, ], * and %, so they match themselves.
+        ' list. LikeKacis keeps a typed quote or bracket from breaking the filter.
         KitapKayitBindingSource.Filter = "EMANET='HAYIR' and KITABIN_ADI like'%" & LikeKacis(kkadi.Text) & "%'"
 
         ' If the filter leaves no rows, Current is Nothing and reading column 10 fails, so the tip
@@ -110,21 +109,6 @@ Public Class sarama1
 L0:
         yardim.RemoveAll()
     End Sub
-
-    Private Function LikeKacis(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In s
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer re-shows the tip every 100 ms, and this also runs when no row is current.

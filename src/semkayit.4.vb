@@ -291,9 +291,9 @@ hata:
         kasoyadi.SelectionStart = kasoyadi.TextLength
 
         kasoyadi.Text = kasoyadi.Text.ToUpper()
-        ' Single quotes are doubled so that a name containing an apostrophe stays inside the
-        ' filter literal. For example, O'NEIL becomes 'O''NEIL'.
-        UyeKayitBindingSource.Filter = "ADI_SOYADI like'%" & kasoyadi.Text.Replace("'", "''") & "%'"
+        ' LikeKacis keeps a name with an apostrophe or a bracket inside the filter literal. For
+        ' example, O'NEIL becomes 'O''NEIL'.
+        UyeKayitBindingSource.Filter = "ADI_SOYADI like'%" & LikeKacis(kasoyadi.Text) & "%'"
     End Sub
 
     Private Sub Emanet_KayitDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Emanet_KayitDataGridView.CellEnter

@@ -44,9 +44,9 @@ err_:   kokno.Text = 1
         ' uppercase, so no further change happens and the caret stays at the end.
         koadi.SelectionStart = koadi.TextLength
         koadi.Text = koadi.Text.ToUpper
-        ' Single quotes are doubled so a name containing an apostrophe does not break the filter
+        ' LikeKacis keeps a name with an apostrophe or a bracket from breaking the filter
         ' expression. The filter narrows the member drop-down to matching names.
-        UyeKayitBindingSource.Filter = "ADI_SOYADI like'%" & koadi.Text.Replace("'", "''") & "%'"
+        UyeKayitBindingSource.Filter = "ADI_SOYADI like'%" & LikeKacis(koadi.Text) & "%'"
     End Sub
 
     Private Sub kdusunceler_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kdusunceler.GotFocus
