@@ -7,6 +7,7 @@ Imports System.Data.OleDb
 Public Class sremkayit
     Dim yzcfont As New Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point)
     Dim yzcfontbas As New Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point)
+    Dim yzcfontbaslik As New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point)
     Dim yzcfontsonuc As New Font("Wingdings 2", 7, FontStyle.Bold, GraphicsUnit.Point)
 
     ''' <summary>
@@ -104,7 +105,7 @@ Public Class sremkayit
         On Error GoTo SON
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
-        e.Graphics.DrawString("EMANET LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("EMANET LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("K.NO", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("E.TÜRÜ", yzcfontbas, Brushes.Black, 80, 55)
@@ -367,7 +368,7 @@ SONN:
         On Error GoTo SON
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
-        e.Graphics.DrawString("EMANET LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("EMANET LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("K.NO", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("E.TÜRÜ", yzcfontbas, Brushes.Black, 80, 55)
@@ -440,7 +441,7 @@ SON:
         On Error GoTo SON
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
-        e.Graphics.DrawString("EMANET LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("EMANET LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("K.NO", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("E.TÜRÜ", yzcfontbas, Brushes.Black, 80, 55)
@@ -514,7 +515,7 @@ SON:
         On Error GoTo SON
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
-        e.Graphics.DrawString("EMANET LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("EMANET LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("K.NO", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("E.TÜRÜ", yzcfontbas, Brushes.Black, 80, 55)
@@ -621,7 +622,7 @@ SON:
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 1030, 15)
         e.Graphics.DrawString("Sayfa:", yzcfont, Brushes.Black, 1000, 15)
         e.Graphics.DrawString("EMANET LİSTESİ", yzcfontbas, Brushes.Black, 550, 25)
-        e.Graphics.DrawString("EMANET LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 550, 25)
+        e.Graphics.DrawString("EMANET LİSTESİ", yzcfontbaslik, Brushes.Black, 550, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("K.NO", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("E.TÜRÜ", yzcfontbas, Brushes.Black, 80, 55)

@@ -5,6 +5,7 @@
 Public Class srtkayit
     Dim yzcfont As New Font("Tahoma", 7, FontStyle.Regular, GraphicsUnit.Point)
     Dim yzcfontbas As New Font("Tahoma", 7, FontStyle.Bold, GraphicsUnit.Point)
+    Dim yzcfontbaslik As New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point)
     ''' <summary>
     ''' a and b are the first and last row index for the next page, sno is the page number, x is the
     ''' vertical position of the next row, and satir is the loop counter.
@@ -47,7 +48,7 @@ Public Class srtkayit
     Private Sub byzctkayit_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles byzctkayit.PrintPage
         e.Graphics.DrawString("Sayfa: ", yzcfont, Brushes.Black, 700, 10)
         e.Graphics.DrawString(sno, yzcfont, Brushes.Black, 730, 10)
-        e.Graphics.DrawString("TALEP LİSTESİ", New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Brushes.Black, 350, 25)
+        e.Graphics.DrawString("TALEP LİSTESİ", yzcfontbaslik, Brushes.Black, 350, 25)
         e.Graphics.DrawLine(Pens.Black, 0, 70, 1200, 70)
         e.Graphics.DrawString("KİTABIN ADI", yzcfontbas, Brushes.Black, 10, 55)
         e.Graphics.DrawString("KİTABIN YAZARI", yzcfontbas, Brushes.Black, 240, 55)
