@@ -53,7 +53,12 @@ Public Class skturu
         End If
         Exit Sub
 uyar:
-        MsgBox("Silinecek bir kayıt seçiniz.", MsgBoxStyle.Information)
+        If cvp = vbYes Then
+            Me.DataDataSet.Tur_Kayit.RejectChanges()
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        Else
+            MsgBox("Silinecek bir kayıt seçiniz.", MsgBoxStyle.Information)
+        End If
         kkturu.Focus()
     End Sub
 
@@ -78,7 +83,11 @@ uyar:
             Exit Sub
         End If
 uyar:
-        MsgBox("Daha önceden bu kayıt girilmiş.", MsgBoxStyle.Exclamation)
+        If TypeOf Err.GetException() Is ConstraintException Then
+            MsgBox("Daha önceden bu kayıt girilmiş.", MsgBoxStyle.Exclamation)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End If
         ' Any failure in the save steps, such as a refused duplicate, lands here; removing the row
         ' AddNew created keeps it from being written by a later Update.
         Tur_KayitBindingSource.CancelEdit()
