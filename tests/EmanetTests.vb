@@ -62,6 +62,8 @@ Public Class EmanetTests
                            Assert.Equal(2, Formlar.sarama1.akkadi.Items.Count)
                            Formlar.sarama1.kkadi.Text = "ÇALI"
                            Assert.Equal(1, Formlar.sarama1.akkadi.Items.Count)
+                           Formlar.sarama1.kkadi.Text = "["
+                           Assert.Equal(0, Formlar.sarama1.akkadi.Items.Count)
                            Ekran.Tikla(Formlar.sarama1.dkapat)
                            KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(5))
                            Assert.Equal("ÇALIKUŞU kitabınız" & vbCr & "AYŞE FATMA üyesine kaydedildi.", ekran.SonMesaj)
@@ -208,6 +210,8 @@ Public Class EmanetTests
                            Assert.Equal({"2", "ÇALIKUŞU", "VİCTOR HUGO", "ROMAN", "BAĞIŞ", "01/02", "420"},
                                         {Formlar.sokitap.kkno.Text, Formlar.sokitap.kkadi.Text, Formlar.sokitap.kkyazari.Text, Formlar.sokitap.akturu.Text,
                                          Formlar.sokitap.akedinim.Text, Formlar.sokitap.kcsayisi.Text, Formlar.sokitap.kssayisi.Text})
+                           Formlar.sokitap.koadi.Text = "["
+                           Assert.Equal(0, Formlar.sokitap.akoadi.Items.Count)
                            OkunanKaydet(ekran, "SEF", "AYŞE", False)
                            OkunanKaydet(ekran, "ÇALI", "ALİ", True)
                        End Sub)
