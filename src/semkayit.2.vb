@@ -71,7 +71,7 @@ degit:
 son:
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkapat.Click
+    Private Sub dkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkapat.Click
 
         Me.Dispose()
         Me.Close()

@@ -259,7 +259,7 @@ hata:
         End If
     End Sub
 
-    Private Sub dsteslimler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtsuzgeci.Click
+    Private Sub dtsuzgeci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtsuzgeci.Click
         '*****belirli bir güne göre teslimlerin görülmesi
         Dim isaret As Integer
         isaret = MsgBox("Seçilen teslim tarihi: " & tttarihi.Text & Chr(13) & "Bu tarihli teslimler görünecek.", 1, )
@@ -308,7 +308,7 @@ hata:
     End Sub
 
 
-    Private Sub SilToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mstsil.Click
+    Private Sub mstsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mstsil.Click
         dsil.PerformClick()
     End Sub
 

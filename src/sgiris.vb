@@ -58,7 +58,7 @@ SaY:
         kkadi.SelectionStart = kkadi.TextLength
         kkadi.Text = kkadi.Text.ToUpper
     End Sub
-    Private Sub esunuttum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles epunuttum.Click
+    Private Sub epunuttum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles epunuttum.Click
         On Error GoTo SaY
         If kkadi.Text = "" Then
             MsgBox("Kullanıcı adınızı yazın ve tekrar 'Parolamı Unuttum' seçenğini tıklayın.", MsgBoxStyle.Information)

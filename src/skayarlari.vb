@@ -30,18 +30,18 @@ Public Class skayarlari
         kparola.BackColor = Color.White
     End Sub
 
-    Private Sub kyparola_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ksdyparola.GotFocus
+    Private Sub ksdyparola_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ksdyparola.GotFocus
         ksdyparola.BackColor = Color.Azure
     End Sub
 
-    Private Sub kyparola_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ksdyparola.KeyPress
+    Private Sub ksdyparola_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ksdyparola.KeyPress
         If Asc(e.KeyChar) = 13 Then
             e.Handled = True
             ksdyptekrar.Focus()
         End If
     End Sub
 
-    Private Sub kyparola_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ksdyparola.LostFocus
+    Private Sub ksdyparola_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ksdyparola.LostFocus
         ksdyparola.BackColor = Color.White
     End Sub
 
@@ -72,7 +72,7 @@ Public Class skayarlari
 
     End Sub
 
-    Private Sub skullanici_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub skayarlari_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Kullanici_KayitTableAdapter.Fill(Me.DataDataSet.Kullanici_Kayit)
         If skutuphanem.kyetki = "AY" Then
             kntyonetici.Enabled = True

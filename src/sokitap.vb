@@ -25,7 +25,7 @@ Public Class sokitap
 err_:   kokno.Text = 1
     End Sub
 
-    Private Sub koasoyadi_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles koadi.GotFocus
+    Private Sub koadi_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles koadi.GotFocus
         koadi.BackColor = Color.Azure
     End Sub
     Private Sub koadi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles koadi.KeyPress
@@ -35,11 +35,11 @@ err_:   kokno.Text = 1
             akoadi.Focus()
         End If
     End Sub
-    Private Sub koasoyadi_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles koadi.LostFocus
+    Private Sub koadi_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles koadi.LostFocus
         koadi.BackColor = Color.White
     End Sub
 
-    Private Sub koasoyadi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles koadi.TextChanged
+    Private Sub koadi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles koadi.TextChanged
         ' Assigning the uppercased text fires this handler again. On that pass the text is already
         ' uppercase, so no further change happens and the caret stays at the end.
         koadi.SelectionStart = koadi.TextLength

@@ -65,7 +65,7 @@ hata:
 
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nsayfa.ValueChanged
+    Private Sub nsayfa_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nsayfa.ValueChanged
         ' The spinner counts pages from 1 but StartPage is zero-based, so page 3 shows StartPage
         ' 2.
         raporsayfasi.StartPage = nsayfa.Value - 1

@@ -12,7 +12,7 @@ Public Class srtkayit
     ''' </summary>
     Dim a, sno, b, satir, x As Integer
 
-    Private Sub devet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtlistele.Click
+    Private Sub dtlistele_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtlistele.Click
         Try
             ' Clears any earlier filter so every request is listed.
             Talep_KayitBindingSource.RemoveFilter()
@@ -25,7 +25,7 @@ Public Class srtkayit
         End Try
     End Sub
 
-    Private Sub dhayir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkapat.Click
+    Private Sub dkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkapat.Click
         Me.Dispose()
         Me.Close()
     End Sub

@@ -283,7 +283,7 @@ hata:
         dduzenle.Enabled = False
         Uye_KayitDataGridView.Enabled = True
     End Sub
-    Private Sub SilToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mstsil.Click
+    Private Sub mstsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mstsil.Click
         dsil.PerformClick()
     End Sub
     Private Sub mstepgonder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mstepgonder.Click
