@@ -79,7 +79,7 @@ L0:
         Dim Onay As Integer
         ' DefaultButton2 makes No the default, so Enter does not delete. With no current row, this
         ' line fails and L0 reports it.
-        Onay = MsgBox(Me.Edinim_KayitDataGridView.CurrentRow.Cells(0).Value + " edinim türü silinecektir." + Chr(13) + "Onaylıyor musunuz?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.DefaultButton2)
+        Onay = MsgBox(Me.Edinim_KayitDataGridView.CurrentRow.Cells(0).Value + " edinim türü silinecektir." + vbCr + "Onaylıyor musunuz?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.DefaultButton2)
         If Onay = vbYes Then
             Me.Edinim_KayitBindingSource.RemoveAt(Me.Edinim_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.
             Me.Validate()

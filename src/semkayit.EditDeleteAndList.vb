@@ -7,14 +7,14 @@ Partial Public Class semkayit
         On Error GoTo hata
         ' A required box left empty stops the save before any row or table is touched.
         If akasoyadi.Text = "" Or kkadi.Text = "" Or kkyazari.Text = "" Or kbyili.Text = "" Or kbsayisi.Text = "" Or kcsayisi.Text = "" Or kcsayisi2.Text = "" Then
-            MsgBox("İstenilen bilgileri eksik girdiniz.", 64)
+            MsgBox("İstenilen bilgileri eksik girdiniz.", MsgBoxStyle.Information)
             akasoyadi.Focus()
             Exit Sub
 
         End If
         ' The taking date may not be later than the return date. Equal dates pass.
         If tatarihi.Value > tttarihi.Value Then
-            MsgBox("Alma tarihi teslim tarihinden küçük olmalıdır.", 48)
+            MsgBox("Alma tarihi teslim tarihinden küçük olmalıdır.", MsgBoxStyle.Exclamation)
             tatarihi.Focus()
             Exit Sub
 
@@ -112,7 +112,7 @@ Partial Public Class semkayit
         kkno.Text = Emanet_KayitDataGridView.CurrentRow.Cells(0).Value
         Exit Sub
 hata:
-        MsgBox("Girilen değerlerinizde hata var.", 48)
+        MsgBox("Girilen değerlerinizde hata var.", MsgBoxStyle.Exclamation)
         Emanet_KayitDataGridView.Rows.RemoveAt(Emanet_KayitDataGridView.CurrentRow.Index)
         kkadi.Focus()
     End Sub
@@ -120,14 +120,13 @@ hata:
     Private Sub dsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dsil.Click
         '***üye silmeyi yönetici görevine bağla******
         If skutuphanem.kyetki = "" Then
-            MsgBox("Kayıt silebilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", 48)
+            MsgBox("Kayıt silebilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
         Else
             On Error GoTo hata
             Dim uyarı As Integer
-            ' 4 + 256 gives Yes/No buttons with No as the default. Only a Yes, which returns 6,
-            ' deletes anything.
-            uyarı = MsgBox(Emanet_KayitDataGridView.CurrentRow.Cells(2).Value & " üyesine ait emanet silinecektir." & Chr(13) & "Onaylıyor musunuz?", 4 + 256, )
-            If uyarı = 6 Then
+            ' No is the default button. Only a Yes deletes anything.
+            uyarı = MsgBox(Emanet_KayitDataGridView.CurrentRow.Cells(2).Value & " üyesine ait emanet silinecektir." & vbCr & "Onaylıyor musunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2)
+            If uyarı = vbYes Then
                 Dim chrsayi As Integer
                 ' The log number is read before it is advanced. If the counter holds 41, the log
                 ' row gets 41 and 42 is stored for the next deletion.
@@ -188,7 +187,7 @@ hata:
     Private Sub Emanet_KayitDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Emanet_KayitDataGridView.CellDoubleClick
         'Emanet_KayıtDataGridView de bilgileri kutulara doldurmak.
         If skutuphanem.kyetki = "" Then
-            MsgBox("Değişiklik yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", 48)
+            MsgBox("Değişiklik yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
         Else
             On Error GoTo hata
             kbno.Text = ""
@@ -262,8 +261,8 @@ hata:
     Private Sub dtsuzgeci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtsuzgeci.Click
         '*****belirli bir güne göre teslimlerin görülmesi
         Dim isaret As Integer
-        isaret = MsgBox("Seçilen teslim tarihi: " & tttarihi.Text & Chr(13) & "Bu tarihli teslimler görünecek.", 1, )
-        If isaret = 1 Then
+        isaret = MsgBox("Seçilen teslim tarihi: " & tttarihi.Text & vbCr & "Bu tarihli teslimler görünecek.", MsgBoxStyle.OkCancel)
+        If isaret = vbOK Then
             Emanet_KayitBindingSource.RemoveFilter()
             ' Only loans whose SON_TARIH matches the chosen return date stay visible. Cancel (any
             ' result other than 1, OK) removes the filter and shows every loan.

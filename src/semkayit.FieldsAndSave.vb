@@ -324,7 +324,7 @@ Partial Public Class semkayit
     Private Sub dkaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkaydet.Click
         ' An empty permission string refuses the save before anything is touched.
         If skutuphanem.kyetki = "" Then
-            MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." + Chr(13) + "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." + vbCr + "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
             Return
         ElseIf akasoyadi.Text = "" Or kkadi.Text = "" Or kkyazari.Text = "" Or kbyili.Text = "" Or kbsayisi.Text = "" Or kcsayisi.Text = "" Or kcsayisi2.Text = "" Then
             MsgBox("İstenilen bilgileri eksik girdiniz.", MsgBoxStyle.Information)
@@ -343,7 +343,7 @@ Partial Public Class semkayit
                 Emanet_KayitBindingSource.Position = i
                 Emanet_KayitBindingSource.Find("KITABIN_ADI", kkadi.Text)
                 If Emanet_KayitBindingSource.Current(1) = "AL" And kkadi.Text = Emanet_KayitBindingSource.Current(4) And Emanet_KayitBindingSource.Current(12) = cilseri And Emanet_KayitBindingSource.Current(18) = "" Then
-                    icoutmsgbox = MsgBox("Bu kitap şu an kütüphanenizde ve teslim edilmemiş olarak görünüyor." + Chr(13) + "Devam etmek istiyor musunuz?", MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Uyarı")
+                    icoutmsgbox = MsgBox("Bu kitap şu an kütüphanenizde ve teslim edilmemiş olarak görünüyor." + vbCr + "Devam etmek istiyor musunuz?", MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Uyarı")
                     ' Answering No clears the book fields and leaves without adding a record. Yes
                     ' goes on to save anyway.
                     If icoutmsgbox = vbNo Then
@@ -426,7 +426,7 @@ Partial Public Class semkayit
             Emanet_KayitBindingSource.EndEdit() : Emanet_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Emanet_KayitTableAdapter.Update(DataDataSet.Emanet_Kayit)
             ' The member name is read back from the new row's column 2.
-            MsgBox(kkadi.Text & (" kitabınız" + Chr(13) + Emanet_KayitDataGridView.CurrentRow.Cells(2).Value) & " üyesine kaydedildi.", MsgBoxStyle.Information)
+            MsgBox(kkadi.Text & (" kitabınız" + vbCr + Emanet_KayitDataGridView.CurrentRow.Cells(2).Value) & " üyesine kaydedildi.", MsgBoxStyle.Information)
             ' Updates the main form's count from the grid's row count.
             skutuphanem.amanadurum.Text = "Emanet Sayısı : " + CStr(Emanet_KayitDataGridView.Rows.Count - 1 + 1)
             kbno.Text = ""

@@ -144,7 +144,7 @@ Public Class skayarlari
             On Error GoTo hata
             Kullanici_KayitBindingSource.Position = Kullanici_KayitBindingSource.Find("KULLANICI_ADI", kkadi.Text)
             If kkadi.Text = Kullanici_KayitBindingSource.Current(1) Then
-                MsgBox("Bu isimde zaten bir kullanıcı var." & Chr(13) & "Başka bir isim deneyiniz.", MsgBoxStyle.Exclamation)
+                MsgBox("Bu isimde zaten bir kullanıcı var." & vbCr & "Başka bir isim deneyiniz.", MsgBoxStyle.Exclamation)
                 kkadi.Text = ""
                 kparola.Text = ""
                 kyptekrar.Text = ""

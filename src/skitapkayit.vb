@@ -72,7 +72,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kkadi.BackColor = Color.Azure
     End Sub
     Private Sub kkadi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kkadi.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kkyazari.Focus()
         End If
@@ -85,7 +85,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kkyazari.BackColor = Color.Azure
     End Sub
     Private Sub kkyazari_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kkyazari.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kcsadelestirme.Focus()
         End If
@@ -108,7 +108,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kcsadelestirme.BackColor = Color.Azure
     End Sub
     Private Sub kcsadelestirme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kcsadelestirme.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             akturu.Focus()
         End If
@@ -124,7 +124,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kyayinevi.BackColor = Color.Azure
     End Sub
     Private Sub kyayinevi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kyayinevi.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kbyili.Focus()
         End If
@@ -141,7 +141,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kaciklama.BackColor = Color.Azure
     End Sub
     Private Sub kaciklama_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kaciklama.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             drekle.Focus()
         End If
@@ -158,7 +158,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kbyili.BackColor = Color.Azure
     End Sub
     Private Sub kbyili_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kbyeri.Focus()
         End If
@@ -178,7 +178,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kbsayisi.BackColor = Color.Azure
     End Sub
     Private Sub kbsayisi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kcsayisi.Focus()
         End If
@@ -192,7 +192,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
     Private Sub kcsayisi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kcsayisi.KeyPress
         ' Only digits, Backspace (8) and Esc (27) are accepted. Enter moves to the second volume
         ' box.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kcsayisi2.Focus()
         ElseIf Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 27 Then
@@ -222,7 +222,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         kssayisi.BackColor = Color.Azure
     End Sub
     Private Sub kssayisi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             akedinim.Focus()
         End If
@@ -242,7 +242,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         akedinim.BackColor = Color.Azure
     End Sub
     Private Sub akedinim_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles akedinim.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kyayinevi.Focus()
         End If
@@ -255,7 +255,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
         akturu.BackColor = Color.Azure
     End Sub
     Private Sub akturu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles akturu.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             akedinim.Focus()
         End If
@@ -267,7 +267,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
     Private Sub dkaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkaydet.Click
         ' An empty kyetki means no administrator right, and nothing is saved.
         If skutuphanem.kyetki = "" Then
-            MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
             Exit Sub
         Else
             ' Translator, publisher, print place and notes may be empty; the other text fields are
@@ -288,9 +288,9 @@ L0:     KAYIT_NOBindingSource.AddNew()
                     Me.Kitap_KayitBindingSource.Position = ei
                     Kitap_KayitBindingSource.Find("KITABIN_ADI", kkadi.Text)
                     If Kitap_KayitBindingSource.Current(2) = kkadi.Text And Kitap_KayitBindingSource.Current(10) = bi Then
-                        ss = MsgBox("Bu kitap zaten kütüphanenizde var." & Chr(13) & "Devam etmek istiyor musunuz?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Uyarı")
-                        ' 7 is MsgBoxResult.No: the entry is discarded and nothing is saved.
-                        If ss = 7 Then
+                        ss = MsgBox("Bu kitap zaten kütüphanenizde var." & vbCr & "Devam etmek istiyor musunuz?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Uyarı")
+                        ' No: the entry is discarded and nothing is saved.
+                        If ss = vbNo Then
                             kbno.Text = ""
                             kkadi.Text = ""
                             kkyazari.Text = ""
@@ -352,7 +352,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
                 Me.ValidateChildren()
                 KAYIT_NOBindingSource.EndEdit()
                 KAYIT_NOTableAdapter.Update(DataDataSet.Kayit_No)
-                MsgBox("'" & kkadi.Text & "'" & Chr(13) & "Adlı Kitap " & "'" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & "'" & " Kayıt Numarasıyla" & Chr(13) & "Kütüphanenize Kaydedilmiştir.", MsgBoxStyle.Information)
+                MsgBox("'" & kkadi.Text & "'" & vbCr & "Adlı Kitap " & "'" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & "'" & " Kayıt Numarasıyla" & vbCr & "Kütüphanenize Kaydedilmiştir.", MsgBoxStyle.Information)
                 If resim = "b" Then
                     ' Picture files are named by record number followed by title, plus ".jpg", in
                     ' Resimler\Kitaplar. Record 12 titled "SEFİLLER" gives "12SEFİLLER.jpg". Every
@@ -398,7 +398,7 @@ L0:     KAYIT_NOBindingSource.AddNew()
             End If
         End If
         Exit Sub
-L0:     MsgBox("Kayıt işlemede sorun oluştu." & Chr(13) & "Lütfen kayıtlarınızı kontrol ediniz.", MsgBoxStyle.Critical)
+L0:     MsgBox("Kayıt işlemede sorun oluştu." & vbCr & "Lütfen kayıtlarınızı kontrol ediniz.", MsgBoxStyle.Critical)
         ' Drops the row added by AddNew from the grid so the failed entry does not stay in the
         ' list.
         Kitap_KayitBindingSource.CancelEdit()
@@ -494,7 +494,7 @@ L0:     MsgBox("Lütfen listeden bir kayıt seçerek deneyiniz.", MsgBoxStyle.In
         ' Edit mode: only dduzenle stays usable. New, delete and close remain disabled until the
         ' edit is saved or fails.
         If skutuphanem.kyetki = "" Then
-            MsgBox("Değişiklik yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Değişiklik yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
         Else
             kntobal.Enabled = False
             dduzenle.Enabled = True
@@ -582,7 +582,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
 
     Private Sub dsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dsil.Click
         If skutuphanem.kyetki = "" Then
-            MsgBox("Kayıt silebilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Kayıt silebilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
             Exit Sub
 
         Else
@@ -604,9 +604,9 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
             ' when the book has no picture file, and the database updates still follow.
             On Error Resume Next
             Dim s As Integer
-            s = MsgBox("'" & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & "'" & " girişi silinecektir," & Chr(13) & "Onaylıyor musunuz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
-            ' 7 is MsgBoxResult.No. The default button is No, so Enter cancels the deletion.
-            If s = 7 Then
+            s = MsgBox("'" & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & "'" & " girişi silinecektir," & vbCr & "Onaylıyor musunuz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
+            ' The default button is No, so Enter cancels the deletion.
+            If s = vbNo Then
                 Exit Sub
             Else
                 ' Column 4 of the same KAYIT_NO row holds the next deletion-log ID. It is used for
@@ -676,7 +676,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
         kbyeri.BackColor = Color.Azure
     End Sub
     Private Sub kbyeri_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kbyeri.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kaciklama.Focus()
         End If
@@ -693,7 +693,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
         kbyili.BackColor = Color.Azure
     End Sub
     Private Sub kbyili_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kbsayisi.Focus()
         End If
@@ -705,7 +705,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
         kbsayisi.BackColor = Color.Azure
     End Sub
     Private Sub kbsayisi_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kcsayisi.Focus()
         End If
@@ -717,7 +717,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
         kssayisi.BackColor = Color.Azure
     End Sub
     Private Sub kssayisi_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kbyeri.Focus()
         End If
@@ -825,7 +825,7 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
         kcsayisi2.BackColor = Color.Azure
     End Sub
     Private Sub kcsayisi2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles kcsayisi2.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             kssayisi.Focus()
         ElseIf Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 27 Then

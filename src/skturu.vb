@@ -40,7 +40,7 @@ Public Class skturu
         ' message.
         On Error GoTo uyar
         Dim cvp As Integer
-        cvp = MsgBox(Tur_KayitDataGridView.CurrentRow.Cells(0).Value & " kitap türü silinecektir." & Chr(13) _
+        cvp = MsgBox(Tur_KayitDataGridView.CurrentRow.Cells(0).Value & " kitap türü silinecektir." & vbCr _
                      & "Onaylıyor musunuz?", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo)
         If cvp = vbYes Then
             Tur_KayitBindingSource.RemoveAt(Tur_KayitDataGridView.CurrentRow.Index) ' Mono's grid would remove only its own row.

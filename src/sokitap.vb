@@ -87,8 +87,8 @@ err_:   kokno.Text = 1
             ' Only an earlier record with the same reader and the same book counts as a duplicate.
             If Okunan_KayitBindingSource.Current(1) = akoadi.Text And Okunan_KayitBindingSource.Current(2) = kkadi.Text Then
                 result = MsgBox("Kitap, belirtilen kullanıcı tarafından daha önceden okunmuş." & vbCr & "Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Uyarı")
-                ' 7 is the No answer. It clears the whole form and cancels the save.
-                If result = 7 Then
+                ' No clears the whole form and cancels the save.
+                If result = vbNo Then
                     kkno.Text = ""
                     kbno.Text = ""
                     kkadi.Text = ""
@@ -189,8 +189,7 @@ err_:   kokno.Text = 1
         ' message.
         On Error GoTo err_
         rs = MsgBox("'" & Okunan_KayitDataGridView.CurrentRow.Cells(1).Value & "'" & " tarafından okunan bu kayıt silinecektir." + vbCr + "Onaylıyor musunuz?", MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo)
-        ' 6 is the Yes answer.
-        If rs = 6 Then
+        If rs = vbYes Then
             ' Archive entries take their ID from column 4 of KAYIT_NO. This counter is separate
             ' from the reading-record counter in column 2.
             id = KAYIT_NOBindingSource.Current(4)

@@ -243,7 +243,7 @@ kontrol:
             MsgBox("Lütfen bir kayıt seçerek tekrar deneyiniz.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
         Else
             ' DefaultButton2 makes No the default, so pressing Enter does not confirm the delete.
-            cevap = MsgBox(Ozlu_SozlerBindingSource.Current(0) & " özlü sözünüz silinecektir." & Chr(13) & "Onaylıyor musunuz?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
+            cevap = MsgBox(Ozlu_SozlerBindingSource.Current(0) & " özlü sözünüz silinecektir." & vbCr & "Onaylıyor musunuz?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
             If cevap = vbYes Then
                 ' This removes the row only from the table in memory; the Update below sends the
                 ' delete to the database.

@@ -176,7 +176,7 @@ Public Class sremkayit
         srapor.esayfa.Text = sno
         Exit Sub
 SON:
-        MsgBox("Listelenecek kayıt bulunamadı.", 64, )
+        MsgBox("Listelenecek kayıt bulunamadı.", MsgBoxStyle.Information)
         Me.Close()
     End Sub
 
@@ -184,7 +184,7 @@ SON:
         ' An empty search value is rejected before any filter is built, and the filter is cleared
         ' so the next list starts from all rows.
         If kadeger.Text = "" Then
-            MsgBox("İstenilen bilgileri eksik girdiniz.", 64, )
+            MsgBox("İstenilen bilgileri eksik girdiniz.", MsgBoxStyle.Information)
             Emanet_KayitBindingSource.RemoveFilter()
             kadeger.Focus()
         Else
@@ -318,7 +318,7 @@ SON:
         End If
         Exit Sub
 SONN:
-        MsgBox("Aradığnız değerde kayıt bulunamadı.", 48, )
+        MsgBox("Aradığnız değerde kayıt bulunamadı.", MsgBoxStyle.Exclamation)
         Emanet_KayitBindingSource.RemoveFilter()
         kadeger.Text = ""
         kadeger.Focus()
@@ -345,7 +345,7 @@ SONN:
             srapor.WindowState = FormWindowState.Maximized
             srapor.Show()
         Catch ex As Exception
-            MsgBox("Gösterilecek bir rapor bulunamadı.", 48, )
+            MsgBox("Gösterilecek bir rapor bulunamadı.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -419,7 +419,7 @@ SONN:
         srapor.esayfa.Text = sno
         Exit Sub
 SON:
-        MsgBox("Listelenecek kayıt bulunamadı.", 64, )
+        MsgBox("Listelenecek kayıt bulunamadı.", MsgBoxStyle.Information)
         Me.Close()
     End Sub
 
@@ -493,7 +493,7 @@ SON:
         srapor.esayfa.Text = sno
         Exit Sub
 SON:
-        MsgBox("Listelenecek kayıt bulunamadı.", 64, )
+        MsgBox("Listelenecek kayıt bulunamadı.", MsgBoxStyle.Information)
         Me.Close()
     End Sub
 
@@ -566,7 +566,7 @@ SON:
         srapor.esayfa.Text = sno
         Exit Sub
 SON:
-        MsgBox("Listelenecek kayıt bulunamadı.", 64, )
+        MsgBox("Listelenecek kayıt bulunamadı.", MsgBoxStyle.Information)
         Me.Close()
     End Sub
 
@@ -580,7 +580,7 @@ SON:
                 ' The first date must be strictly earlier than the last. Equal dates are rejected,
                 ' and the message points to the general search for a single date.
                 If titarih.Value.Date >= tstarih.Value.Date Then
-                    MsgBox("İlk tarih son tarihten küçük olmalıdır." & vbCr & "Tek tarih sorgusu için 'Genel Raporlama'yı kullanın.", 48, )
+                    MsgBox("İlk tarih son tarihten küçük olmalıdır." & vbCr & "Tek tarih sorgusu için 'Genel Raporlama'yı kullanın.", MsgBoxStyle.Exclamation)
                     Emanet_KayitBindingSource.RemoveFilter()
                 Else
                     ' Both bounds are inclusive and use the pickers' short-format text. The result
@@ -593,7 +593,7 @@ SON:
                 End If
             Case True
                 If titarih.Value.Date >= tstarih.Value.Date Then
-                    MsgBox("İlk tarih son tarihten küçük olmalıdır." & vbCr & "Tek tarih sorgusu için 'Genel Raporlama'yı kullanın.", 48, )
+                    MsgBox("İlk tarih son tarihten küçük olmalıdır." & vbCr & "Tek tarih sorgusu için 'Genel Raporlama'yı kullanın.", MsgBoxStyle.Exclamation)
                     Emanet_KayitBindingSource.RemoveFilter()
                 Else
                     Emanet_KayitBindingSource.Filter = "[SON_TARIH] >='" & titarih.Text & "'and [SON_TARIH] <='" & tstarih.Text & "'and SONUC =''"
@@ -673,7 +673,7 @@ SON:
         srapor.esayfa.Text = sno
         Exit Sub
 SON:
-        MsgBox("Listelenecek kayıt bulunamadı.", 64, )
+        MsgBox("Listelenecek kayıt bulunamadı.", MsgBoxStyle.Information)
         Me.Close()
     End Sub
 
@@ -683,7 +683,7 @@ SON:
 
     Private Sub akadeger_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles akadeger.SelectedIndexChanged
         If akadeger.Text = "EMANET ŞEKLİ" Then
-            MsgBox("Emanet olarak alınan kitaplar için 'AL'" & vbCr & "Emanet olarak verilen kitaplar için 'VER'" & vbCr & "yazın ve 'BUL VE LİSTELE' butonuna basın.", 64, )
+            MsgBox("Emanet olarak alınan kitaplar için 'AL'" & vbCr & "Emanet olarak verilen kitaplar için 'VER'" & vbCr & "yazın ve 'BUL VE LİSTELE' butonuna basın.", MsgBoxStyle.Information)
             kadeger.Focus()
         End If
     End Sub

@@ -310,7 +310,7 @@ Public Class stkayit
         On Error GoTo 1
         ' DefaultButton2 makes No the default, so pressing Enter does not delete. With no current
         ' row, reading the cell fails and the "no record" message appears.
-        Select Case MsgBox(Me.Talep_KayitDataGridView.CurrentRow.Cells(0).Value + " talep kaydınız silinecektir." + Chr(13) + "Onaylıyor musunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2)
+        Select Case MsgBox(Me.Talep_KayitDataGridView.CurrentRow.Cells(0).Value + " talep kaydınız silinecektir." + vbCr + "Onaylıyor musunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2)
             Case MsgBoxResult.Yes
                 ' Item 4 of the current Kayit_No row holds the next deletion number. If it is 57,
                 ' the log entry gets 57 and the counter is saved as 58.

@@ -115,7 +115,7 @@ hata:
     Private Sub dkaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkaydet.Click
         ' An empty kyetki means the user has no admin right.
         If skutuphanem.kyetki = "" Then
-            MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Kayıt yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
         Else
             On Error GoTo hata
             ' Only name and address are required. Phone and e-mail may be left empty.
@@ -184,14 +184,13 @@ hata:
     End Sub
     Private Sub dsil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dsil.Click
         If skutuphanem.kyetki = "" Then
-            MsgBox("Kayıt silebilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Kayıt silebilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
         Else
             On Error GoTo hata
             Dim cvp As Integer
-            cvp = MsgBox(Uye_KayitDataGridView.CurrentRow.Cells(1).Value & " üye girişi silinecektir." & Chr(13) & "Onaylıyor musunuz?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
-            ' A return value of 6 means Yes. DefaultButton2 makes No the default, so pressing
-            ' Enter keeps the record.
-            If cvp = 6 Then
+            cvp = MsgBox(Uye_KayitDataGridView.CurrentRow.Cells(1).Value & " üye girişi silinecektir." & vbCr & "Onaylıyor musunuz?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
+            ' DefaultButton2 makes No the default, so pressing Enter keeps the record.
+            If cvp = vbYes Then
                 ' The photo is removed before the row, while the name in column 1 is still
                 ' available to build the path.
                 If File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Uyeler\" & Uye_KayitDataGridView.CurrentRow.Cells(1).Value & ".jpg") Then
@@ -263,7 +262,7 @@ hata:
         dkaydet.Enabled = False
         ' The Else branch is the only place dduzenle is enabled, so editing requires admin rights.
         If skutuphanem.kyetki = "" Then
-            MsgBox("Değişiklik yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & Chr(13) & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
+            MsgBox("Değişiklik yapabilmek için 'YÖNETİCİ' yetkinizin olması gerek." & vbCr & "Lütfen yöneticinize başvurun.", MsgBoxStyle.Exclamation)
         Else
             On Error GoTo hata
             dduzenle.Enabled = True
