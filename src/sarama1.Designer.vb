@@ -30,7 +30,7 @@ Partial Class sarama1
         Me.dtamam = New System.Windows.Forms.Button()
         Me.Kitap_KayitTableAdapter = New Logon.DataDataSetTableAdapters.Kitap_KayitTableAdapter()
         Me.yardim = New System.Windows.Forms.ToolTip(Me.components)
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.YardimTimer = New System.Windows.Forms.Timer(Me.components)
         Me.eaklgeoeolunuz = New System.Windows.Forms.Label()
         CType(Me.KitapKayitBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -160,6 +160,6 @@ Partial Class sarama1
     Friend WithEvents Kitap_KayitTableAdapter As Logon.DataDataSetTableAdapters.Kitap_KayitTableAdapter
     Friend WithEvents kkadi As System.Windows.Forms.TextBox
     Friend WithEvents yardim As System.Windows.Forms.ToolTip
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents YardimTimer As System.Windows.Forms.Timer
     Friend WithEvents eaklgeoeolunuz As System.Windows.Forms.Label
 End Class

@@ -14,8 +14,8 @@ Public Class sarama1
 
         '*****************************************************************************
 
-        Timer1.Interval = 100
-        Timer1.Start()
+        YardimTimer.Interval = 100
+        YardimTimer.Start()
 
         '*****************************************************************************
     End Sub
@@ -110,14 +110,14 @@ L0:
         yardim.RemoveAll()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YardimTimer.Tick
         ' The timer re-shows the tip every 100 ms, and this also runs when no row is current.
         On Error Resume Next
         yardim.Show("Cilt No : " + KitapKayitBindingSource.Current(10), dtamam)
     End Sub
 
     Private Sub dtamam_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtamam.MouseLeave
-        Timer1.Start()
+        YardimTimer.Start()
     End Sub
 
     Private Sub dtamam_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dtamam.MouseMove

@@ -30,15 +30,15 @@ Partial Class skutuphanem
         Me.EdinimToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TürToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TalepKayıtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ÜyeKayıtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.ÇıkışToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ViewMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.RaporlarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ÜyelerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.KitapListesiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EmanetRaporToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OkunanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ÜyelerToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ÜyelerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TaleplerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SilinenKayıtlarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsMenu = New System.Windows.Forms.ToolStripMenuItem
@@ -56,16 +56,16 @@ Partial Class skutuphanem
         Me.amanadurum = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.omanaosoz = New System.Windows.Forms.Label
-        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.OzluSozTimer = New System.Windows.Forms.Timer(Me.components)
         Me.omana = New System.Windows.Forms.ToolStrip
         Me.omdykekle = New System.Windows.Forms.ToolStripButton
         Me.omdekayit = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.omdokunan = New System.Windows.Forms.ToolStripButton
         Me.omdosoz = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
+        Me.omdtalepler = New System.Windows.Forms.ToolStripButton
         Me.omdguvenlik = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.TarihTimer = New System.Windows.Forms.Timer(Me.components)
         Me.DataDataSet = New Logon.DataDataSet
         Me.Ozlu_SozlerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Ozlu_SozlerTableAdapter = New Logon.DataDataSetTableAdapters.Ozlu_SozlerTableAdapter
@@ -92,7 +92,7 @@ Partial Class skutuphanem
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.YeniKitapGirişToolStripMenuItem, Me.EmanetKayıtGirToolStripMenuItem, Me.OkunmuşToolStripMenuItem, Me.ÖzlüSözToolStripMenuItem, Me.EdinimToolStripMenuItem, Me.TürToolStripMenuItem, Me.TalepKayıtToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripSeparator2, Me.ÇıkışToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.YeniKitapGirişToolStripMenuItem, Me.EmanetKayıtGirToolStripMenuItem, Me.OkunmuşToolStripMenuItem, Me.ÖzlüSözToolStripMenuItem, Me.EdinimToolStripMenuItem, Me.TürToolStripMenuItem, Me.TalepKayıtToolStripMenuItem, Me.ÜyeKayıtToolStripMenuItem, Me.ToolStripSeparator2, Me.ÇıkışToolStripMenuItem})
         Me.FileMenu.ImageTransparentColor = System.Drawing.SystemColors.ActiveBorder
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Size = New System.Drawing.Size(49, 20)
@@ -161,13 +161,13 @@ Partial Class skutuphanem
         Me.TalepKayıtToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
         Me.TalepKayıtToolStripMenuItem.Text = "Talep Kayıt"
         '
-        'ToolStripMenuItem1
+        'ÜyeKayıtToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Image = Global.Logon.My.Resources.Resources.users
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.F10
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(160, 22)
-        Me.ToolStripMenuItem1.Text = "Üye Kayıt"
+        Me.ÜyeKayıtToolStripMenuItem.Image = Global.Logon.My.Resources.Resources.users
+        Me.ÜyeKayıtToolStripMenuItem.Name = "ÜyeKayıtToolStripMenuItem"
+        Me.ÜyeKayıtToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F10
+        Me.ÜyeKayıtToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.ÜyeKayıtToolStripMenuItem.Text = "Üye Kayıt"
         '
         'ToolStripSeparator2
         '
@@ -192,19 +192,19 @@ Partial Class skutuphanem
         '
         'RaporlarToolStripMenuItem
         '
-        Me.RaporlarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÜyelerToolStripMenuItem, Me.EmanetRaporToolStripMenuItem, Me.OkunanToolStripMenuItem, Me.ÜyelerToolStripMenuItem1, Me.TaleplerToolStripMenuItem, Me.SilinenKayıtlarToolStripMenuItem})
+        Me.RaporlarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KitapListesiToolStripMenuItem, Me.EmanetRaporToolStripMenuItem, Me.OkunanToolStripMenuItem, Me.ÜyelerToolStripMenuItem, Me.TaleplerToolStripMenuItem, Me.SilinenKayıtlarToolStripMenuItem})
         Me.RaporlarToolStripMenuItem.Image = Global.Logon.My.Resources.Resources.notebook_edit
         Me.RaporlarToolStripMenuItem.Name = "RaporlarToolStripMenuItem"
         Me.RaporlarToolStripMenuItem.ShowShortcutKeys = False
         Me.RaporlarToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.RaporlarToolStripMenuItem.Text = "Raporlar"
         '
-        'ÜyelerToolStripMenuItem
+        'KitapListesiToolStripMenuItem
         '
-        Me.ÜyelerToolStripMenuItem.Image = Global.Logon.My.Resources.Resources.accept_database
-        Me.ÜyelerToolStripMenuItem.Name = "ÜyelerToolStripMenuItem"
-        Me.ÜyelerToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.ÜyelerToolStripMenuItem.Text = "Kitap Listesi"
+        Me.KitapListesiToolStripMenuItem.Image = Global.Logon.My.Resources.Resources.accept_database
+        Me.KitapListesiToolStripMenuItem.Name = "KitapListesiToolStripMenuItem"
+        Me.KitapListesiToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.KitapListesiToolStripMenuItem.Text = "Kitap Listesi"
         '
         'EmanetRaporToolStripMenuItem
         '
@@ -220,12 +220,12 @@ Partial Class skutuphanem
         Me.OkunanToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.OkunanToolStripMenuItem.Text = "Okunan"
         '
-        'ÜyelerToolStripMenuItem1
+        'ÜyelerToolStripMenuItem
         '
-        Me.ÜyelerToolStripMenuItem1.Image = Global.Logon.My.Resources.Resources.users
-        Me.ÜyelerToolStripMenuItem1.Name = "ÜyelerToolStripMenuItem1"
-        Me.ÜyelerToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
-        Me.ÜyelerToolStripMenuItem1.Text = "Üyeler"
+        Me.ÜyelerToolStripMenuItem.Image = Global.Logon.My.Resources.Resources.users
+        Me.ÜyelerToolStripMenuItem.Name = "ÜyelerToolStripMenuItem"
+        Me.ÜyelerToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.ÜyelerToolStripMenuItem.Text = "Üyeler"
         '
         'TaleplerToolStripMenuItem
         '
@@ -350,7 +350,7 @@ Partial Class skutuphanem
         '
         Me.omana.BackColor = System.Drawing.SystemColors.ControlLight
         Me.omana.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.omana.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.omdykekle, Me.omdekayit, Me.ToolStripButton1, Me.omdosoz, Me.ToolStripButton2, Me.omdguvenlik, Me.ToolStripSeparator3})
+        Me.omana.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.omdykekle, Me.omdekayit, Me.omdokunan, Me.omdosoz, Me.omdtalepler, Me.omdguvenlik, Me.ToolStripSeparator3})
         Me.omana.Location = New System.Drawing.Point(0, 24)
         Me.omana.Name = "omana"
         Me.omana.Padding = New System.Windows.Forms.Padding(10, 0, 1, 0)
@@ -387,20 +387,20 @@ Partial Class skutuphanem
         Me.omdekayit.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
         Me.omdekayit.ToolTipText = "Emanet Kayıt"
         '
-        'ToolStripButton1
+        'omdokunan
         '
-        Me.ToolStripButton1.AutoSize = False
-        Me.ToolStripButton1.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.ToolStripButton1.Image = Global.Logon.My.Resources.Resources.folder_edit
-        Me.ToolStripButton1.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.ToolStripButton1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(60, 48)
-        Me.ToolStripButton1.Text = "Okunan"
-        Me.ToolStripButton1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
-        Me.ToolStripButton1.ToolTipText = "Okunan Kitaplar"
+        Me.omdokunan.AutoSize = False
+        Me.omdokunan.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.omdokunan.Image = Global.Logon.My.Resources.Resources.folder_edit
+        Me.omdokunan.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.omdokunan.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.omdokunan.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.omdokunan.Name = "omdokunan"
+        Me.omdokunan.Size = New System.Drawing.Size(60, 48)
+        Me.omdokunan.Text = "Okunan"
+        Me.omdokunan.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.omdokunan.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        Me.omdokunan.ToolTipText = "Okunan Kitaplar"
         '
         'omdosoz
         '
@@ -417,19 +417,19 @@ Partial Class skutuphanem
         Me.omdosoz.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
         Me.omdosoz.ToolTipText = "Özlü sözler"
         '
-        'ToolStripButton2
+        'omdtalepler
         '
-        Me.ToolStripButton2.AutoSize = False
-        Me.ToolStripButton2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.ToolStripButton2.Image = Global.Logon.My.Resources.Resources.toolbox
-        Me.ToolStripButton2.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.ToolStripButton2.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(60, 48)
-        Me.ToolStripButton2.Text = "Talepler"
-        Me.ToolStripButton2.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.ToolStripButton2.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        Me.omdtalepler.AutoSize = False
+        Me.omdtalepler.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.omdtalepler.Image = Global.Logon.My.Resources.Resources.toolbox
+        Me.omdtalepler.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.omdtalepler.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.omdtalepler.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.omdtalepler.Name = "omdtalepler"
+        Me.omdtalepler.Size = New System.Drawing.Size(60, 48)
+        Me.omdtalepler.Text = "Talepler"
+        Me.omdtalepler.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.omdtalepler.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
         '
         'omdguvenlik
         '
@@ -525,28 +525,28 @@ Partial Class skutuphanem
     Friend WithEvents DataDataSet As Logon.DataDataSet
     Friend WithEvents Ozlu_SozlerBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Ozlu_SozlerTableAdapter As Logon.DataDataSetTableAdapters.Ozlu_SozlerTableAdapter
-    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents OzluSozTimer As System.Windows.Forms.Timer
     Friend WithEvents amanagunn As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ÇıkışToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents amanakullanici As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents AyarlarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÜyeKayıtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents omana As System.Windows.Forms.ToolStrip
     Friend WithEvents omdykekle As System.Windows.Forms.ToolStripButton
     Friend WithEvents omdekayit As System.Windows.Forms.ToolStripButton
     Friend WithEvents omdosoz As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents omdokunan As System.Windows.Forms.ToolStripButton
     Friend WithEvents omdguvenlik As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RaporlarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ÜyelerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KitapListesiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EmanetRaporToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OkunanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ÜyelerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÜyelerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YardımToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TaleplerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TarihTimer As System.Windows.Forms.Timer
     Friend WithEvents amanaakullanici As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents DeğiştirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -554,6 +554,6 @@ Partial Class skutuphanem
     Friend WithEvents KAYIT_NOTableAdapter As Logon.DataDataSetTableAdapters.Kayit_NoTableAdapter
     Friend WithEvents omanaosoz As System.Windows.Forms.Label
     Friend WithEvents SilinenKayıtlarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents omdtalepler As System.Windows.Forms.ToolStripButton
 
 End Class

@@ -31,10 +31,10 @@ Public Class skutuphanem
 
             ' Intervals are in milliseconds: the date is refreshed every 5 seconds and the quote
             ' rotates every 10 seconds.
-            Timer1.Interval = 5000
-            Timer2.Interval = 10000
-            Timer1.Start()
-            Timer2.Start()
+            TarihTimer.Interval = 5000
+            OzluSozTimer.Interval = 10000
+            TarihTimer.Start()
+            OzluSozTimer.Start()
 
             ' Numbers are stored as text, and Select Case below converts them back for comparison.
             ' For example, month 3 gives "3", which matches Case 3 and becomes "Mart".
@@ -139,7 +139,7 @@ hata:
         sokitap.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+    Private Sub OzluSozTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OzluSozTimer.Tick
         On Error GoTo hata
         ' Wraps back to the first quote after the last one. With an empty list, Position is -1 and
         ' Count - 1 is -1, so MoveFirst runs, Current is Nothing, and the read fails into hata.
@@ -154,7 +154,7 @@ hata:
 hata:
         ' The timer is stopped first so the empty-list message appears only once instead of every
         ' 10 seconds.
-        Timer2.Enabled = False
+        OzluSozTimer.Enabled = False
         omanaosoz.Text = ""
         Ozlu_SozlerTableAdapter.Dispose()
         MsgBox("Hiç bir özlü sözünüz yok. Eklemek için;" & vbCr & "Menünüzden, 'Dosya-Özlü Söz'kısmından yapabilirsiniz.", MsgBoxStyle.Exclamation)
@@ -215,7 +215,7 @@ hata:
         skturu.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ÜyeKayıtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜyeKayıtToolStripMenuItem.Click
         Dim kyForm As Form
         For Each kyForm In Me.MdiChildren
             kyForm.Close()
@@ -263,7 +263,7 @@ hata:
         semkayit.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub omdokunan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles omdokunan.Click
         Dim kyForm As Form
         For Each kyForm In Me.MdiChildren
             kyForm.Close()
@@ -283,7 +283,7 @@ hata:
     End Sub
 
 
-    Private Sub ÜyelerToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜyelerToolStripMenuItem1.Click
+    Private Sub ÜyelerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜyelerToolStripMenuItem.Click
         Dim kyForm As Form
         For Each kyForm In Me.MdiChildren
             kyForm.Close()
@@ -307,7 +307,7 @@ hata:
     ''' Repeats the date code from Load so the labels change at midnight while the program stays
     ''' open.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub TarihTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarihTimer.Tick
         amanagun.Text = Date.Today.Day
         amanaay.Text = Date.Today.Month
         amanayil.Text = Date.Today.Year
@@ -379,7 +379,7 @@ hata:
         sremkayit.Show()
     End Sub
 
-    Private Sub ÜyelerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜyelerToolStripMenuItem.Click
+    Private Sub KitapListesiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KitapListesiToolStripMenuItem.Click
         Dim Kyform As Form
         For Each kyForm In Me.MdiChildren
             kyForm.Close()
@@ -422,7 +422,7 @@ hata:
         sskayit.Show()
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+    Private Sub omdtalepler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles omdtalepler.Click
         Dim Kyform As Form
         For Each kyForm In Me.MdiChildren
             kyForm.Close()

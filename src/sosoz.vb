@@ -121,7 +121,7 @@ kontrol:
         skutuphanem.Ozlu_SozlerTableAdapter.Update(skutuphanem.DataDataSet.Ozlu_Sozler)
         skutuphanem.Ozlu_SozlerTableAdapter.Fill(skutuphanem.DataDataSet.Ozlu_Sozler)
 
-        skutuphanem.Timer2.Enabled = True
+        skutuphanem.OzluSozTimer.Enabled = True
         Me.Dispose()
         Me.Close()
 

@@ -24,7 +24,7 @@ Public Class EmanetTests
         KitapEkraniniAc(ekran)
         KitapKaydet("SEFİLLER")
         KitapKaydet("ÇALIKUŞU")
-        Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
+        Ekran.Tikla(Formlar.skutuphanem.ÜyeKayıtToolStripMenuItem)
         UyeKaydet("ALİ VELİ")
         UyeKaydet("AYŞE FATMA")
     End Sub
@@ -198,7 +198,7 @@ Public Class EmanetTests
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
                            KitapVeUyeler(ekran)
-                           Ekran.Tikla(Formlar.skutuphanem.ToolStripButton1)
+                           Ekran.Tikla(Formlar.skutuphanem.omdokunan)
                            ekran.Acilinca("sarama", Sub(f)
                                                         Assert.Equal(2, Formlar.sarama.akkadi.Items.Count)
                                                         Formlar.sarama.kkadi.Text = "ÇALI"

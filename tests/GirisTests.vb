@@ -34,7 +34,7 @@ Public Class GirisTests
                                  End Sub)
         Formlar.skutuphanem.Show()
         ' The quote timer is stopped: its box would come between a test's own boxes.
-        Formlar.skutuphanem.Timer2.Stop()
+        Formlar.skutuphanem.OzluSozTimer.Stop()
     End Sub
 
     Friend Shared Sub GirisYap(ByVal ad As String, ByVal parola As String)

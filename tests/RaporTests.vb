@@ -53,7 +53,7 @@ Public Class RaporTests
                                Ekle("Kitap_Kayit", "ID, BARKOD_NO, KITABIN_ADI, KITABIN_YAZARI, YAYINEVI, B_YILI, C_SAYISI", i, "90000" & i, "KİTAP " & i, If(i < 3, "YAŞAR KEMAL", "SAİT FAİK"), "YKY", "1990", "01/01")
                            Next
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem)
+                           Ekran.Tikla(Formlar.skutuphanem.KitapListesiToolStripMenuItem)
                            Dim r = Formlar.srkkayit
                            Ekran.Tikla(r.dtlistele)
                            Assert.Equal("1", Sayfalar())
@@ -169,7 +169,7 @@ Public Class RaporTests
                                Ekle("Uye_Kayit", "ADI_SOYADI, ADRESI, UYE_NO", "ÜYE " & i.ToString("00"), "ADRES", i)
                            Next
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem)
                            Dim r = Formlar.srukayit
                            Ekran.Tikla(r.dtulistele)
                            Assert.Equal("2", Sayfalar())
@@ -185,7 +185,7 @@ Public Class RaporTests
         Ekran.Calistir(Sub(ekran)
                            Ekle("Uye_Kayit", "ADI_SOYADI, ADRESI, UYE_NO", "ÜYE 01", "ADRES", 1)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem)
                            Formlar.srukayit.dtulistele.PerformClick()
                            Assert.Equal("1", Sayfalar())
                        End Sub)
@@ -203,10 +203,10 @@ Public Class RaporTests
     Public Sub UyeKartiResminiYaDaYerTutucuyuCizer()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyeKayıtToolStripMenuItem)
                            EmanetTests.UyeKaydet("ALİ VELİ", resimle:=ekran)
                            EmanetTests.UyeKaydet("AYŞE FATMA")
-                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyelerToolStripMenuItem)
                            Dim r = Formlar.srukayit
                            r.kadeger.Text = "1"
                            Ekran.Tikla(r.dbvlistele)

@@ -54,7 +54,7 @@ Public Class ResimTests
         Dim dosya = ProgramDosyasi("Resimler", "Uyeler", "ALİ VELİ.jpg")
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyeKayıtToolStripMenuItem)
                            Dim u = Formlar.sukayit
                            UyeKaydet("ALİ VELİ", resimle:=ekran)
                            Assert.True(IO.File.Exists(dosya))

@@ -13,7 +13,7 @@ Public Class UyeTests
     Public Sub UyeKaydedilirNumaralanirVeKurallaraUyar()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyeKayıtToolStripMenuItem)
                            UyeKaydet("ALİ VELİ", "ali@ornek.example")
                            UyeKaydet("AYŞE FATMA")
                            Assert.Equal("Üye Sayısı : 2", Formlar.skutuphanem.amanadurum.Text)
@@ -39,7 +39,7 @@ Public Class UyeTests
     Public Sub UyeDuzenlenirEpostaDenenirVeSilinir()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ToolStripMenuItem1)
+                           Ekran.Tikla(Formlar.skutuphanem.ÜyeKayıtToolStripMenuItem)
                            UyeKaydet("ALİ VELİ")
                            UyeKaydet("AYŞE FATMA")
                            Dim u = Formlar.sukayit
@@ -75,7 +75,7 @@ Public Class UyeTests
         Dim yil = CStr(Date.Today.Year + 1)
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           Ekran.Tikla(Formlar.skutuphanem.ToolStripButton2)
+                           Ekran.Tikla(Formlar.skutuphanem.omdtalepler)
                            TalepKaydet("KAR", "12,5")
                            TalepKaydet("BENİM ADIM KIRMIZI", "20")
                            TalepKaydet("KAR", "30")
@@ -113,9 +113,9 @@ Public Class UyeTests
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
                            Dim ana = Formlar.skutuphanem
-                           Ekran.Olay(ana.Timer2, "OnTick", EventArgs.Empty)
+                           Ekran.Olay(ana.OzluSozTimer, "OnTick", EventArgs.Empty)
                            Assert.StartsWith("Hiç bir özlü sözünüz yok.", ekran.SonMesaj)
-                           Assert.False(ana.Timer2.Enabled)
+                           Assert.False(ana.OzluSozTimer.Enabled)
                            Ekran.Tikla(ana.omdosoz)
                            Dim s = Formlar.sosoz
                            For Each soz In {"BİLGİ GÜÇTÜR", "ACELE İŞE ŞEYTAN KARIŞIR", "DAMLAYA DAMLAYA GÖL OLUR"}
@@ -134,10 +134,10 @@ Public Class UyeTests
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(s.dsil)
                            Ekran.Tikla(s.dkapat)
-                           Assert.True(ana.Timer2.Enabled)
+                           Assert.True(ana.OzluSozTimer.Enabled)
                            Dim gorulen As New List(Of String)
                            For i = 1 To 3
-                               Ekran.Olay(ana.Timer2, "OnTick", EventArgs.Empty)
+                               Ekran.Olay(ana.OzluSozTimer, "OnTick", EventArgs.Empty)
                                gorulen.Add(ana.omanaosoz.Text)
                            Next
                            Assert.Equal({"ACELE İŞE ŞEYTAN KARIŞIR *** ESKİLER", "BİLGİ GÜÇTÜR *** ATASÖZÜ"}, gorulen.Take(2).OrderBy(Function(x) x))
@@ -158,7 +158,7 @@ Public Class UyeTests
                            Dim ogeler As New Dictionary(Of ToolStripItem, String) From {
                                {ana.YeniKitapGirişToolStripMenuItem, "skkayit"}, {ana.omdekayit, "semkayit"}, {ana.OkunmuşToolStripMenuItem, "sokitap"},
                                {ana.ÖzlüSözToolStripMenuItem, "sosoz"}, {ana.EdinimToolStripMenuItem, "sekayit"}, {ana.TürToolStripMenuItem, "skturu"},
-                               {ana.TalepKayıtToolStripMenuItem, "stkayit"}, {ana.ToolStripMenuItem1, "sukayit"}, {ana.omdguvenlik, "skayarlari"},
+                               {ana.TalepKayıtToolStripMenuItem, "stkayit"}, {ana.ÜyeKayıtToolStripMenuItem, "sukayit"}, {ana.omdguvenlik, "skayarlari"},
                                {ana.SilinenKayıtlarToolStripMenuItem, "sskayit"}, {ana.YardımToolStripMenuItem, "syardim"}}
                            For Each oge In ogeler
                                Ekran.Tikla(oge.Key)
