@@ -6,9 +6,8 @@ Public Class sekayit
 
     Private Sub sekayit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Edinim_KayitTableAdapter.Fill(Me.DataDataSet.Edinim_Kayit)
-        ' & binds looser than + and -, so the sum runs first and yields RowCount; with user-added
-        ' rows off it is the record count, e.g. 5 rows shows 5.
-        skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount - 1 + 1
+        ' With user-added rows off, RowCount is the record count, e.g. 5 rows shows 5.
+        skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount
 
     End Sub
 
@@ -54,7 +53,7 @@ Public Class sekayit
             Me.Edinim_KayitBindingSource.EndEdit() : Me.Edinim_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Me.Edinim_KayitTableAdapter.Update(Me.DataDataSet.Edinim_Kayit)
             MsgBox("Edinim türü kaydedildi.")
-            skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount - 1 + 1
+            skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount
             Me.keturu.Text = ""
             Me.keturu.Focus()
         End If
@@ -85,7 +84,7 @@ L0:
             Me.Validate()
             Me.Edinim_KayitBindingSource.EndEdit()
             Me.Edinim_KayitTableAdapter.Update(Me.DataDataSet.Edinim_Kayit)
-            skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount - 1 + 1
+            skutuphanem.amanadurum.Text = "Edinim Türü Sayısı : " & Me.Edinim_KayitDataGridView.RowCount
         End If
 
         Exit Sub

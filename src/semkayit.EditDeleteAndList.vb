@@ -174,9 +174,8 @@ hata:
 
                 Silinen_KayitlarTableAdapter.Update(Me.DataDataSet.Silinen_Kayitlar)
 
-                ' Arithmetic binds before &, so the label shows Rows.Count. With 5 rows it reads
-                ' "Emanet Sayısı : 5".
-                skutuphanem.amanadurum.Text = "Emanet Sayısı : " & Emanet_KayitDataGridView.Rows.Count - 1 + 1
+                ' With 5 rows the label reads "Emanet Sayısı : 5".
+                skutuphanem.amanadurum.Text = "Emanet Sayısı : " & Emanet_KayitDataGridView.Rows.Count
             End If
             Exit Sub
 hata:

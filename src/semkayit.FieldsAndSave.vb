@@ -428,7 +428,7 @@ Partial Public Class semkayit
             ' The member name is read back from the new row's column 2.
             MsgBox(kkadi.Text & (" kitabınız" + vbCr + Emanet_KayitDataGridView.CurrentRow.Cells(2).Value) & " üyesine kaydedildi.", MsgBoxStyle.Information)
             ' Updates the main form's count from the grid's row count.
-            skutuphanem.amanadurum.Text = "Emanet Sayısı : " + CStr(Emanet_KayitDataGridView.Rows.Count - 1 + 1)
+            skutuphanem.amanadurum.Text = "Emanet Sayısı : " + CStr(Emanet_KayitDataGridView.Rows.Count)
             kbno.Text = ""
             kkadi.Text = ""
             kkyazari.Text = ""

@@ -3,9 +3,8 @@ Public Class skturu
     Private Sub skturu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'DataDataSet.Tur_Kayit' tablosundaki verileri yükler. Bu kod verileri gerektiği gibi yükler.
         Me.Tur_KayitTableAdapter.Fill(Me.DataDataSet.Tur_Kayit)
-        ' RowCount - 1 + 1 is just RowCount, and the grid has no blank new-row line, so 4 genres
-        ' show as "Kitap Türü Sayısı : 4".
-        skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount - 1 + 1
+        ' The grid has no blank new-row line, so 4 genres show as "Kitap Türü Sayısı : 4".
+        skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount
     End Sub
 
     Private Sub dkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dkapat.Click
@@ -49,7 +48,7 @@ Public Class skturu
             Me.Validate()
             Me.Tur_KayitBindingSource.EndEdit()
             Me.Tur_KayitTableAdapter.Update(Me.DataDataSet.Tur_Kayit)
-            skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount - 1 + 1
+            skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount
         End If
         Exit Sub
 uyar:
@@ -76,7 +75,7 @@ uyar:
             Me.Validate()
             Me.Tur_KayitBindingSource.EndEdit() : Me.Tur_KayitBindingSource.ResetBindings(False) ' Mono's grid shows the committed row twice otherwise.
             Me.Tur_KayitTableAdapter.Update(Me.DataDataSet.Tur_Kayit)
-            skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount - 1 + 1
+            skutuphanem.amanadurum.Text = "Kitap Türü Sayısı : " & Tur_KayitDataGridView.RowCount
             MsgBox("Kitap türü kaydedildi.")
             kkturu.Text = ""
             kkturu.Focus()

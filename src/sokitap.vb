@@ -15,7 +15,7 @@ Public Class sokitap
         tbitis.Checked = False
         ' AllowUserToAddRows is off, so the grid has no placeholder row and RowCount equals the
         ' number of records.
-        skutuphanem.amanadurum.Text = "Okunan Kitap Sayısı : " & CStr(Okunan_KayitDataGridView.RowCount - 1 + 1)
+        skutuphanem.amanadurum.Text = "Okunan Kitap Sayısı : " & Okunan_KayitDataGridView.RowCount
         On Error GoTo err_
         Okunan_KayitBindingSource.MoveLast()
         ' The box shows the ID the next save will get. If the counter row cannot be read, the
@@ -158,7 +158,7 @@ err_:   kokno.Text = 1
         Me.KAYIT_NOTableAdapter.Update(Me.DataDataSet.Kayit_No)
 
         MsgBox("'" & kkadi.Text & "'" & vbCr & "Adlı Kitap " & "'" & Okunan_KayitDataGridView.CurrentRow.Cells(0).Value & "'" & " Kayıt Numarasıyla" & vbCr & "Okunan Kitaplara Kaydedilmiştir.", MsgBoxStyle.Information)
-        skutuphanem.amanadurum.Text = "Okunan Kitap Sayısı : " & CStr(Okunan_KayitDataGridView.RowCount - 1 + 1)
+        skutuphanem.amanadurum.Text = "Okunan Kitap Sayısı : " & Okunan_KayitDataGridView.RowCount
         kkno.Text = ""
         kbno.Text = ""
         kkadi.Text = ""
@@ -214,7 +214,7 @@ err_:   kokno.Text = 1
             Me.ValidateChildren()
             Me.Silinen_KayitlarBindingSource.EndEdit()
             Me.Silinen_KayitlarTableAdapter.Update(Me.DataDataSet.Silinen_Kayitlar)
-            skutuphanem.amanadurum.Text = "Okunan Kitap Sayısı : " & CStr(Okunan_KayitDataGridView.RowCount - 1 + 1)
+            skutuphanem.amanadurum.Text = "Okunan Kitap Sayısı : " & Okunan_KayitDataGridView.RowCount
         End If
         Exit Sub
 err_:   MsgBox("Silinecek bir kayıt bulunamadı.")

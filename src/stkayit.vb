@@ -20,9 +20,8 @@ Public Class stkayit
         Talep_KayitTableAdapter.Fill(Me.DataDataSet.Talep_Kayit)
         dduzenle.Enabled = False
         oktkarsilandi.Enabled = False
-        ' The & operator binds after arithmetic, so this shows RowCount. The grid has no new-row
-        ' placeholder because AllowUserToAddRows is False.
-        skutuphanem.amanadurum.Text = "Talep Sayısı : " & Me.Talep_KayitDataGridView.RowCount - 1 + 1
+        ' The grid has no new-row placeholder because AllowUserToAddRows is False.
+        skutuphanem.amanadurum.Text = "Talep Sayısı : " & Me.Talep_KayitDataGridView.RowCount
         With akaylar.Items
             .Add("01")
             .Add("02")
@@ -221,7 +220,7 @@ Public Class stkayit
             kfiyati.Text = "0,00 TL"
             kkadi.Focus()
             MsgBox("Talebiniz kaydedilmiştir.")
-            skutuphanem.amanadurum.Text = "Talep Sayısı : " & Me.Talep_KayitDataGridView.RowCount - 1 + 1
+            skutuphanem.amanadurum.Text = "Talep Sayısı : " & Me.Talep_KayitDataGridView.RowCount
             sonuc = 0
             ' Only the overall total is recomputed, because a new request is saved with an empty
             ' status.
@@ -352,7 +351,7 @@ Public Class stkayit
                 Next
                 etmsonuc.Text = String.Format("{0:c}", sonuc)
                 ektmsonuc.Text = String.Format("{0:c}", sonuc1)
-                skutuphanem.amanadurum.Text = "Talep Sayısı : " & Me.Talep_KayitDataGridView.RowCount - 1 + 1
+                skutuphanem.amanadurum.Text = "Talep Sayısı : " & Me.Talep_KayitDataGridView.RowCount
         End Select
         Exit Sub
 1:

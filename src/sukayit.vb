@@ -14,10 +14,9 @@ Public Class sukayit
     Private Sub sukayit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KAYIT_NOTableAdapter.Fill(Me.DataDataSet.Kayit_No)
         Me.Uye_KayitTableAdapter.Fill(Me.DataDataSet.Uye_Kayit)
-        ' Arithmetic binds tighter than &, so Count - 1 + 1 is just Count. For example, 12 rows
-        ' show "Üye Sayısı : 12". AllowUserToAddRows is False, so there is no placeholder row to
-        ' subtract.
-        skutuphanem.amanadurum.Text = "Üye Sayısı : " & Uye_KayitDataGridView.Rows.Count - 1 + 1
+        ' AllowUserToAddRows is False, so there is no placeholder row: 12 rows show
+        ' "Üye Sayısı : 12".
+        skutuphanem.amanadurum.Text = "Üye Sayısı : " & Uye_KayitDataGridView.Rows.Count
         dduzenle.Enabled = False
         On Error GoTo hata
         Uye_KayitBindingSource.MoveLast()
@@ -159,7 +158,7 @@ hata:
                 kadresi.Text = ""
                 resim = ""
                 kasoyadi.Focus()
-                skutuphanem.amanadurum.Text = "Üye Sayısı : " & Uye_KayitDataGridView.Rows.Count - 1 + 1
+                skutuphanem.amanadurum.Text = "Üye Sayısı : " & Uye_KayitDataGridView.Rows.Count
                 kasoyadi.Enabled = False
                 ktno.Enabled = False
                 keposta.Enabled = False
@@ -200,7 +199,7 @@ hata:
                 Me.Validate()
                 Uye_KayitBindingSource.EndEdit()
                 Uye_KayitTableAdapter.Update(Me.DataDataSet.Uye_Kayit)
-                skutuphanem.amanadurum.Text = "Üye Sayısı : " & Uye_KayitDataGridView.Rows.Count - 1 + 1
+                skutuphanem.amanadurum.Text = "Üye Sayısı : " & Uye_KayitDataGridView.Rows.Count
             End If
         End If
         Exit Sub
