@@ -21,7 +21,7 @@ Public Class skkayit
     Private Sub skkayit_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         skutuphanem.amanadurum.Text = ""
     End Sub
-    Private Sub skitapkayit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub skkayit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Silinen_KayitlarTableAdapter.Fill(Me.DataDataSet.Silinen_Kayitlar)
         Me.KAYIT_NOTableAdapter.Fill(Me.DataDataSet.Kayit_No)
         Me.OTO_BAR_NOTableAdapter.Fill(Me.DataDataSet.Oto_Bar_No)
