@@ -148,8 +148,9 @@ hata:
                     Kitap_KayitTableAdapter.Fill(Me.DataDataSet.Kitap_Kayit)
                     Kitap_KayitBindingSource.Position = Kitap_KayitBindingSource.Find("ID", Emanet_KayitBindingSource.Current(23))
                     ' A deleted loan leaves its book with "HAYIR" in column 18, the same value a
-                    ' returned loan sets.
-                    Kitap_KayitBindingSource.Current(18) = "HAYIR"
+                    ' returned loan sets. As in dduzenle_Click, only a row that the search found
+                    ' is changed, so a book that is no longer in the table changes no other book.
+                    If Emanet_KayitBindingSource.Current(23) = Kitap_KayitBindingSource.Current(0) Then Kitap_KayitBindingSource.Current(18) = "HAYIR"
                     Me.ValidateChildren()
                     Kitap_KayitBindingSource.EndEdit()
 

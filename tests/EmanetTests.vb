@@ -153,6 +153,30 @@ Public Class EmanetTests
     End Sub
 
     <Fact>
+    Public Sub SilinenKitabinEmanetiSilinceBaskaKitapDegismez()
+        Ekran.Calistir(Sub(ekran)
+                           AnaPencere(ekran, "KUTUPHANECI")
+                           KitapVeUyeler(ekran)
+                           Ekran.Tikla(Formlar.skutuphanem.omdekayit)
+                           KitapVer(ekran, "SEF", "ALİ", Date.Today.AddDays(3))
+                           KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(4))
+                           ' ÇALIKUŞU is deleted from the books while lent, then its loan is deleted.
+                           Ekran.Tikla(Formlar.skutuphanem.omdykekle)
+                           Dim k = Formlar.skkayit
+                           k.Kitap_KayitDataGridView.CurrentCell = k.Kitap_KayitDataGridView.Rows(1).Cells(0)
+                           ekran.Cevap(MsgBoxResult.Yes)
+                           Ekran.Tikla(k.dsil)
+                           Ekran.Tikla(Formlar.skutuphanem.omdekayit)
+                           Dim em = Formlar.semkayit
+                           em.Emanet_KayitDataGridView.CurrentCell = em.Emanet_KayitDataGridView.Rows(1).Cells(0)
+                           ekran.Cevap(MsgBoxResult.Yes)
+                           Ekran.Tikla(em.dsil)
+                       End Sub)
+        Assert.Equal({"SEFİLLER"}, Emanetler().Rows.Cast(Of DataRow).Select(Function(r) r("KITABIN_ADI")))
+        Assert.Equal("EVET", EmanetteMi(1))
+    End Sub
+
+    <Fact>
     Public Sub TeslimSuzgeciVeGecikenKirmizi()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
