@@ -597,6 +597,9 @@ SON:
                     Emanet_KayitBindingSource.RemoveFilter()
                 Else
                     Emanet_KayitBindingSource.Filter = "[SON_TARIH] >='" & titarih.Text & "'and [SON_TARIH] <='" & tstarih.Text & "'and SONUC =''"
+                    ' A report still open in the main window is closed first, since an open form
+                    ' cannot be shown as a dialog; the report below is then a new srapor.
+                    srapor.Close()
                     srapor.raporsayfasi.Document = byzcemkayititaraporlama
                     ' With returned books hidden, the report opens modally and this form closes
                     ' once the report is dismissed. The other branch opens it as an MDI child and

@@ -101,9 +101,12 @@ Public Class RaporTests
                            Assert.Equal("Aradığnız değerde kayıt bulunamadı.", ekran.SonMesaj)
                            r.akadeger.Text = "EMANET ŞEKLİ"
                            Assert.StartsWith("Emanet olarak alınan kitaplar için 'AL'", ekran.SonMesaj)
-                           ' KAPAT closes the report and this screen. Opened again with returned loans hidden,
-                           ' the report of a date range is a dialog, and the screen closes after it.
-                           Ekran.Tikla(Formlar.srapor.dkapat)
+                           ' With returned loans hidden, the report of a date range is a dialog, also while the
+                           ' last report is still open in the main window; KAPAT closes it and this screen.
+                           r.knttegosterme.Checked = True
+                           ekran.Acilinca("srapor", Sub(f) Ekran.Tikla(Formlar.srapor.dkapat))
+                           Ekran.Tikla(r.dlistele)
+                           Assert.False(r.Visible)
                            Ekran.Tikla(Formlar.skutuphanem.EmanetRaporToolStripMenuItem)
                            Formlar.sremkayit.titarih.Value = Date.Today.AddDays(-30)
                            Formlar.sremkayit.tstarih.Value = Date.Today.AddDays(30)
