@@ -69,6 +69,7 @@ L0:
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End If
         Me.Edinim_KayitBindingSource.CancelEdit()
+        Me.DataDataSet.Edinim_Kayit.RejectChanges()
         Me.keturu.Focus()
     End Sub
 

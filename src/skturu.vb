@@ -88,8 +88,9 @@ uyar:
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End If
         ' Any failure in the save steps, such as a refused duplicate, lands here; removing the row
-        ' AddNew created keeps it from being written by a later Update.
+        ' AddNew created, also once it is committed, keeps it from being written by a later Update.
         Tur_KayitBindingSource.CancelEdit()
+        Me.DataDataSet.Tur_Kayit.RejectChanges()
         kkturu.Text = ""
         kkturu.Focus()
     End Sub

@@ -98,12 +98,18 @@ Public Class sosoz
         End If
         Exit Sub
 
-' Every runtime error after On Error GoTo lands here, and each one is reported as an existing
-' quotation.
+' Every runtime error after On Error GoTo lands here. A quotation that is already in the table
+' is reported as such and any other error by its own text; the refused row is dropped, so that
+' a later save does not send it again.
 kontrol:
 
-        MsgBox("Bu özlü sözünüz zaten var.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        If TypeOf Err.GetException() Is ConstraintException Then
+            MsgBox("Bu özlü sözünüz zaten var.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        End If
         Ozlu_SozlerBindingSource.CancelEdit()
+        Me.DataDataSet.Ozlu_Sozler.RejectChanges()
         kososunuz.Text = ""
         kssahibi.Text = ""
         kososunuz.Focus()
@@ -168,8 +174,13 @@ kontrol:
 
 kontrol:
 
-        MsgBox("Bu özlü sözünüz zaten var.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        If TypeOf Err.GetException() Is ConstraintException Then
+            MsgBox("Bu özlü sözünüz zaten var.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+        End If
         Ozlu_SozlerBindingSource.CancelEdit()
+        Me.DataDataSet.Ozlu_Sozler.RejectChanges()
         kososunuz.Text = ""
         kssahibi.Text = ""
         kososunuz.Focus()

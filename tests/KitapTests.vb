@@ -22,13 +22,19 @@ Public Class KitapTests
                            TurEkle("")
                            Assert.Equal("İstenilen bilgileri eksik girdiniz.", ekran.SonMesaj)
                            Assert.Equal(2, Veri("SELECT * FROM Tur_Kayit").Rows.Count)
+                           ' A genre that data.mdb refuses shows the error's own text, and the next save does not send it again.
+                           Veri("CREATE TRIGGER red BEFORE INSERT ON Tur_Kayit WHEN NEW.TURU = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           TurEkle("RED")
+                           Assert.Contains("reddedildi", ekran.SonMesaj)
+                           TurEkle("ÖYKÜ")
+                           Assert.Equal("Kitap türü kaydedildi.", ekran.SonMesaj)
                            Dim tablo = Formlar.skturu.Tur_KayitDataGridView
                            tablo.CurrentCell = tablo.Rows(0).Cells(0)
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(Formlar.skturu.dsil)
                            Assert.Equal("ROMAN kitap türü silinecektir." & vbCr & "Onaylıyor musunuz?", ekran.SonMesaj)
                        End Sub)
-        Assert.Equal({"ŞİİR"}, Veri("SELECT TURU FROM Tur_Kayit").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"ŞİİR", "ÖYKÜ"}, Veri("SELECT TURU FROM Tur_Kayit ORDER BY rowid").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     <Fact>
@@ -43,11 +49,18 @@ Public Class KitapTests
                            Next
                            Assert.Equal("Daha önceden bu kayıt girilmiş.", ekran.SonMesaj)
                            Assert.Equal("Edinim Türü Sayısı : 2", Formlar.skutuphanem.amanadurum.Text)
+                           Veri("CREATE TRIGGER red BEFORE INSERT ON Edinim_Kayit WHEN NEW.EDINIM = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           For Each ad In {"RED", "HİBE"}
+                               edinim.keturu.Text = ad
+                               Ekran.Tikla(edinim.dkaydet)
+                           Next
+                           Assert.Contains("reddedildi", ekran.Mesajlar(ekran.Mesajlar.Count - 2))
+                           Assert.Equal("Edinim türü kaydedildi.", ekran.SonMesaj)
                            edinim.Edinim_KayitDataGridView.CurrentCell = edinim.Edinim_KayitDataGridView.Rows(1).Cells(0)
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(edinim.dsil)
                        End Sub)
-        Assert.Equal({"SATIN ALMA"}, Veri("SELECT EDINIM FROM Edinim_Kayit").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"SATIN ALMA", "HİBE"}, Veri("SELECT EDINIM FROM Edinim_Kayit ORDER BY rowid").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     ''' <summary>Opens the book screen with the genres and acquisition types a book needs.</summary>

@@ -126,8 +126,20 @@ Public Class UyeTests
                            s.kososunuz.Text = "BİLGİ GÜÇTÜR"
                            Ekran.Tikla(s.dkaydet)
                            Assert.Equal("Bu özlü sözünüz zaten var.", ekran.SonMesaj)
+                           ' A quote or an edit that data.mdb refuses shows the error's own text, and is not sent again by the next save.
+                           Veri("CREATE TRIGGER red BEFORE INSERT ON Ozlu_Sozler WHEN NEW.SOZ = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           Veri("CREATE TRIGGER red2 BEFORE UPDATE ON Ozlu_Sozler WHEN NEW.SOZUN_SAHIBI = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           s.kososunuz.Text = "RED"
+                           Ekran.Tikla(s.dkaydet)
+                           Assert.Contains("reddedildi", ekran.SonMesaj)
                            Ekran.Tikla(s.dbosoz)
                            Assert.Equal("ACELE İŞE ŞEYTAN KARIŞIR", s.kososunuz.Text)
+                           s.kssahibi.Text = "RED"
+                           Ekran.Tikla(s.dduzenle)
+                           Assert.Contains("reddedildi", ekran.SonMesaj)
+                           Ekran.Tikla(s.dbssoz)
+                           Ekran.Tikla(s.dbosoz)
+                           Assert.Equal("ATASÖZÜ", s.kssahibi.Text)
                            s.kssahibi.Text = "ESKİLER"
                            Ekran.Tikla(s.dduzenle)
                            Ekran.Tikla(s.dbssoz)
