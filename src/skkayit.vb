@@ -357,8 +357,13 @@ L0:     KAYIT_NOBindingSource.AddNew()
                     ' Picture files are named by record number followed by title, plus ".jpg", in
                     ' Resimler\Kitaplar. Record 12 titled "SEFİLLER" gives "12SEFİLLER.jpg". Every
                     ' place that loads, replaces or deletes a picture builds the same name from
-                    ' grid cells 0 and 2.
+                    ' grid cells 0 and 2. The book is saved by now, so a picture that cannot be
+                    ' written, as with a "/" in the title, is reported on its own and not as a
+                    ' failed save.
+                    On Error Resume Next
                     rkitap.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
+                    If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+                    On Error GoTo L0
                 End If
                 kbno.Text = ""
                 kkadi.Text = ""
@@ -440,13 +445,17 @@ L0:     MsgBox("Kayıt işlemede sorun oluştu." & vbCr & "Lütfen kayıtların�
         OTO_BAR_NOTableAdapter.Update(DataDataSet.Oto_Bar_No)
         kntobal.Checked = False
         Kitap_KayitDataGridView.Refresh()
-        ' A newly chosen picture replaces any file already stored under the same name.
+        ' A newly chosen picture replaces any file already stored under the same name. The book is
+        ' saved by now, so a picture that cannot be written is reported on its own.
+        On Error Resume Next
         If resim = "b" And System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg") = False Then
             rkitap.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
         ElseIf resim = "b" And System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg") = True Then
             System.IO.File.Delete(My.Application.Info.DirectoryPath & "\Resimler\Kitaplar\" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
             rkitap.Image.Save(My.Application.Info.DirectoryPath & "/Resimler/Kitaplar/" & Kitap_KayitDataGridView.CurrentRow.Cells(0).Value & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & ".jpg")
         End If
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        On Error GoTo L0
         kbno.Text = ""
         kkadi.Text = ""
         kkyazari.Text = ""
@@ -605,8 +614,9 @@ L0:         MsgBox("Düzenlenecek herhangi bir kayıt bulunamadı.", MsgBoxStyle
             On Error Resume Next
             Dim s As Integer
             s = MsgBox("'" & Kitap_KayitDataGridView.CurrentRow.Cells(2).Value & "'" & " girişi silinecektir," & vbCr & "Onaylıyor musunuz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
-            ' The default button is No, so Enter cancels the deletion.
-            If s = vbNo Then
+            ' The default button is No, so Enter cancels the deletion. Only Yes deletes: with an
+            ' empty list the question cannot be asked, and nothing is deleted or logged.
+            If s <> vbYes Then
                 Exit Sub
             Else
                 ' Column 4 of the same KAYIT_NO row holds the next deletion-log ID. It is used for

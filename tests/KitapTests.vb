@@ -178,6 +178,8 @@ Public Class KitapTests
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
                            KitapEkraniniAc(ekran)
+                           ' SİL on the empty list deletes and logs nothing.
+                           Ekran.Tikla(Formlar.skkayit.dsil)
                            KitapKaydet("SEFİLLER")
                            KitapKaydet("ÇALIKUŞU")
                            Dim k = Formlar.skkayit

@@ -46,7 +46,18 @@ Public Class ResimTests
                            ekran.Cevap(MsgBoxResult.Yes)
                            Ekran.Tikla(k.dsil)
                            Assert.False(IO.File.Exists(dosya))
+                           ' A title that cannot name a file: the book is saved or edited all the same, and only the picture is reported.
+                           KitapKaydet("1/2", resimle:=ekran)
+                           Assert.StartsWith("'1/2'", ekran.Mesajlar(ekran.Mesajlar.Count - 2))
+                           Assert.False(k.kkadi.Enabled)
+                           Ekran.CiftTikla(k.Kitap_KayitDataGridView, 0)
+                           k.kkadi.Text = "3/4"
+                           ekran.Cevap(Fotograf())
+                           Ekran.Tikla(k.drekle)
+                           Ekran.Tikla(k.dduzenle)
+                           Assert.False(k.kkadi.Enabled)
                        End Sub)
+        Assert.Equal({"3/4", "1/2"}, Veri("SELECT KITABIN_ADI FROM Kitap_Kayit ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     <Fact>
