@@ -183,6 +183,11 @@ Public Class Ekran
         Return IO.Path.Combine({Klasor}.Concat(parcalar).ToArray())
     End Function
 
+    ''' <summary>Makes data.mdb refuse, with the text "reddedildi", each INSERT or UPDATE (olay) of tablo that sets sutun to "RED".</summary>
+    Public Shared Sub Reddet(ByVal olay As String, ByVal tablo As String, ByVal sutun As String)
+        Veri(String.Format("CREATE TRIGGER red_{0} BEFORE {0} ON {1} WHEN NEW.{2} = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END", olay, tablo, sutun))
+    End Sub
+
     ''' <summary>Reads data.mdb as it stands, apart from the forms.</summary>
     Public Shared Function Veri(ByVal sql As String) As DataTable
         Dim tablo As New DataTable

@@ -44,6 +44,14 @@ Public Class EmanetTests
         Ekran.Tikla(em.dkaydet)
     End Sub
 
+    ''' <summary>Two books and two members, then on the loan screen SEFİLLER lent to ALİ VELİ until sefTeslim and ÇALIKUŞU to AYŞE FATMA for four days.</summary>
+    Private Shared Sub IkiKitapVer(ByVal ekran As Ekran, ByVal sefTeslim As Date)
+        KitapVeUyeler(ekran)
+        Ekran.Tikla(Formlar.skutuphanem.omdekayit)
+        KitapVer(ekran, "SEF", "ALİ", sefTeslim)
+        KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(4))
+    End Sub
+
     Private Shared Function Emanetler() As DataTable
         Return Veri("SELECT ID, EMANET, ADI_SOYADI, KITABIN_ADI, C_SAYISI, SONUC, KAYDEDEN, KLKNO FROM Emanet_Kayit ORDER BY ID")
     End Function
@@ -126,10 +134,7 @@ Public Class EmanetTests
     Public Sub TeslimEdilenKitapKutuphaneyeDonerVeKayitSilinir()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           KitapVeUyeler(ekran)
-                           Ekran.Tikla(Formlar.skutuphanem.omdekayit)
-                           KitapVer(ekran, "SEF", "ALİ", Date.Today.AddDays(3))
-                           KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(4))
+                           IkiKitapVer(ekran, Date.Today.AddDays(3))
                            Dim em = Formlar.semkayit
                            Ekran.CiftTikla(em.Emanet_KayitDataGridView, 0)
                            Assert.Equal("SEFİLLER", em.kkadi.Text)
@@ -156,10 +161,7 @@ Public Class EmanetTests
     Public Sub SilinenKitabinEmanetiSilinceBaskaKitapDegismez()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           KitapVeUyeler(ekran)
-                           Ekran.Tikla(Formlar.skutuphanem.omdekayit)
-                           KitapVer(ekran, "SEF", "ALİ", Date.Today.AddDays(3))
-                           KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(4))
+                           IkiKitapVer(ekran, Date.Today.AddDays(3))
                            ' ÇALIKUŞU is deleted from the books while lent, then its loan is deleted.
                            Ekran.Tikla(Formlar.skutuphanem.omdykekle)
                            Dim k = Formlar.skkayit
@@ -180,10 +182,7 @@ Public Class EmanetTests
     Public Sub TeslimSuzgeciVeGecikenKirmizi()
         Ekran.Calistir(Sub(ekran)
                            AnaPencere(ekran, "KUTUPHANECI")
-                           KitapVeUyeler(ekran)
-                           Ekran.Tikla(Formlar.skutuphanem.omdekayit)
-                           KitapVer(ekran, "SEF", "ALİ", Date.Today.AddDays(-2))
-                           KitapVer(ekran, "ÇALI", "AYŞE", Date.Today.AddDays(4))
+                           IkiKitapVer(ekran, Date.Today.AddDays(-2))
                            Assert.Equal(Drawing.Color.Red, Gorunum(Formlar.semkayit.Emanet_KayitDataGridView.Rows(0).Cells(2)).BackColor)
                            Assert.NotEqual(Drawing.Color.Red, Gorunum(Formlar.semkayit.Emanet_KayitDataGridView.Rows(1).Cells(2)).BackColor)
                            Ekran.Tikla(Formlar.skutuphanem.omdykekle)

@@ -23,7 +23,7 @@ Public Class KitapTests
                            Assert.Equal("İstenilen bilgileri eksik girdiniz.", ekran.SonMesaj)
                            Assert.Equal(2, Veri("SELECT * FROM Tur_Kayit").Rows.Count)
                            ' A genre that data.mdb refuses shows the error's own text, and the next save does not send it again.
-                           Veri("CREATE TRIGGER red BEFORE INSERT ON Tur_Kayit WHEN NEW.TURU = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           Reddet("INSERT", "Tur_Kayit", "TURU")
                            TurEkle("RED")
                            Assert.Contains("reddedildi", ekran.SonMesaj)
                            TurEkle("ÖYKÜ")
@@ -49,7 +49,7 @@ Public Class KitapTests
                            Next
                            Assert.Equal("Daha önceden bu kayıt girilmiş.", ekran.SonMesaj)
                            Assert.Equal("Edinim Türü Sayısı : 2", Formlar.skutuphanem.amanadurum.Text)
-                           Veri("CREATE TRIGGER red BEFORE INSERT ON Edinim_Kayit WHEN NEW.EDINIM = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           Reddet("INSERT", "Edinim_Kayit", "EDINIM")
                            For Each ad In {"RED", "HİBE"}
                                edinim.keturu.Text = ad
                                Ekran.Tikla(edinim.dkaydet)

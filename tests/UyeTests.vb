@@ -127,8 +127,8 @@ Public Class UyeTests
                            Ekran.Tikla(s.dkaydet)
                            Assert.Equal("Bu özlü sözünüz zaten var.", ekran.SonMesaj)
                            ' A quote or an edit that data.mdb refuses shows the error's own text, and is not sent again by the next save.
-                           Veri("CREATE TRIGGER red BEFORE INSERT ON Ozlu_Sozler WHEN NEW.SOZ = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
-                           Veri("CREATE TRIGGER red2 BEFORE UPDATE ON Ozlu_Sozler WHEN NEW.SOZUN_SAHIBI = 'RED' BEGIN SELECT RAISE(ABORT, 'reddedildi'); END")
+                           Reddet("INSERT", "Ozlu_Sozler", "SOZ")
+                           Reddet("UPDATE", "Ozlu_Sozler", "SOZUN_SAHIBI")
                            s.kososunuz.Text = "RED"
                            Ekran.Tikla(s.dkaydet)
                            Assert.Contains("reddedildi", ekran.SonMesaj)
